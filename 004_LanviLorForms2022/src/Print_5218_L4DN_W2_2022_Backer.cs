@@ -1,0 +1,192 @@
+using LanviLor.Pdf;
+using DorbeVo;
+using DorbeVo.Forms2022;
+using WelmeTixData.Forms2022;
+using System.IO;
+using System.Linq;
+using System.Collections.Generic;
+
+namespace LanviLor.Forms2022
+{
+
+    /// <summary>
+    /// Fills the W-2 backer layout embedded under RESOURCE_NAME. FORMS_PER_PAGE controls how
+    /// FillFormsData groups records into pages.
+    /// </summary>
+    [FormType("W-2")]
+    [FormYear((short)2022)]
+    [Print("5218_L4DN-W2-2022-Backer.pdf")]
+    public class Print_5218_L4DN_W2_2022_Backer : IPrint
+    {
+		public const string RESOURCE_NAME = "b563826e-5279-401c-8d3d-a6a89918968b";
+		/// <summary>
+		/// With 0, the grouping path closes a page after every record, since the counter starts at
+		/// 1 and 1 &gt;= 0 holds at once.
+		/// </summary>
+		public const int FORMS_PER_PAGE = 0;
+
+		/// <summary>
+		/// Keeps the IW_2 entries in input order and discards other types without error. A null
+		/// entry throws on GetType.
+		/// </summary>
+		public List<IW_2> ExtractOperableItems(List<object> objects)
+        {
+			var type = typeof(IW_2);
+            List<IW_2> items = objects.Where(q => type.IsAssignableFrom(q.GetType())).Select(q => q as IW_2).ToList() ;
+			return items;
+		}
+
+        public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
+        {
+            List<IW_2> items = ExtractOperableItems(forms);
+
+            // An empty selection ends the call before the resource is opened.
+            if (items.Count == 0) { throw new System.Exception("No printable forms found"); }
+
+
+            List<List<FieldData>> data = new List<List<FieldData>>();
+
+            foreach (var item in items)
+            {
+                // Each IW_2 is expected to be a W_2. The as-cast gives null for any other
+                // implementation.
+                W_2 inner = item as W_2;
+                data.Add(inner.ToFieldData());
+            };
+
+            List<List<FieldData>> multiple_data = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+
+            var assembly = System.Reflection.Assembly.GetExecutingAssembly();
+   			// Returns null when no embedded resource has exactly this name.
+   			var stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+
+            // The last argument is true only for FillBackground.
+            Generate gen = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.FillBackground);
+            
+            foreach (List<FieldData> new_data in multiple_data)
+            {
+                gen.ApplyDataToPage(new_data);
+            }
+           
+			// The saved PDF is read fully into memory before the temp file is deleted, so the
+			// returned stream is independent of the file.
+			string fileName = Path.GetTempFileName();
+			
+			// Save to temp file
+			gen.Save(fileName);
+			
+			// Create memory stream from file
+			var ms = new MemoryStream(File.ReadAllBytes(fileName));
+			ms.Position = 0;
+			
+			// Delete temp file
+			File.Delete(fileName);
+			
+        	return ms;
+        }
+
+        public void Print(List<object> forms, PrintParameters parameters)
+        {
+            List<IW_2> items = ExtractOperableItems(forms);
+
+            if (items.Count == 0) { throw new System.Exception("No printable forms found"); }
+
+
+            List<List<FieldData>> data = new List<List<FieldData>>();
+
+            foreach (var item in items)
+            {
+                W_2 inner = item as W_2;
+                data.Add(inner.ToFieldData());
+            };
+
+            List<List<FieldData>> multiple_data = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+
+            var assembly = System.Reflection.Assembly.GetExecutingAssembly();
+   			var stream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+
+            Generate gen = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.FillBackground);
+            
+            foreach (List<FieldData> new_data in multiple_data)
+            {
+                gen.ApplyDataToPage(new_data);
+            }
+            
+            List<string> outputFiles = gen.SaveToFiles();
+
+            Render rend = new Render(outputFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            rend.PrintPdf();
+
+        }
+
+        /// <summary>
+        /// Builds one field list per page. A name containing '#' gets the 1-based slot number
+        /// appended, so each copy on a page fills its own fields. Other names are copied unchanged
+        /// for every slot.
+        /// </summary>
+        private List<List<FieldData>> FillFormsData(List<List<FieldData>> data, int numberOfFormsPerPage, bool sameRecipientPerPage)
+        {
+            List<List<FieldData>> allThePages = new List<List<FieldData>>();
+
+            if (sameRecipientPerPage == true)
+            {
+                foreach (List<FieldData> form in data)
+                {
+                    List<FieldData> newPage = new List<FieldData>();
+                    // Every slot on the page is filled from the same record.
+                    for (int i = 1; i <= numberOfFormsPerPage; i++)
+                    {
+                        foreach (FieldData inputData in form)
+                        {
+                            FieldData newField = inputData.Clone();
+                            if (newField.Name.Contains("#"))
+                            {
+                                newField.Name += i;
+                            }
+                            newPage.Add(newField);
+                        }
+                    }
+
+                    allThePages.Add(newPage);
+                }
+            }
+            else
+            {
+                int numberOfFillInnedForms = 1;
+                List<FieldData> newPage = new List<FieldData>();
+                foreach (List<FieldData> form in data)
+                {
+                    foreach (FieldData inputData in form)
+                    {
+                        FieldData newField = inputData.Clone();
+                        if (newField.Name.Contains("#"))
+                        {
+                            newField.Name += numberOfFillInnedForms;
+                        }
+                        newPage.Add(newField);
+                    }
+
+
+                    if (numberOfFillInnedForms >= numberOfFormsPerPage)
+                    {
+                        allThePages.Add(newPage);
+                        // Reset to 0 because the increment below brings it to 1 for the next
+                        // record.
+                        numberOfFillInnedForms = 0;
+
+                        newPage = new List<FieldData>();
+                    }
+                    numberOfFillInnedForms++;
+                }
+
+                // Adds a partly filled last page. It is empty when the last record closed a page.
+                if (newPage.Count > 0)
+                {
+                    allThePages.Add(newPage);
+                }
+            }
+
+            return allThePages;
+        }
+    }
+}

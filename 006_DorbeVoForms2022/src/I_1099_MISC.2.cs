@@ -1,0 +1,727 @@
+using FireFormCode.FormMappingAttributes;
+using System.Collections.Generic;
+
+namespace DorbeVo.Forms2022
+    {
+    [DataInterface()]
+    [FormYear(2022)]
+    [FormType("1099-MISC")]
+    [ImportExportTitle("1099-MISC")]
+    [DisplayOrder(0)]
+    public interface I_1099_MISC : IId
+        {
+        List<string> StateFilingList();
+
+        #region Payer
+        [IPayer("TinNumber")]
+        [ImportExportColumnName("Payer's TIN")]
+        [DisplayOrder(0)]
+        [PrintOrder(42)]
+        [ImportExportExampleData("Payer's Tax ID must be 9 numeric digits as an  EIN " +
+            "XX-XXXXXXX,  SSN XXX-XX-XXXX,  or Unknown XXXXXXXXX.")]
+        [SbaPrintColumnName("P-TIN")]
+        [Required]
+        [MaxLength(11)]
+        string PAYERS_TIN_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("Name")]
+        [ImportExportColumnName("Payer's name")]
+        [DisplayOrder(1)]
+        [PrintOrder(34)]
+        [ImportExportExampleData("Payer's Name must contain between 1 and 40 characters.")]
+        [SbaPrintColumnName("P-Name 1")]
+        [Required]
+        [MaxLength(40)]
+        string PAYERS_name_1_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("StreetAddress")]
+        [ImportExportColumnName("Street address 1")]
+        [DisplayOrder(2)]
+        [PrintOrder(35)]
+        [ImportExportExampleData("Payer's Address 1 must contain between 1 and 40 characters.")]
+        [SbaPrintColumnName("P-Addr Line 1")]
+        [Required]
+        [MaxLength(250)]
+        string PAYERS_street_address_1_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("StreetAddress2")]
+        [ImportExportColumnName("Street address 2")]
+        [DisplayOrder(3)]
+        [PrintOrder(36)]
+        [ImportExportExampleData("Payer's Address 2 may contain between 1 and 40 characters.")]
+        [SbaPrintColumnName("P-Addr Line 2")]
+        [MaxLength(250)]
+        string PAYERS_street_address_2_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("City")]
+        [ImportExportColumnName("City or town")]
+        [DisplayOrder(4)]
+        [PrintOrder(37)]
+        [ImportExportExampleData("Payer's City or Town must contain between 1 and 40 characters. " +
+            "The city field cannot contain any special characters, such as dashes, slashes, periods, commas, etc.")]
+        [SbaPrintColumnName("P-City")]
+        [Required]
+        [MaxLength(60)]
+        string PAYERS_city_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("State")]
+        [ImportExportColumnName("State or province")]
+        [DisplayOrder(5)]
+        [PrintOrder(38)]
+        [ImportExportExampleData("Payer's State or Province must contain only 2 alpha characters " +
+            "for a valid state or US Territory.   Reference the State Codes Tab for valid state codes. ")]
+        [SbaPrintColumnName("P-State")]
+        [Required]
+        [ForceUppercase]
+        [MaxLength(25)]
+        string PAYERS_state_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("Country")]
+        [ImportExportColumnName("Country")]
+        [DisplayOrder(6)]
+        [PrintOrder(40)]
+        [ImportExportExampleData("Payer's Country code must be US. Please enter US in the field below.")]
+        [SbaPrintColumnName("P-Country")]
+        [DefaultValue("US")]
+        [ForceUppercase]
+        [MaxLength(100)]
+        string PAYERS_country_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("PostalCode")]
+        [ImportExportColumnName("ZIP or foreign postal code")]
+        [DisplayOrder(7)]
+        [PrintOrder(39)]
+        [ImportExportExampleData("Payer's Zip or Foreign Postal Code must only contain " +
+            "5 or 9 numeric characters.   If you are using a 9-digit code, you may include a " +
+            "hyphen after the 5th number.")]
+        [SbaPrintColumnName("P-Zip")]
+        [Required]
+        [MaxLength(15)]
+        string PAYERS_postal_code_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("PhoneNumber")]
+        [ImportExportColumnName("Telephone no.")]
+        [DisplayOrder(8)]
+        [PrintOrder(41)]
+        [ImportExportExampleData("Payer's Phone Number must contain 10 numeric characters. " +
+            "You may include hyphens in the proper places. If not, hyphens will be added after import.")]
+        [SbaPrintColumnName("P-Phone")]
+        [Required]
+        [MaxLength(15)]
+        string PAYERS_telephone_no_
+            {
+            get;
+            set;
+            }
+
+        [IPayer("Email")]
+        [ImportExportColumnName("Email")]
+        [DisplayOrder(9)]
+        [PrintOrder(48)]
+        [ImportExportExampleData("If added, Payer's Email must contain the @ symbol and at " +
+            "least one letter before and after the @ symbol.")]
+        [MaxLength(50)]
+        string Payer_email_
+            {
+            get;
+            set;
+            }
+        #endregion
+
+        #region Recipient
+
+        [IRecipient("TinNumber")]
+        [ImportExportColumnName("Recipient's TIN")]
+        [DisplayOrder(10)]
+        [PrintOrder(0)]
+        [ImportExportExampleData("Recipient's Tax ID must be 9 numeric digits as an  EIN " +
+            "XX-XXXXXXX,  SSN XXX-XX-XXXX, or Unknown XXXXXXXXX.")]
+        [SbaPrintColumnName("R-TIN")]
+        [Required]
+        [MaxLength(11)]
+        string RECIPIENTS_TIN_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("FirstName")]
+        [ImportExportColumnName("Recipient's first name")]
+        [DisplayOrder(11)]
+        [PrintOrder(2)]
+        [ImportExportExampleData("Recipient's First Name must be between 1 to 40 characters and may only contain " +
+            "letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand.  If an invalid character " +
+            "is entered, there will be an error shown after you import your data. ")]
+        [SbaPrintColumnName("R-First name")]
+        [Required]
+        [MaxLength(250)]
+        string RECIPIENTS_name_1_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("LastName")]
+        [ImportExportColumnName("Recipient's last name")]
+        [DisplayOrder(12)]
+        [PrintOrder(1)]
+        [ImportExportExampleData("Recipient's Last Name must be between 1 to 40 characters and may only contain " +
+            "letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand.  If an invalid character " +
+            "is entered, there will be an error shown after you import your data.   If the recipient is a company " +
+            "and only has one name, you can enter it in this field and leave Recipient's First Name blank.")]
+        [SbaPrintColumnName("R-Last name/Company")]
+        [MaxLength(250)]
+        string RECIPIENTS_name_2_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("StreetAddress1")]
+        [ImportExportColumnName("Street address 1")]
+        [DisplayOrder(13)]
+        [PrintOrder(3)]
+        [ImportExportExampleData("Recipient's Address 1 must contain between 1 and 40 characters.")]
+        [SbaPrintColumnName("R-Addr line 1")]
+        [Required]
+        [MaxLength(250)]
+        string RECIPIENTS_street_address_1_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("StreetAddress2")]
+        [ImportExportColumnName("Street address 2")]
+        [DisplayOrder(14)]
+        [PrintOrder(4)]
+        [ImportExportExampleData("Recipient's Address 2 may contain between 1 and 40 characters.")]
+        [SbaPrintColumnName("R-Addr line 2")]
+        [MaxLength(250)]
+        string RECIPIENTS_street_address_2_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("City")]
+        [ImportExportColumnName("City or town")]
+        [DisplayOrder(15)]
+        [PrintOrder(5)]
+        [ImportExportExampleData("Recipient's City or Town must contain between 1 and 40 characters. " +
+            "The city field cannot contain any special characters, such as dashes, slashes, periods, commas, etc.")]
+        [SbaPrintColumnName("R-City")]
+        [Required]
+        [MaxLength(60)]
+        string RECIPIENTS_city_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("State")]
+        [ImportExportColumnName("State or province")]
+        [DisplayOrder(16)]
+        [PrintOrder(6)]
+        [ImportExportExampleData("Recipient's State or Province must contain only 2 alpha characters " +
+            "for a valid state or US Territory.   Reference the State Codes Tab for valid state codes.")]
+        [SbaPrintColumnName("R-State")]
+        [Required]
+        [ForceUppercase]
+        [MaxLength(25)]
+        string RECIPIENTS_state_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("Country")]
+        [ImportExportColumnName("Country")]
+        [DisplayOrder(17)]
+        [PrintOrder(8)]
+        [ImportExportExampleData("Recipient's Country must contain only 2 alpha characters for a valid " +
+            "Country.   Reference the Country Codes Tab for valid country codes.")]
+        [SbaPrintColumnName("R-Country")]
+        [DefaultValue("US")]
+        [ForceUppercase]
+        [MaxLength(100)]
+        string RECIPIENTS_country_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("PostalCode")]
+        [ImportExportColumnName("ZIP or foreign postal code")]
+        [DisplayOrder(18)]
+        [PrintOrder(7)]
+        [ImportExportExampleData("Recipient's ZIP or Foreign Postal Code must only contain " +
+            "5 or 9 numeric characters.   If you are using a 9-digit code, you may include a " +
+            "hyphen after the 5th number.")]
+        [SbaPrintColumnName("R-Zip")]
+        [Required]
+        [MaxLength(15)]
+        string RECIPIENTS_postal_code_
+            {
+            get;
+            set;
+            }
+
+        
+        [IRecipient("Email")]
+        [ImportExportColumnName("Email")]
+        [DisplayOrder(19)]
+        [PrintOrder(52)]
+        [ImportExportExampleData("If a recipient email address is provided, we will email the recipient " +
+            "for consent for electronic delivery of tax forms should you choose that service option. " +
+            "If the recipient consents, they will get immediate access to their tax form(s) online " +
+            "and a paper copy will not be mailed. ")]
+        [MaxLength(250)]
+        string Recipient_email_
+            {
+            get;
+            set;
+            }
+
+        [IRecipient("PhoneNumber")]
+        [ImportExportColumnName("Telephone no.")]
+        [DisplayOrder(20)]
+        [PrintOrder(9)]
+        [ImportExportExampleData("If entered, Recipient's Phone must contain 10 numeric characters. " +
+            "You may include hyphens in the proper places. If not, hyphens will be added after import.")]
+        [SbaPrintColumnName("R-Phone")]
+        [MaxLength(25)]
+        string Recipient_phone_
+            {
+            get;
+            set;
+            }
+
+        #endregion
+
+        #region Account Info
+
+        [ImportExportColumnName("1 Rents")]
+        [DisplayOrder(21)]
+        [PrintOrder(12)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 1 amt")]
+        [Required]
+        decimal? Rents_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("2 Royalties")]
+        [DisplayOrder(22)]
+        [PrintOrder(13)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 2 amt")]
+        [Required]
+        decimal? Royalties_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("3 Other income")]
+        [DisplayOrder(23)]
+        [PrintOrder(14)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 3 amt")]
+        [Required]
+        decimal? Other_income_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("4 Federal income tax withheld")]
+        [DisplayOrder(24)]
+        [PrintOrder(15)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 4 amt")]
+        [Required]
+        decimal? Federal_tax_withheld_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("5 Fishing boat proceeds")]
+        [DisplayOrder(25)]
+        [PrintOrder(16)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 5 amt")]
+        [Required]
+        decimal? Fishing_boat_proceeds_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("6 Medical and health care payments")]
+        [DisplayOrder(26)]
+        [PrintOrder(17)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 6 amt")]
+        [Required]
+        decimal? Medical_and_health_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("7 Payer made direct sales totaling $5,000 or " +
+            "more of consumer products to recipient for resale")]
+        [DisplayOrder(27)]
+        [PrintOrder(18)]
+        [ImportExportExampleData("This field must say FALSE to leave the box unchecked.  " +
+            "It must say TRUE if the box is to be checked.  Blank = FALSE.")]
+        [SbaPrintColumnName("Box 7 CB")]
+        [Required]
+        bool? Payer_made_direct_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("8 Substitute payments in lieu of dividends or interest")]
+        [DisplayOrder(28)]
+        [PrintOrder(19)]
+        [ImportExportExampleData("Currency values 999.99")]
+        [SbaPrintColumnName("Box 8 amt")]
+        [Required]
+        decimal? Substitute_payments_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("9 Crop insurance proceeds")]
+        [DisplayOrder(29)]
+        [PrintOrder(20)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 9 amt")]
+        [Required]
+        decimal? Crop_insurance_proceeds_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("10 Gross proceeds paid to an attorney")]
+        [DisplayOrder(30)]
+        [PrintOrder(21)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 10 amt")]
+        [Required]
+        decimal? Gross_proceeds_paid_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("11 Fish purchased for resale")]
+        [DisplayOrder(31)]
+        [PrintOrder(22)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 11 amt")]
+        [Required]
+        decimal? Fish_purchased_resale_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("12 Section 409A deferrals")]
+        [DisplayOrder(32)]
+        [PrintOrder(23)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 12 amt")]
+        [Required]
+        decimal? Section_409A_deferrals_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("13 FATCA filing requirement")]
+        [DisplayOrder(33)]
+        [PrintOrder(11)]
+        [ImportExportExampleData("Enter TRUE to have FATCA filing requirement box checked. " +
+            "Enter FALSE to leave the box unchecked. Blank = FALSE.")]
+        [SbaPrintColumnName("Fatca")]
+        [Required]
+        bool? FATCA_filing_requirement_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("14 Excess golden parachute payments")]
+        [DisplayOrder(34)]
+        [PrintOrder(24)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12.")]
+        [SbaPrintColumnName("Box 14 amt")]
+        [Required]
+        decimal? Excess_golden_parachute_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("15 Nonqualified deferred compensation")]
+        [DisplayOrder(35)]
+        [PrintOrder(25)]
+        [ImportExportExampleData("Currency values 999.99")]
+        [SbaPrintColumnName("Box 15 amt")]
+        [Required]
+        decimal? Nonqualified_deferred_compensation_
+            {
+            get;
+            set;
+            }
+        [ImportExportColumnName("File directly with state")]
+        [DisplayOrder(36)]
+        [PrintOrder(28)]
+        [ImportExportExampleData("You may enter up to two states per 1099-MISC form. " +
+            "If we support the state, and you want us to file this first entry directly with the state, enter TRUE.   " +
+            "If not, enter FALSE or leave this field blank.   States supported include: DC, DE, GA, IL, KS, LA, MI, MN, MS, NC, ND, OR, RI, UT, VA, VT, and WI")]
+        [Required]
+        bool? State_filing_a_
+            {
+            get;
+            set;
+            }
+        [ImportExportColumnName("16 State tax withheld")]
+        [DisplayOrder(37)]
+        [PrintOrder(26)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 16 amt Line 1")]
+        [Required]
+        decimal? State_tax_withheld_A_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("17 State")]
+        [DisplayOrder(38)]
+        [PrintOrder(30)]
+        [ImportExportExampleData("State Code must contain only 2 alpha characters. ")]
+        [SbaPrintColumnName("Box 17 state Line 1")]
+        [Required]
+        [ForceUppercase]
+        string StatePayers_state_a1_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("17 Payer's State No.")]
+        [DisplayOrder(39)]
+        [PrintOrder(31)]
+        [ImportExportExampleData("Maximum alpha-numeric characters allowed is 20. ")]
+        [SbaPrintColumnName("Box 17 ID number Line 1")]
+        [Required]
+        [MaxLength(40)]
+        string StatePayers_state_no_A_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("18 State Income")]
+        [DisplayOrder(40)]
+        [PrintOrder(45)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12.")]
+        [SbaPrintColumnName("Box 18 amt Line 1")]
+        [Required]
+        decimal? State_income_A_
+            {
+            get;
+            set;
+            }
+        [ImportExportColumnName("File directly with state")]
+        [DisplayOrder(41)]
+        [PrintOrder(47)]
+        [ImportExportExampleData("You may enter up to two states per 1099-MISC form. " +
+            "If we support the state, and you want us to file this first entry directly with the state, enter TRUE.   " +
+            "If not, enter FALSE or leave this field blank.   States supported include: DC, DE, GA, IL, KS, LA, MI, MN, MS, NC, ND, OR, RI, UT, VA, VT, and WI")]
+        [Required]
+        bool? State_filing_b_
+            {
+            get;
+            set;
+            }
+        [ImportExportColumnName("16 State tax withheld")]
+        [DisplayOrder(42)]
+        [PrintOrder(27)]
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 16 amt Line 2")]
+        [Required]
+        decimal? State_tax_withheld_B_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("17 State")]
+        [DisplayOrder(43)]
+        [PrintOrder(32)]
+        [ImportExportExampleData("State Code must contain only 2 alpha characters. ")]
+        [SbaPrintColumnName("Box 17 state Line 2")]
+        [Required]
+        [ForceUppercase]
+        string StatePayers_state_b1_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("17 Payer's State No.")]
+        [DisplayOrder(44)]
+        [PrintOrder(33)]
+        [ImportExportExampleData("Maximum alpha-numeric characters allowed is 20. ")]
+        [SbaPrintColumnName("Box 17 ID number Line 2")]
+        [Required]
+        [MaxLength(40)]
+        string StatePayers_state_no_B_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("18 State Income")]
+        [DisplayOrder(45)]
+        [PrintOrder(46)] 
+        [ImportExportExampleData("Maximum numeric characters allowed is 12. ")]
+        [SbaPrintColumnName("Box 18 amt line 2")]
+        [Required]
+        decimal? State_income_B_
+            {
+            get;
+            set;
+            }
+        
+
+        #endregion
+
+        #region 1099-MISC Specific
+        [ImportExportColumnName("Account number (see instructions)")]
+        [DisplayOrder(46)]
+        [PrintOrder(10)]
+        [ImportExportExampleData("Account Number can contain up to 20 alpha-numeric characters. ")]
+        [SbaPrintColumnName("Account number")]
+        [Required]
+        [MaxLength(20)]
+        string Account_number_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("2nd TIN not.")]
+        [DisplayOrder(47)]
+        [PrintOrder(44)]
+        [ImportExportExampleData("This field must say FALSE if this is the first time " +
+            "you are sending this return.  It must say TRUE if this is a 2nd TIN notice.  Blank = FALSE.")]
+        [SbaPrintColumnName("2nd TIN notice")]
+        [Required]
+        bool? _2nd_TIN_not_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("Corrected")]
+        [DisplayOrder(48)]
+        [PrintOrder(43)]
+        [ImportExportExampleData("Enter True if this is a corrected form for a previously submitted 1099-MISC for this recipient.   Blank=FALSE")]
+        [SbaPrintColumnName("Corrected CB")]
+        bool? CORRECTED_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("Payers City State Country Zip")]
+        [DisplayOrder(49)]
+        [PrintOrder(50)]
+        [ImportExportExampleData("")]
+        [Required]
+        [MaxLength(70)] // ReadOnly stores string which isn't controlled by field max.
+        string PAYERS_city_state_country_zip_
+            {
+            get;
+            }
+        [ImportExportColumnName("Recipients City State Country Zip")]
+        [DisplayOrder(50)]
+        [PrintOrder(51)]
+        [ImportExportExampleData("")]
+        [Required]
+        [MaxLength(70)] // ReadOnly stores string which isn't controlled by field max.
+        string RECIPIENTS_city_state_country_zip_
+            {
+            get;
+            }
+
+        [ImportExportColumnName("Calendar Year")]
+        [DisplayOrder(51)]
+        [PrintOrder(29)]
+        [ImportExportExampleData("")]
+        [DefaultValue("22")]
+        [MaxLength(2)] 
+        string Calendar_year_
+            {
+            get;
+            set;
+            }
+
+        [ImportExportColumnName("Void")]
+        [DisplayOrder(52)]
+        [PrintOrder(49)]
+        [ImportExportExampleData("")]
+        bool? VOID_
+            {
+            get;
+            set;
+            }
+
+        #endregion
+        }
+    }

@@ -1,0 +1,176 @@
+using DorbeVo;
+using DorbeVo.Forms2022;
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Linq;
+using System.Reflection;
+
+namespace LanviLor.Forms2022
+{
+    /// <summary>
+    /// Registered for the 2022 1099-NEC with one form slot per template page.
+    /// </summary>
+    [FormType("1099-NEC")]
+    [FormYear(2022)]
+    [Print("5112-1099NEC-2022_CopyC_Backer_FrVwing.pdf")]
+    public class Print_5112_1099NEC_2022_CopyC_Backer_FrVwing : IPrint
+    {
+        /// <summary>
+        /// Has to equal the manifest name of the embedded PDF template, because
+        /// GetManifestResourceStream returns null otherwise.
+        /// </summary>
+        public const string RESOURCE_NAME = "ef3ba5f2-c745-40dc-b606-967fbaa148f1";
+
+        public const int FORMS_PER_PAGE = 1;
+
+        public List<I_1099_NEC> ExtractOperableItems(List<object> objects)
+        {
+            var operableType = typeof(I_1099_NEC);
+
+            // Keeps the input order and drops non-I_1099_NEC objects. A null element throws, since
+            // GetType is called on it.
+            var operableObjects = objects.Where(q => operableType.IsAssignableFrom(q.GetType())).Select(q => (I_1099_NEC)q).ToList();
+
+            return operableObjects;
+
+        }
+
+
+        public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
+        {
+            var formList = ExtractOperableItems(forms);
+            if (formList.Count == 0)
+            {
+                throw new Exception("No printable forms found");
+            }
+
+            var lst_data = new List<List<FieldData>>();
+            foreach (var frm in formList)
+            {
+                List<FieldData> fieldlst = (frm as WelmeTixData.Forms2022._1099_NEC).ToFieldData();
+                lst_data.Add(fieldlst);
+            }
+
+            // Original output repeats one recipient in every slot of its page. Any other kind
+            // packs consecutive recipients.
+            var FormData = FillFormsData(lst_data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Original);
+            var assembly = Assembly.GetExecutingAssembly();
+            var resourceStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+
+            var Filler = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Overlay);
+            foreach (var frm in FormData)
+            {
+                Filler.ApplyDataToPage(frm);
+            }
+
+            // Read into memory in full, so the temp file can be deleted before the stream is
+            // returned.
+            var tempFile = Path.GetTempFileName();
+            Filler.Save(tempFile);
+            var returnStream = new MemoryStream(File.ReadAllBytes(tempFile));
+            returnStream.Position = 0;
+            File.Delete(tempFile);
+
+            return returnStream;
+        }
+
+        public void Print(List<object> forms, PrintParameters parameters)
+        {
+            var formList = ExtractOperableItems(forms);
+            if (formList.Count == 0)
+            {
+                throw new Exception("No printable forms found");
+            }
+
+            var lst_data = new List<List<FieldData>>();
+            foreach (var frm in formList)
+            {
+                List<FieldData> fieldlst = (frm as WelmeTixData.Forms2022._1099_NEC).ToFieldData();
+                lst_data.Add(fieldlst);
+            }
+
+            var FormData = FillFormsData(lst_data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Original);
+            var assembly = Assembly.GetExecutingAssembly();
+            var resourceStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+
+            var Filler = new Generate(resourceStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Overlay);
+            foreach (var frm in FormData)
+            {
+                Filler.ApplyDataToPage(frm);
+            }
+            var outputFileNames = Filler.SaveToFiles();
+
+            // The pre-printed offset settings affect only this printer path, not the PDF stream.
+            var RenderedDoc = new Render(outputFileNames, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            RenderedDoc.PrintPdf();
+        }
+
+        /// <summary>
+        /// Produces one field list per page from one per recipient. A name holding "#" gets the
+        /// 1-based slot number appended, and other names are unchanged.
+        /// </summary>
+        private List<List<FieldData>> FillFormsData(List<List<FieldData>> data, int numberOfFormsPerPage, bool sameRecipientPerPage)
+        {
+            var result = new List<List<FieldData>>();
+
+            // As FORMS_PER_PAGE is 1, both branches yield one page per recipient, with "#" names
+            // ending in 1.
+            if (sameRecipientPerPage)
+            {
+                // 1. 01/02/03     -> 01/01/01, 02/02/02, 03/03/03
+                foreach (List<FieldData> record in data)
+                {
+                    List<FieldData> pageFields = new List<FieldData>();
+                    for (int i = 1; i <= numberOfFormsPerPage; ++i)
+                    {
+                        foreach (FieldData field in record)
+                        {
+                            FieldData copy = field.Clone();
+                            if (copy.Name.Contains("#"))
+                            {
+                                copy.Name += i;
+                            }
+                            pageFields.Add(copy);
+                        }
+                    }
+                    result.Add(pageFields);
+                }
+            }
+            else
+            {
+                int copy = 1;
+                List<FieldData> pageFields = new List<FieldData>();
+                foreach (List<FieldData> record in data)
+                {
+                    foreach (FieldData field in record)
+                    {
+                        FieldData fieldCopy = field.Clone();
+                        if(fieldCopy.Name.Contains("#"))
+                        {
+                            fieldCopy.Name += copy;
+                        }
+                        pageFields.Add(fieldCopy);
+                    }
+                    // The page is full and is flushed. Setting 0, plus the increment below, begins
+                    // the next page at slot 1.
+                    if (copy >= numberOfFormsPerPage)
+                    {
+                        result.Add(pageFields);
+                        copy = 0;
+                        pageFields = new List<FieldData>();
+                    }
+                    ++copy;
+                }
+                // A partly filled last page is added here. A full last page has already been
+                // flushed, leaving this list empty.
+                if (pageFields.Count > 0)
+                {
+                    result.Add(pageFields);
+                }
+            }
+
+            return result;
+        }
+    }
+}

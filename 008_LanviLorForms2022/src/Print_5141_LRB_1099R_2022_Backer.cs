@@ -1,0 +1,196 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Reflection;
+using System.Diagnostics.CodeAnalysis;
+using LanviLor;
+using System.IO;
+using DorbeVo;
+using DorbeVo.Forms2022;
+
+namespace LanviLor.Forms2022
+{
+	/// <summary>
+	/// Fills the backer layout from the embedded template named by RESOURCE_NAME.
+	/// </summary>
+	[FormType("1099-R")]
+	[FormYear(2022)]
+	[Print("5141_LRB-1099R-2022-Backer.pdf")]
+	public class Print_5141_LRB_1099R_2022_Backer : IPrint
+	{
+		public const string RESOURCE_NAME = "d95826c0-8a51-4e9a-8a14-7dc5ee020afc";
+
+		/// <summary>
+		/// With 0, grouping by recipient gives one empty field list per form. Mixed grouping puts
+		/// each form on its own page, with "#" fields suffixed 1.
+		/// </summary>
+		public const int FORMS_PER_PAGE = 0;
+
+		/// <summary>
+		/// Keeps the input order. A null entry throws from GetType.
+		/// </summary>
+		public List<I_1099_R> ExtractOperableItems(List<object> objects)
+		{
+			var allowedType = typeof(I_1099_R);
+			var validObjects = objects
+				.Where(q => allowedType.IsAssignableFrom(q.GetType()))
+				.Select(q => (I_1099_R)q)
+				.ToList();
+
+			return validObjects;
+		}
+
+		public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
+		{
+			List<I_1099_R> operableForms = ExtractOperableItems(forms);
+			// Throws before any template is opened or temp file is created.
+			if (operableForms.Count == 0)
+			{
+				throw new Exception("No printable forms found");
+			}
+
+			List<List<FieldData>> data = new List<List<FieldData>>();
+
+			foreach (I_1099_R form in operableForms)
+			{
+				// ToFieldData is called on the concrete FireFormData type. Any other I_1099_R
+				// implementation becomes null here.
+				FireFormData.Forms2022._1099_R castedForm = form as FireFormData.Forms2022._1099_R;
+
+				data.Add(castedForm.ToFieldData());
+			}
+
+			List<List<FieldData>> groupedData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == (PrintParameters.FormKindEnum.CopiesByForms));
+			var assembly = Assembly.GetExecutingAssembly();
+
+			// GetManifestResourceStream returns null when no resource has this name.
+			Stream outputStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+			Generate pdfGenerator = new Generate(outputStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Client);
+
+			foreach (List<FieldData> fieldValues in groupedData)
+			{
+				pdfGenerator.ApplyDataToPage(fieldValues);
+			}
+
+			// The saved PDF is read fully into memory and the temp file is deleted, so the
+			// returned stream does not depend on a file on disk.
+			String fileName = Path.GetTempFileName();
+			pdfGenerator.Save(fileName);
+
+			var data2 = new MemoryStream(File.ReadAllBytes(fileName));
+			data2.Position = 0;
+
+			// delete the file
+			File.Delete(fileName);
+
+			return data2;
+		}
+
+		public void Print(List<object> forms, PrintParameters parameters)
+		{
+			List<I_1099_R> operableForms = ExtractOperableItems(forms);
+			if (operableForms.Count == 0)
+			{
+				throw new Exception("No printable forms found");
+			}
+
+			List<List<FieldData>> data = new List<List<FieldData>>();
+
+			foreach (I_1099_R form in operableForms)
+			{
+				FireFormData.Forms2022._1099_R castedForm = form as FireFormData.Forms2022._1099_R;
+
+				data.Add(castedForm.ToFieldData());
+			}
+
+			List<List<FieldData>> groupedData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.CopiesByForms);
+			var assembly = Assembly.GetExecutingAssembly();
+
+			Stream outputStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+			Generate pdfGenerator = new Generate(outputStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Client);
+
+			foreach (List<FieldData> fieldValues in groupedData)
+			{
+				pdfGenerator.ApplyDataToPage(fieldValues);
+			}
+
+			List<String> files = pdfGenerator.SaveToFiles();
+
+			// The offsets shift output to line up with pre-printed stock.
+			Render renderer = new Render(files, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+			renderer.PrintPdf();
+		}
+
+		/// <summary>
+		/// Cloning lets "#" names be suffixed without changing the caller's field data. For
+		/// example, 5 forms at 2 per page in mixed mode give pages 1-2, 3-4 and 5, with suffixes
+		/// 1,2,1,2,1.
+		/// </summary>
+		private List<List<FieldData>> FillFormsData(List<List<FieldData>> data, int numberOfFormsPerPage, bool sameRecipientPerPage)
+		{
+			List<List<FieldData>> groupedData = new List<List<FieldData>>();
+
+			if (sameRecipientPerPage)
+			{
+				foreach (List<FieldData> formData in data)
+				{
+					List<FieldData> pageData = new List<FieldData>();
+
+					for (int i = 1; i <= numberOfFormsPerPage; i++)
+					{
+						foreach (FieldData fieldData in formData)
+						{
+							FieldData newData = fieldData.Clone() as FieldData;
+							if (newData.Name.Contains("#"))
+							{
+								newData.Name = newData.Name + i.ToString();
+							}
+
+							pageData.Add(newData);
+						}
+					}
+
+					groupedData.Add(pageData);
+				}
+			}
+			else
+			{
+				int internalCounter = 1;
+				List<FieldData> pageData = new List<FieldData>();
+
+				foreach(List<FieldData> formData in data)
+				{
+					foreach (FieldData fieldData in formData)
+					{
+						FieldData newData = fieldData.Clone() as FieldData;
+						if (newData.Name.Contains("#"))
+						{
+							newData.Name = newData.Name + internalCounter.ToString();
+						}
+
+						pageData.Add(newData);
+					}
+
+					if (internalCounter >= numberOfFormsPerPage)
+					{
+						groupedData.Add(pageData);
+						// Set to 0 because the increment below always runs, so the next form lands
+						// in slot 1.
+						internalCounter = 0;
+						pageData = new List<FieldData>();
+					}
+
+					internalCounter++;
+				}
+
+				// Keeps a last page that holds fewer forms than a full page.
+				if (pageData.Count > 0)
+				{
+					groupedData.Add(pageData);
+				}
+			}
+
+			return groupedData;
+		}
+	}
+}

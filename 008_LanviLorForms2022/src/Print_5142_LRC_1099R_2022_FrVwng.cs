@@ -1,0 +1,196 @@
+using System;
+using System.Collections.Generic;
+using System.Linq;
+using System.Reflection;
+using System.Diagnostics.CodeAnalysis;
+using LanviLor;
+using System.IO;
+using DorbeVo;
+using DorbeVo.Forms2022;
+
+namespace LanviLor.Forms2022
+{
+	/// <summary>
+	/// Fills the front-view layout from the embedded template named by RESOURCE_NAME.
+	/// </summary>
+	[FormType("1099-R")]
+	[FormYear(2022)]
+	[Print("5142_LRC-1099R-2022-FrVwng.pdf")]
+	public class Print_5142_LRC_1099R_2022_FrVwng : IPrint
+	{
+		public const string RESOURCE_NAME = "46381d41-70a6-47fc-b6f9-7048bb6ebbf3";
+
+		/// <summary>
+		/// With one slot per page, every form gets its own page and every "#" field gets suffix 1
+		/// in either mode.
+		/// </summary>
+		public const int FORMS_PER_PAGE = 1;
+
+		/// <summary>
+		/// Keeps the input order. A null entry throws from GetType.
+		/// </summary>
+		public List<I_1099_R> ExtractOperableItems(List<object> objects)
+		{
+			var allowedType = typeof(I_1099_R);
+			var validObjects = objects
+				.Where(q => allowedType.IsAssignableFrom(q.GetType()))
+				.Select(q => (I_1099_R)q)
+				.ToList();
+
+			return validObjects;
+		}
+
+		public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
+		{
+			List<I_1099_R> operableForms = ExtractOperableItems(forms);
+			// Throws before any template is opened or temp file is created.
+			if (operableForms.Count == 0)
+			{
+				throw new Exception("No printable forms found");
+			}
+
+			List<List<FieldData>> data = new List<List<FieldData>>();
+
+			foreach (I_1099_R form in operableForms)
+			{
+				// ToFieldData is called on the concrete FireFormData type. Any other I_1099_R
+				// implementation becomes null here.
+				FireFormData.Forms2022._1099_R castedForm = form as FireFormData.Forms2022._1099_R;
+
+				data.Add(castedForm.ToFieldData());
+			}
+
+			List<List<FieldData>> groupedData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == (PrintParameters.FormKindEnum.CopiesByForms));
+			var assembly = Assembly.GetExecutingAssembly();
+
+			// GetManifestResourceStream returns null when no resource has this name.
+			Stream outputStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+			Generate pdfGenerator = new Generate(outputStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Client);
+
+			foreach (List<FieldData> fieldValues in groupedData)
+			{
+				pdfGenerator.ApplyDataToPage(fieldValues);
+			}
+
+			// The bytes are loaded into a MemoryStream and the temp file is removed, so nothing
+			// stays on disk after the return.
+			String fileName = Path.GetTempFileName();
+			pdfGenerator.Save(fileName);
+
+			var data2 = new MemoryStream(File.ReadAllBytes(fileName));
+			data2.Position = 0;
+
+			// delete the file
+			File.Delete(fileName);
+
+			return data2;
+		}
+
+		public void Print(List<object> forms, PrintParameters parameters)
+		{
+			List<I_1099_R> operableForms = ExtractOperableItems(forms);
+			if (operableForms.Count == 0)
+			{
+				throw new Exception("No printable forms found");
+			}
+
+			List<List<FieldData>> data = new List<List<FieldData>>();
+
+			foreach (I_1099_R form in operableForms)
+			{
+				FireFormData.Forms2022._1099_R castedForm = form as FireFormData.Forms2022._1099_R;
+
+				data.Add(castedForm.ToFieldData());
+			}
+
+			List<List<FieldData>> groupedData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.CopiesByForms);
+			var assembly = Assembly.GetExecutingAssembly();
+
+			Stream outputStream = assembly.GetManifestResourceStream(RESOURCE_NAME);
+			Generate pdfGenerator = new Generate(outputStream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Client);
+
+			foreach (List<FieldData> fieldValues in groupedData)
+			{
+				pdfGenerator.ApplyDataToPage(fieldValues);
+			}
+
+			List<String> files = pdfGenerator.SaveToFiles();
+
+			// The offsets position the output over pre-printed forms.
+			Render renderer = new Render(files, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+			renderer.PrintPdf();
+		}
+
+		/// <summary>
+		/// Field names containing "#" get the slot number appended, and clones keep the originals
+		/// untouched. For example, at 2 per page in mixed mode, forms A, B and C give pages [A1,B2]
+		/// and [C1].
+		/// </summary>
+		private List<List<FieldData>> FillFormsData(List<List<FieldData>> data, int numberOfFormsPerPage, bool sameRecipientPerPage)
+		{
+			List<List<FieldData>> groupedData = new List<List<FieldData>>();
+
+			if (sameRecipientPerPage)
+			{
+				foreach (List<FieldData> formData in data)
+				{
+					List<FieldData> pageData = new List<FieldData>();
+
+					for (int i = 1; i <= numberOfFormsPerPage; i++)
+					{
+						foreach (FieldData fieldData in formData)
+						{
+							FieldData newData = fieldData.Clone() as FieldData;
+							if (newData.Name.Contains("#"))
+							{
+								newData.Name = newData.Name + i.ToString();
+							}
+
+							pageData.Add(newData);
+						}
+					}
+
+					groupedData.Add(pageData);
+				}
+			}
+			else
+			{
+				int internalCounter = 1;
+				List<FieldData> pageData = new List<FieldData>();
+
+				foreach(List<FieldData> formData in data)
+				{
+					foreach (FieldData fieldData in formData)
+					{
+						FieldData newData = fieldData.Clone() as FieldData;
+						if (newData.Name.Contains("#"))
+						{
+							newData.Name = newData.Name + internalCounter.ToString();
+						}
+
+						pageData.Add(newData);
+					}
+
+					if (internalCounter >= numberOfFormsPerPage)
+					{
+						groupedData.Add(pageData);
+						// Set to 0 because the increment below always runs, so the next form
+						// starts at slot 1.
+						internalCounter = 0;
+						pageData = new List<FieldData>();
+					}
+
+					internalCounter++;
+				}
+
+				// Keeps a last page with fewer forms than a full page.
+				if (pageData.Count > 0)
+				{
+					groupedData.Add(pageData);
+				}
+			}
+
+			return groupedData;
+		}
+	}
+}
