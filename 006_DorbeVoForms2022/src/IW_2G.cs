@@ -1,5 +1,4 @@
 using System;
-using WelmeTixCode;
 
 namespace DorbeVo.Forms2022
 {

@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using static DorbeVo.ImportExport.Ei_Attribute;
 
 namespace DorbeVo.Forms2022
 {

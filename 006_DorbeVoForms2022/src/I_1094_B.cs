@@ -20,14 +20,14 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(0)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(75)]
         string Filers_name1_ { get; set; }
         [ImportExportColumnName("Filer Payer")]
         [DisplayOrder(0)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         string Filer_Payer_ { get; set; }
         [ImportExportColumnName("Employer Identification Number")]
         [DisplayOrder(1)]
@@ -40,7 +40,7 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(2)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(120)]
         string Contact_name_ { get; set; }
         [ImportExportColumnName("Telephone Number")]
@@ -53,14 +53,14 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(4)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(35)]
         string Street_address1_ { get; set; }
         [ImportExportColumnName("City Town")]
         [DisplayOrder(5)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(22)]
         string City_town_ { get; set; }
 
@@ -93,21 +93,21 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(10)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(35)]
         string Street_address2_ { get; set; }
         [ImportExportColumnName("State Province")]
         [DisplayOrder(11)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(17)]
         string State_province_ { get; set; }
         [ImportExportColumnName("Signature")]
         [DisplayOrder(12)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(50)]
         string Signature_ { get; set; }
         [ImportExportColumnName("Country Code")]
@@ -120,14 +120,14 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(14)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         [MaxLength(5)]
         string Total_number_Forms_ { get; set; }
         [ImportExportColumnName("Select Filler Payer")]
         [DisplayOrder(15)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [@Required]
+        [Required]
         string Select_Filler_Payer_ { get; set; }
     }
 }

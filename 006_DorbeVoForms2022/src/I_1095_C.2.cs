@@ -1,4 +1,3 @@
-using DorbeVo.IO;
 using System;
 using System.Collections.Generic;
 

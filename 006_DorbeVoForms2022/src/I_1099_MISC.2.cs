@@ -1,4 +1,3 @@
-using FireFormCode.FormMappingAttributes;
 using System.Collections.Generic;
 
 namespace DorbeVo.Forms2022

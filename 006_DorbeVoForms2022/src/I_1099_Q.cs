@@ -2,7 +2,6 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using DorbeVo;
-using FireFormCode;
 using System.Diagnostics.CodeAnalysis;
 using System.ComponentModel.DataAnnotations;
 

@@ -1,5 +1,4 @@
 using System;
-using FireFormCode;
 
 namespace DorbeVo.Forms2022 {
 

@@ -1,7 +1,5 @@
 using System;
 using System.Collections.Generic;
-using WFClasses;
-using FireFormCode;
 using static DorbeVo.NamespaceHelper;
 
 namespace DorbeVo.Forms2022

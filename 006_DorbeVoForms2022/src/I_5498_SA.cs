@@ -364,35 +364,6 @@ namespace DorbeVo.Forms2022
 
 	#region Enums for 5498-SA
 	
-	public enum eW_3CIRS_Choice_
-	{
-		NoSelection, // In case there is no selection
-		Yes,
-		No,
-	}
-	
-	public enum eW_3CKind_of_Employer_
-	{
-		NoSelection, // In case there is no selection
-		None,
-		_501c_non_govt,
-		State_local_non_501c,
-		State_local_501c,
-		Federal_govt,
-	}
-	
-	public enum eW_3CKind_of_Payer_
-	{
-		NoSelection, // In case there is no selection
-		_941_941ss,
-		Military,
-		_943,
-		_944,
-		CT1,
-		Hshld_emp,
-		Medicare_govt_emp,
-	}
-	
 	public enum e_1099_LTCType_Payments_
 	{
 		NoSelection, // In case there is no selection

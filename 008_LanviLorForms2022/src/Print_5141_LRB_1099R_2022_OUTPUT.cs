@@ -1,11 +1,10 @@
-using WelmeTixData;
+using FireFormData;
 using System;
 using System.Collections.Generic;
 using System.IO;
 using System.Linq;
 using System.Reflection;
 using DorbeVo;
-using WelmeTixCode;
 
 namespace LanviLor.Forms2022
 {
@@ -57,7 +56,7 @@ namespace LanviLor.Forms2022
             {
                 // ToFieldData is reached through the concrete data class, so every item has to be
                 // that class, not only implement the interface.
-                WelmeTixData.Forms2022._1099_R concreteFor1099_R = item as WelmeTixData.Forms2022._1099_R;
+                FireFormData.Forms2022._1099_R concreteFor1099_R = item as FireFormData.Forms2022._1099_R;
                 formsFieldData.Add(concreteFor1099_R.ToFieldData());
             }
 
@@ -108,7 +107,7 @@ namespace LanviLor.Forms2022
 
             foreach (DorbeVo.Forms2022.I_1099_R item in formsData)
             {
-                WelmeTixData.Forms2022._1099_R concreteFor1099_R = item as WelmeTixData.Forms2022._1099_R;
+                FireFormData.Forms2022._1099_R concreteFor1099_R = item as FireFormData.Forms2022._1099_R;
                 formsFieldData.Add(concreteFor1099_R.ToFieldData());
             }
 

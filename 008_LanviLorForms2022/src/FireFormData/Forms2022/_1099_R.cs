@@ -5,6 +5,7 @@ using DorbeVo;
 using DorbeVo.Forms2022;
 using LanviLor;
 using FireFormValidations;
+using System.ComponentModel;
 
 namespace FireFormData.Forms2022
 {
