@@ -1,7 +1,6 @@
-using LanviLor.Pdf;
 using DorbeVo;
 using DorbeVo.Forms2022;
-using WelmeTixData.Forms2022;
+using FireFormData.Forms2022;
 using System.IO;
 using System.Linq;
 using System.Collections.Generic;

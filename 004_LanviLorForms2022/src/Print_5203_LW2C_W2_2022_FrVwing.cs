@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using FireFormData;
-using FireFormData_Model_IRS_Forms;
 using System.Linq;
 using System.IO;
 using DorbeVo;

@@ -1,6 +1,5 @@
 using DorbeVo;
 using DorbeVo.Forms2022;
-using FireFormCode;
 using FireFormData.Forms2022;
 using System;
 using System.Collections.Generic;

@@ -1,4 +1,3 @@
-using FireFormCode;
 using FireFormData.Forms2022;
 using DorbeVo;
 using DorbeVo.Forms2022;

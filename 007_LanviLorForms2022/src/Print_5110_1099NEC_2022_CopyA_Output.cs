@@ -47,7 +47,7 @@ namespace LanviLor.Forms2022
             var lst_data = new List<List<FieldData>>();
             foreach (var frm in formList)
             {
-                List<FieldData> fieldlst = (frm as WelmeTixData.Forms2022._1099_NEC).ToFieldData();
+                List<FieldData> fieldlst = (frm as FireFormData.Forms2022._1099_NEC).ToFieldData();
                 lst_data.Add(fieldlst);
             }
 
@@ -84,7 +84,7 @@ namespace LanviLor.Forms2022
             var lst_data = new List<List<FieldData>>();
             foreach (var frm in formList)
             {
-                List<FieldData> fieldlst = (frm as WelmeTixData.Forms2022._1099_NEC).ToFieldData();
+                List<FieldData> fieldlst = (frm as FireFormData.Forms2022._1099_NEC).ToFieldData();
                 lst_data.Add(fieldlst);
             }
 

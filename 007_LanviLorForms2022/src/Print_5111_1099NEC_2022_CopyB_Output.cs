@@ -123,7 +123,7 @@ namespace LanviLor.Forms2022
                             var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
                             // Each renamed field is a separate clone, so the copies don't
                             // overwrite one another's names.
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                             {
                                 newField.Name += i;
                             }
@@ -143,7 +143,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in item)
                     {
                         var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                         {
                             newField.Name += count;
                         }

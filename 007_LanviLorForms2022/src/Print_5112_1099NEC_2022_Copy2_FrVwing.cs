@@ -126,7 +126,7 @@ namespace LanviLor.Forms2022
                             var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
                             // Only the clone is renamed, so the caller's field keeps its name and
                             // can be reused for the next slot.
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                             {
                                 newField.Name += i;
                             }
@@ -146,7 +146,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in item)
                     {
                         var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                         {
                             newField.Name += count;
                         }

@@ -125,7 +125,7 @@ namespace LanviLor.Forms2022
                         {
                             var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
                             // Renaming the clone leaves the source field's name unchanged.
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                             {
                                 newField.Name += i;
                             }
@@ -144,7 +144,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in item)
                     {
                         var newField = field.Clone(); // Ensure each page/version has it's own copy of the field data
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                         {
                             newField.Name += count;
                         }

@@ -6,7 +6,6 @@ using System.Linq;
 using System.Drawing.Printing;
 using DorbeVo;
 using DorbeVo.Forms2022;
-using DorbeVo.Types;
 using FireFormData.Forms2022;
 
 namespace LanviLor.Forms2022
@@ -119,7 +118,7 @@ namespace LanviLor.Forms2022
                             // The clone stops the suffix from being written onto the caller's
                             // field and then repeated on the next copy.
                             FieldData newField = field.Clone();
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                                 newField.Name = newField.Name + c;
                             newPage.Add(newField);
                         }
@@ -138,7 +137,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in page)
                     {
                         FieldData newField = field.Clone();
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                             newField.Name = newField.Name + count;
                         largePage.Add(newField); ;
                     }

@@ -6,7 +6,6 @@ using System.Linq;
 using System.Drawing.Printing;
 using DorbeVo;
 using DorbeVo.Forms2022;
-using DorbeVo.Types;
 using FireFormData.Forms2022;
 
 namespace LanviLor.Forms2022
@@ -121,7 +120,7 @@ namespace LanviLor.Forms2022
                             // Every copy is a fresh clone, so suffixes never accumulate on a field
                             // reused across copies.
                             FieldData newField = field.Clone();
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                                 newField.Name = newField.Name + c;
                             newPage.Add(newField);
                         }
@@ -138,7 +137,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in page)
                     {
                         FieldData newField = field.Clone();
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                             newField.Name = newField.Name + count;
                         largePage.Add(newField); ;
                     }

@@ -6,7 +6,6 @@ using System.Linq;
 using System.Drawing.Printing;
 using DorbeVo;
 using DorbeVo.Forms2022;
-using DorbeVo.Types;
 using FireFormData.Forms2022;
 
 namespace LanviLor.Forms2022
@@ -125,7 +124,7 @@ namespace LanviLor.Forms2022
                             // same field is reused for every c, so renaming it in place would
                             // stack suffixes.
                             FieldData newField = field.Clone();
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                                 newField.Name = newField.Name + c;
                             newPage.Add(newField);
                         }
@@ -144,7 +143,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in page)
                     {
                         FieldData newField = field.Clone();
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                             newField.Name = newField.Name + count;
                         largePage.Add(newField); ;
                     }

@@ -6,7 +6,6 @@ using System.Linq;
 using System.Drawing.Printing;
 using DorbeVo;
 using DorbeVo.Forms2022;
-using DorbeVo.Types;
 using FireFormData.Forms2022;
 
 namespace LanviLor.Forms2022
@@ -118,7 +117,7 @@ namespace LanviLor.Forms2022
                             // Cloning keeps the caller's field names intact and stops suffixes
                             // from stacking across the three copies.
                             FieldData newField = field.Clone();
-                            if (newField.Name.Contains('#'))
+                            if (newField.Name.Contains("#"))
                                 newField.Name = newField.Name + c;
                             newPage.Add(newField);
                         }
@@ -137,7 +136,7 @@ namespace LanviLor.Forms2022
                     foreach (var field in page)
                     {
                         FieldData newField = field.Clone();
-                        if (newField.Name.Contains('#'))
+                        if (newField.Name.Contains("#"))
                             newField.Name = newField.Name + count;
                         largePage.Add(newField); ;
                     }

@@ -6,7 +6,6 @@ using System.Reflection;
 
 using DorbeVo;
 
-using FireFormCode;
 using DorbeVo.Forms2022;
 
 using FireFormData.Forms2022;

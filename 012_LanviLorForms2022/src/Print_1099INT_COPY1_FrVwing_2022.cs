@@ -1,4 +1,3 @@
-using FireFormCode.Forms2022.Print1099INT;
 using FireFormData.Forms2022;
 using DorbeVo;
 using DorbeVo.Forms2022;

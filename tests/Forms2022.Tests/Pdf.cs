@@ -30,6 +30,8 @@ namespace Forms2022.Tests
 			return 0;
 		}
 
+		public static string Text(string path) => Run("pdftotext", $"-layout \"{path}\" -");
+
 		public static string PageText(string path, int page) => Run("pdftotext", $"-layout -f {page} -l {page} \"{path}\" -");
 	}
 }

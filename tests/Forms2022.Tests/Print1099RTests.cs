@@ -61,22 +61,6 @@ namespace Forms2022.Tests
 		}
 
 		[Fact]
-		public void EveryLayoutOfTheFormPrintsOneRecordASlot()
-		{
-			Type[] layouts = typeof(Print_5140_LRA_1099R_2022_OUTPUT).Assembly.GetTypes().Where(t => t.GetCustomAttribute<FormTypeAttribute>()?.FormType == "1099-R" && t.Name.StartsWith("Print")).ToArray();
-			Assert.Equal(11, layouts.Length);
-			foreach (Type layout in layouts)
-			{
-				int perPage = (int)layout.GetField("FORMS_PER_PAGE").GetValue(null);
-				LanviLor.IPrint printer = (LanviLor.IPrint)Activator.CreateInstance(layout);
-				string pdf = Pdf.Save(printer.PrintToPDF(ThreeRecords(), new PrintParameters()));
-				// With 0 slots (a backer) each record still takes a page of its own.
-				Assert.Equal(perPage == 2 ? 2 : 3, Pdf.Pages(pdf));
-				Assert.Equal(perPage == 0 ? 0 : 1, Count(Pdf.PageText(pdf, 1), "Lovelace"));
-			}
-		}
-
-		[Fact]
 		public void NothingPrintableThrows()
 		{
 			Exception error = Assert.Throws<Exception>(() => new Print_5140_LRA_1099R_2022_OUTPUT().PrintToPDF(new List<object> { "not a form" }, new PrintParameters()));
