@@ -58,6 +58,19 @@ namespace LanraNix.Utilities
             return qryString;
         }
 
+        /// <summary>
+        /// The preparer's product key and name, with the partner site that the key belongs to
+        /// (empty when the key is not in SoftwareProductKey).
+        /// </summary>
+        public static string GetPreparer()
+        {
+            string qryString = @"SELECT p.ProductKey, p.ProductName, IFNULL(k.PartnerSite, '') AS PartnerSite
+                FROM Preparer p LEFT JOIN SoftwareProductKey k ON k.CodeNumber = p.ProductKey
+                ORDER BY p.Id LIMIT 1;";
+
+            return qryString;
+        }
+
         public static string IsExistedVersion()
         {
             string qryString = @"Select TitleVersion from Setting;";
@@ -101,7 +114,7 @@ namespace LanraNix.Utilities
                     UPDATE IrsFormData1099Misc SET IsStateFiling1 = 0 WHERE StateCode01 = '{stateCode}';
                     UPDATE IrsFormData1099Misc SET IsStateFiling2 = 0 WHERE StateCode02 = '{stateCode}';
                     UPDATE IrsFormDataW2 SET IsStateFiling1 = 0 WHERE StateCode1 = '{stateCode}';
-                    UPDATE IrsFormDataW2 SET IsStateFiling1 = 0 WHERE StateCode2 = '{stateCode}';
+                    UPDATE IrsFormDataW2 SET IsStateFiling2 = 0 WHERE StateCode2 = '{stateCode}';
                     COMMIT;";
 
             return qryString;
