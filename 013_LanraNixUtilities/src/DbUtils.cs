@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System.Data;
 using Microsoft.Data.Sqlite;
 
@@ -10,9 +11,10 @@ namespace LanraNix.Utilities
     {
         /// <summary>
         /// Runs the statements of sql in order and returns one table for each statement that
-        /// gives rows; statements without rows give none.
+        /// gives rows; statements without rows give none. The values of parameters are bound to
+        /// the names they are keyed by.
         /// </summary>
-        public static DataSet ExecuteSqLiteDataset(string connectionString, string sql)
+        public static DataSet ExecuteSqLiteDataset(string connectionString, string sql, IDictionary<string, object> parameters = null)
         {
             DataSet dataSet = new DataSet();
             using (SqliteConnection connection = new SqliteConnection(connectionString))
@@ -21,6 +23,10 @@ namespace LanraNix.Utilities
                 using (SqliteCommand command = connection.CreateCommand())
                 {
                     command.CommandText = sql;
+                    foreach (KeyValuePair<string, object> parameter in parameters ?? new Dictionary<string, object>())
+                    {
+                        command.Parameters.AddWithValue(parameter.Key, parameter.Value);
+                    }
                     using (SqliteDataReader reader = command.ExecuteReader())
                     {
                         while (!reader.IsClosed && reader.FieldCount > 0)

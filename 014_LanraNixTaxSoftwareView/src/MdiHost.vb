@@ -1,5 +1,48 @@
+Imports System.Configuration
+Imports System.IO
+Imports LanraNix.TaxSoftware.ViewModel
+
 ''' <summary>
 ''' The main window: an MDI container whose menus open the program's screens.
 ''' </summary>
 Public Class MdiHost
+    Public ReadOnly Vm As New MdiHostVm
+
+    Public Enum UpdaterStatus
+        NotDownloaded
+        Downloaded
+    End Enum
+
+    Private Sub mnuEfileAccount_Click(sender As Object, e As EventArgs) Handles mnuEfileAccount.Click
+        Dim wizard As New CreateAcount(Vm)
+        wizard.ShowDialog(Me)
+    End Sub
+
+    ''' <summary>
+    ''' The updater itself is outside the program: an update is ready when its package waits in
+    ''' the update folder (setting "UpdateFolder", in the data folder).
+    ''' </summary>
+    Public Function CheckUpdater() As UpdaterStatus
+        Return If(GetUpdater() Is Nothing, UpdaterStatus.NotDownloaded, UpdaterStatus.Downloaded)
+    End Function
+
+    ''' <summary>
+    ''' The waiting update package, or Nothing.
+    ''' </summary>
+    Public Function GetUpdater() As String
+        Dim folder As String = Path.Combine(AppDomain.CurrentDomain.GetData("DataDirectory").ToString(), ConfigurationManager.AppSettings("UpdateFolder"))
+        Return If(Directory.Exists(folder), Directory.GetFiles(folder).FirstOrDefault(), Nothing)
+    End Function
+
+    ''' <summary>
+    ''' Starts the update package and closes the program so that it can be replaced.
+    ''' </summary>
+    Public Sub RunUpdater(updater As String)
+        Process.Start(updater)
+        Application.Exit()
+    End Sub
+
+    Public Function GetProductName() As String
+        Return Text
+    End Function
 End Class

@@ -43,8 +43,8 @@ CREATE TABLE Preparer (
     ErrorLink         VARCHAR (200) COLLATE NOCASE,
     IsEfilePopUp      BIT);
 
--- The install's preparer; no product key has been entered.
-INSERT INTO Preparer (Id, ProductKey) VALUES (1, '');
+-- The install's preparer: this is the LSL title, and no product key has been entered.
+INSERT INTO Preparer (Id, ProductKey, SoftwareTitle, ProductName) VALUES (1, '', 'LSL', 'LSL');
 
 CREATE TABLE SoftwareProductKey (
     Id            INTEGER      PRIMARY KEY AUTOINCREMENT NOT NULL,

@@ -4,13 +4,15 @@ Imports LanraNix.Utilities
 Imports Microsoft.Data.Sqlite
 Imports Xunit
 
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ''' <summary>
 ''' Each test works on a database of its own in a new data folder.
 ''' </summary>
 Public Class StartTests
-    Private Const Connection As String = "Data Source=|DataDirectory|LanraNixTaxSoftware.db"
+    Friend Const Connection As String = "Data Source=|DataDirectory|LanraNixTaxSoftware.db"
 
-    Private Shared Function NewDataFolder() As String
+    Friend Shared Function NewDataFolder() As String
         Dim folder As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString()) & Path.DirectorySeparatorChar
         Directory.CreateDirectory(folder)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)

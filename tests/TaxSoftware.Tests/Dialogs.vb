@@ -1,0 +1,31 @@
+Imports System.Reflection
+
+''' <summary>
+''' Closes every modal dialog that opens while it runs (the message boxes, MessagePresenter,
+''' LoginIn) and keeps what each one said: its caption, and its text for a message box.
+''' </summary>
+Public Class Dialogs
+    Implements IDisposable
+
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly _timer As New Timer With {.Interval = 100}
+    Private ReadOnly _keep As Form()
+
+    Sub New(ParamArray keepOpen As Form())
+        _keep = keepOpen
+        AddHandler _timer.Tick, AddressOf CloseDialogs
+        _timer.Start()
+    End Sub
+
+    Private Sub CloseDialogs(sender As Object, e As EventArgs)
+        For Each dialog As Form In Application.OpenForms.Cast(Of Form).Where(Function(f) f.Modal AndAlso Not _keep.Contains(f)).ToList()
+            Dim text As FieldInfo = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            Seen.Add(dialog.Text & ": " & If(text?.GetValue(dialog), dialog.GetType().Name))
+            dialog.Close()
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _timer.Dispose()
+    End Sub
+End Class
