@@ -2,7 +2,8 @@ namespace LanraNix.Utilities
 {
     public partial class QueryBuilder
     {
-        private static string DecimalString;
+        // The Printf format of the SUM columns in the totals views: two decimals.
+        private static string DecimalString = "'%.2f'";
 
         #region Forms 1099Sa
 
@@ -17,7 +18,7 @@ namespace LanraNix.Utilities
                 SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, sa99.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
                          FilerEntity.CompOfficeCode AS Location, FilerEntity.TaxId AS FEDERALID, 
                         Printf(" + DecimalString + @", SUM(sa99.AmtGrossDistribution)) AS GrossDistribution, 
-                        Printf(" + DecimalString + @", SUM(sa99.AmtEarnings)) AS Earnings, Printf(" + DecimalString + @", SUM(sa99.AmtFairMaket)) AS FairMaket, 
+                        Printf(" + DecimalString + @", SUM(sa99.AmtEarnings)) AS Earnings, Printf(" + DecimalString + @", SUM(sa99.AmtFairMarket)) AS FairMaket, 
                         COUNT(FilerEntity.Phone) AS CountOfCOMPFEDID
                 FROM Filer INNER JOIN
                          Recipient ON Filer.Id = Recipient.FilerId INNER JOIN
