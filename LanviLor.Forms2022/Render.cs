@@ -54,7 +54,6 @@ namespace LanviLor
 					{
 						using (Image page = Image.FromFile(images[next]))
 						{
-							RectangleF bounds = e.PageBounds;
 							e.Graphics.DrawImage(page, _offset.X, _offset.Y,
 								page.Width * 100f / Dpi + _sizeOffset.Width, page.Height * 100f / Dpi + _sizeOffset.Height);
 						}
