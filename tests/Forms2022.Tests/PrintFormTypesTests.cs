@@ -50,9 +50,9 @@ namespace Forms2022.Tests
 				IPrint printer = (IPrint)Activator.CreateInstance(layout);
 				string pdf = Pdf.Save(printer.PrintToPDF(Records(layout, nameField, amountField), new PrintParameters()));
 
-				// With 0 slots (a backer) each record still takes a page of its own.
+				// With 0 slots each record still takes a page of its own; only a backer shows no data.
 				Assert.True((perPage < 2 ? 3 : (3 + perPage - 1) / perPage) == Pdf.Pages(pdf), layout.Name);
-				if (perPage > 0)
+				if (!layout.Name.Contains("Backer") || perPage > 0)
 				{
 					string first = Pdf.PageText(pdf, 1);
 					Assert.True(first.Contains("Lovelace") && first.Contains("1,234.50"), layout.Name);
