@@ -12,11 +12,12 @@ namespace LanraNix.Utilities
         /// <summary>
         /// Runs the statements of sql in order and returns one table for each statement that
         /// gives rows; statements without rows give none. The values of parameters are bound to
-        /// the names they are keyed by.
+        /// the names they are keyed by. The rows come as the query gives them, without the
+        /// constraints of the tables they are read from.
         /// </summary>
         public static DataSet ExecuteSqLiteDataset(string connectionString, string sql, IDictionary<string, object> parameters = null)
         {
-            DataSet dataSet = new DataSet();
+            DataSet dataSet = new DataSet { EnforceConstraints = false };
             using (SqliteConnection connection = new SqliteConnection(connectionString))
             {
                 connection.Open();
@@ -31,9 +32,8 @@ namespace LanraNix.Utilities
                     {
                         while (!reader.IsClosed && reader.FieldCount > 0)
                         {
-                            DataTable table = new DataTable();
+                            DataTable table = dataSet.Tables.Add();
                             table.Load(reader);
-                            dataSet.Tables.Add(table);
                         }
                     }
                 }

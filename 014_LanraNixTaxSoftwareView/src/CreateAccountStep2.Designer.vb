@@ -32,7 +32,7 @@ Partial Class CreateAccountStep2
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(18, 14)
+        Me.Label1.Location = New System.Drawing.Point(18, 8)
         Me.Label1.Size = New System.Drawing.Size(330, 20)
         Me.Label1.Text = "Account Information"
         Me.Label1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
@@ -41,15 +41,15 @@ Partial Class CreateAccountStep2
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(18, 50)
-        Me.Label2.Size = New System.Drawing.Size(330, 20)
+        Me.Label2.Location = New System.Drawing.Point(18, 34)
+        Me.Label2.Size = New System.Drawing.Size(330, 16)
         Me.Label2.Text = "E-mail"
         Me.Label2.Name = "Label2"
         Me.Label2.TabIndex = 1
         '
         'txtEmail
         '
-        Me.txtEmail.Location = New System.Drawing.Point(18, 70)
+        Me.txtEmail.Location = New System.Drawing.Point(18, 50)
         Me.txtEmail.Size = New System.Drawing.Size(330, 20)
         Me.txtEmail.ReadOnly = True
         Me.txtEmail.Name = "txtEmail"
@@ -57,45 +57,45 @@ Partial Class CreateAccountStep2
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(18, 100)
-        Me.Label3.Size = New System.Drawing.Size(330, 20)
+        Me.Label3.Location = New System.Drawing.Point(18, 74)
+        Me.Label3.Size = New System.Drawing.Size(330, 16)
         Me.Label3.Text = "First Name"
         Me.Label3.Name = "Label3"
         Me.Label3.TabIndex = 3
         '
         'txtName1
         '
-        Me.txtName1.Location = New System.Drawing.Point(18, 120)
+        Me.txtName1.Location = New System.Drawing.Point(18, 90)
         Me.txtName1.Size = New System.Drawing.Size(330, 20)
         Me.txtName1.Name = "txtName1"
         Me.txtName1.TabIndex = 4
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(18, 150)
-        Me.Label4.Size = New System.Drawing.Size(330, 20)
+        Me.Label4.Location = New System.Drawing.Point(18, 114)
+        Me.Label4.Size = New System.Drawing.Size(330, 16)
         Me.Label4.Text = "Last Name"
         Me.Label4.Name = "Label4"
         Me.Label4.TabIndex = 5
         '
         'txtName2
         '
-        Me.txtName2.Location = New System.Drawing.Point(18, 170)
+        Me.txtName2.Location = New System.Drawing.Point(18, 130)
         Me.txtName2.Size = New System.Drawing.Size(330, 20)
         Me.txtName2.Name = "txtName2"
         Me.txtName2.TabIndex = 6
         '
         'Label5
         '
-        Me.Label5.Location = New System.Drawing.Point(18, 200)
-        Me.Label5.Size = New System.Drawing.Size(330, 20)
+        Me.Label5.Location = New System.Drawing.Point(18, 154)
+        Me.Label5.Size = New System.Drawing.Size(330, 16)
         Me.Label5.Text = "Company (optional)"
         Me.Label5.Name = "Label5"
         Me.Label5.TabIndex = 7
         '
         'txtCompany
         '
-        Me.txtCompany.Location = New System.Drawing.Point(18, 220)
+        Me.txtCompany.Location = New System.Drawing.Point(18, 170)
         Me.txtCompany.Size = New System.Drawing.Size(330, 20)
         Me.txtCompany.Name = "txtCompany"
         Me.txtCompany.TabIndex = 8

@@ -35,7 +35,7 @@ Partial Class CreateAccountStep3
         '
         'Label6
         '
-        Me.Label6.Location = New System.Drawing.Point(18, 14)
+        Me.Label6.Location = New System.Drawing.Point(18, 4)
         Me.Label6.Size = New System.Drawing.Size(330, 20)
         Me.Label6.Text = "Create Account"
         Me.Label6.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold)
@@ -44,88 +44,88 @@ Partial Class CreateAccountStep3
         '
         'lblAccountMsg
         '
-        Me.lblAccountMsg.Location = New System.Drawing.Point(18, 45)
-        Me.lblAccountMsg.Size = New System.Drawing.Size(330, 30)
+        Me.lblAccountMsg.Location = New System.Drawing.Point(18, 26)
+        Me.lblAccountMsg.Size = New System.Drawing.Size(345, 28)
         Me.lblAccountMsg.Text = "Please check your information and click Create Account."
         Me.lblAccountMsg.Name = "lblAccountMsg"
         Me.lblAccountMsg.TabIndex = 1
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(18, 80)
-        Me.Label1.Size = New System.Drawing.Size(100, 20)
+        Me.Label1.Location = New System.Drawing.Point(18, 56)
+        Me.Label1.Size = New System.Drawing.Size(100, 18)
         Me.Label1.Text = "E-mail"
         Me.Label1.Name = "Label1"
         Me.Label1.TabIndex = 2
         '
         'lbEmail
         '
-        Me.lbEmail.Location = New System.Drawing.Point(120, 80)
-        Me.lbEmail.Size = New System.Drawing.Size(230, 20)
+        Me.lbEmail.Location = New System.Drawing.Point(120, 56)
+        Me.lbEmail.Size = New System.Drawing.Size(230, 18)
         Me.lbEmail.Text = ""
         Me.lbEmail.Name = "lbEmail"
         Me.lbEmail.TabIndex = 3
         '
         'Label2
         '
-        Me.Label2.Location = New System.Drawing.Point(18, 105)
-        Me.Label2.Size = New System.Drawing.Size(100, 20)
+        Me.Label2.Location = New System.Drawing.Point(18, 74)
+        Me.Label2.Size = New System.Drawing.Size(100, 18)
         Me.Label2.Text = "First Name"
         Me.Label2.Name = "Label2"
         Me.Label2.TabIndex = 4
         '
         'lbName1
         '
-        Me.lbName1.Location = New System.Drawing.Point(120, 105)
-        Me.lbName1.Size = New System.Drawing.Size(230, 20)
+        Me.lbName1.Location = New System.Drawing.Point(120, 74)
+        Me.lbName1.Size = New System.Drawing.Size(230, 18)
         Me.lbName1.Text = ""
         Me.lbName1.Name = "lbName1"
         Me.lbName1.TabIndex = 5
         '
         'Label3
         '
-        Me.Label3.Location = New System.Drawing.Point(18, 130)
-        Me.Label3.Size = New System.Drawing.Size(100, 20)
+        Me.Label3.Location = New System.Drawing.Point(18, 92)
+        Me.Label3.Size = New System.Drawing.Size(100, 18)
         Me.Label3.Text = "Last Name"
         Me.Label3.Name = "Label3"
         Me.Label3.TabIndex = 6
         '
         'lbName2
         '
-        Me.lbName2.Location = New System.Drawing.Point(120, 130)
-        Me.lbName2.Size = New System.Drawing.Size(230, 20)
+        Me.lbName2.Location = New System.Drawing.Point(120, 92)
+        Me.lbName2.Size = New System.Drawing.Size(230, 18)
         Me.lbName2.Text = ""
         Me.lbName2.Name = "lbName2"
         Me.lbName2.TabIndex = 7
         '
         'Label4
         '
-        Me.Label4.Location = New System.Drawing.Point(18, 155)
-        Me.Label4.Size = New System.Drawing.Size(100, 20)
+        Me.Label4.Location = New System.Drawing.Point(18, 110)
+        Me.Label4.Size = New System.Drawing.Size(100, 18)
         Me.Label4.Text = "Company"
         Me.Label4.Name = "Label4"
         Me.Label4.TabIndex = 8
         '
         'lbCompany
         '
-        Me.lbCompany.Location = New System.Drawing.Point(120, 155)
-        Me.lbCompany.Size = New System.Drawing.Size(230, 20)
+        Me.lbCompany.Location = New System.Drawing.Point(120, 110)
+        Me.lbCompany.Size = New System.Drawing.Size(230, 18)
         Me.lbCompany.Text = ""
         Me.lbCompany.Name = "lbCompany"
         Me.lbCompany.TabIndex = 9
         '
         'lbCreateAcct
         '
-        Me.lbCreateAcct.Location = New System.Drawing.Point(18, 185)
-        Me.lbCreateAcct.Size = New System.Drawing.Size(330, 30)
+        Me.lbCreateAcct.Location = New System.Drawing.Point(18, 130)
+        Me.lbCreateAcct.Size = New System.Drawing.Size(345, 28)
         Me.lbCreateAcct.Text = "Your e-file account will be created at the e-file site."
         Me.lbCreateAcct.Name = "lbCreateAcct"
         Me.lbCreateAcct.TabIndex = 10
         '
         'lblEfileCost
         '
-        Me.lblEfileCost.Location = New System.Drawing.Point(18, 220)
-        Me.lblEfileCost.Size = New System.Drawing.Size(330, 60)
+        Me.lblEfileCost.Location = New System.Drawing.Point(18, 158)
+        Me.lblEfileCost.Size = New System.Drawing.Size(345, 28)
         Me.lblEfileCost.Text = "Note:  First {0} filings are free."
         Me.lblEfileCost.Visible = False
         Me.lblEfileCost.Name = "lblEfileCost"

@@ -1,6 +1,7 @@
 Imports System.Configuration
 Imports System.IO
 Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
 
 ''' <summary>
 ''' The main window: an MDI container whose menus open the program's screens.
@@ -12,6 +13,19 @@ Public Class MdiHost
         NotDownloaded
         Downloaded
     End Enum
+
+    ''' <summary>
+    ''' The e-file menus start as the Preparer row gives: the account item until an account is
+    ''' created, the other five after (as CreateAcount.EfileMenu switches them).
+    ''' </summary>
+    Private Sub MdiHost_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim connection As String = ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString
+        Dim created As Boolean = DbUtils.ExecuteSqLiteDataset(connection, "SELECT IFNULL(IsAccountCreated, 0) FROM Preparer ORDER BY Id LIMIT 1;").Tables(0).Rows(0)(0) = 1
+        mnuEfileAccount.Enabled = Not created
+        For Each item As ToolStripItem In {mnuElectronicFiling, mnuEfileProgress, mnuEfiledStatus, mnuEfileSite, mnuEfileSettings}
+            item.Enabled = created
+        Next
+    End Sub
 
     Private Sub mnuEfileAccount_Click(sender As Object, e As EventArgs) Handles mnuEfileAccount.Click
         Dim wizard As New CreateAcount(Vm)

@@ -69,6 +69,10 @@ namespace Forms2022.Tests
 				Assert.Equal(sum * columns.Length, Convert.ToDecimal(row["TotalAmount"]));
 				Assert.Equal(withheld == null ? 0m : sum, Convert.ToDecimal(row["FederalIncomeTaxWithheld"]));
 			}
+
+			// Payer 2 e-filed nothing: the totals still come back as their row, with no forms.
+			string none = (string)typeof(QueryBuilder).GetMethod(query).Invoke(null, new object[] { "0" });
+			Assert.Equal(0L, Run(none, new Dictionary<string, object> { { "@FilerId", 2 } }).Tables[0].Rows[0]["totalForms"]);
 		}
 
 		[Theory]

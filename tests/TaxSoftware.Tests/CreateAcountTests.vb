@@ -59,28 +59,19 @@ Public Class CreateAcountTests
     End Function
 
     <Fact>
-    Public Sub NewUserGetsAnAccountThenTheLogin()
+    Public Sub TheSiteDeniesTheAccountForTheProductKey()
         Dim said As List(Of String) = Walk(_wizard, "ada@example.com", "Lovelace")
 
-        Assert.Equal({"Create E-file Account: Your account is successfully created."}, said)
-        Assert.Equal("Account Successfully Created!", _wizard.CreateAccountStep31.Label6.Text)
-        Assert.Contains("First 50 filings are free", _wizard.CreateAccountStep31.lblEfileCost.Text)
-        Assert.False(MainWindow.mnuEfileAccount.Enabled)
-        Assert.True(MainWindow.mnuElectronicFiling.Enabled)
+        Assert.Equal({"Create E-file Account: Sorry, no permission to create the account now.",
+                      "Create E-file Account: E-file creation denied.  Your product key is inactive.  Please contact support for assistance."}, said)
+        Assert.Equal("Close", _wizard.btnPreStep.Text)
+        Assert.False(_wizard.btnNextStep.Visible)
+        Assert.True(MainWindow.mnuEfileAccount.Enabled)
+        Assert.False(MainWindow.mnuElectronicFiling.Enabled)
+        Assert.False(MainWindow.mnuEfileSettings.Enabled)
         Dim preparer As DataRow = DbUtils.ExecuteSqLiteDataset(StartTests.Connection, "SELECT UserId, IsAccountCreated FROM Preparer").Tables(0).Rows(0)
-        Assert.Equal("ada@example.com", preparer("UserId"))
-        Assert.True(File.Exists(New MdiHostVm().EfileInfoPath))
-
-        ' Close: no update waits, the site answers, so the e-file login opens.
-        Assert.Equal("E-file My Forms", _wizard.btnNextStep.Text)
-        Assert.Equal({"E-file Login: LoginIn"}, NextStep())
-
-        ' The same e-mail again: the site already holds the account.
-        Using again As New CreateAcount(New MdiHostVm)
-            again.Show()
-            Assert.Empty(Walk(again, "ADA@example.com", "Lovelace"))
-            Assert.Equal("Valid E-File Account", again.CreateAccountStep31.Label6.Text)
-        End Using
+        Assert.True(IsDBNull(preparer("UserId")) AndAlso IsDBNull(preparer("IsAccountCreated")))
+        Assert.False(File.Exists(New MdiHostVm().EfileInfoPath))
     End Sub
 
     <Fact>

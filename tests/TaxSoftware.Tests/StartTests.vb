@@ -29,6 +29,7 @@ Public Class StartTests
     Public Sub StartCreatesTheDatabaseAndOpensTheMainWindow()
         Dim folder As String = NewDataFolder()
         Dim menus As New List(Of String)
+        Dim enabled As New List(Of String)
         Dim isMdi As Boolean
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick,
@@ -39,6 +40,7 @@ Public Class StartTests
                     isMdi = host.IsMdiContainer
                     For Each item As ToolStripMenuItem In host.MainMenuStrip.Items
                         menus.AddRange(item.DropDownItems.Cast(Of ToolStripItem).Select(Function(i) i.Name))
+                        enabled.AddRange(item.DropDownItems.Cast(Of ToolStripItem).Where(Function(i) i.Enabled).Select(Function(i) i.Name))
                     Next
                     host.Close()
                 End If
@@ -55,6 +57,13 @@ Public Class StartTests
         Assert.Equal(32, Query("SELECT * FROM FilingDeadlines").Rows.Count)
         Assert.Equal(0, Query("SELECT * FROM TopDomainList").Rows.Count)
         Assert.Equal("", Query(QueryBuilder.GetPreparer()).Rows(0)("PartnerSite"))
+        ' No account yet: only the account item; once the Preparer row has one, the other five.
+        Assert.Equal({"mnuEfileAccount"}, enabled)
+        DbUtils.ExecuteSqLiteDataset(Connection, "UPDATE Preparer SET IsAccountCreated = 1;")
+        Using restarted As New MdiHost
+            restarted.Show()
+            Assert.Equal({False, True, True}, {restarted.mnuEfileAccount.Enabled, restarted.mnuElectronicFiling.Enabled, restarted.mnuEfileSettings.Enabled})
+        End Using
     End Sub
 
     <Fact>
