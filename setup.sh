@@ -5,7 +5,7 @@
 set -euo pipefail
 export DEBIAN_FRONTEND=noninteractive
 apt-get update -q
-apt-get install -y -q mono-complete xvfb xauth libgdiplus libsqlite3-0 cups cups-pdf poppler-utils
+apt-get install -y -q mono-complete xvfb xauth libgdiplus libsqlite3-0 cups cups-pdf poppler-utils xdg-utils mupdf
 sed -i -e 's|^Out .*|Out /var/spool/cups-pdf/${USER}|' -e 's/^#Label 0/Label 2/' /etc/cups/cups-pdf.conf
 lpstat -r 2>/dev/null | grep -q "is running" || cupsd
 for i in $(seq 1 30); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 1; done

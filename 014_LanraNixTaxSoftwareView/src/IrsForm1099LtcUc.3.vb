@@ -13,9 +13,10 @@ Partial Public Class IrsForm1099LtcUc
             ' CheckState 1 is Checked and 0 is Unchecked. CBool throws if the column holds DBNull,
             ' so these flag columns must always be filled.
             chkIsCorrected.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsCorrected")), 1, 0)
-            Vm.RecipientId = BaseIrsFormVm.DtTax.Rows(0).Item("RecipientId").ToString()
+            Vm.RecipientId = CInt(BaseIrsFormVm.DtTax.Rows(0).Item("RecipientId").ToString())
             Vm.TransId = BaseIrsFormVm.DtTax.Rows(0).Item("ClientId").ToString()
             txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0).Item("AccountNumber").ToString().Trim()
+            chkIsVoid.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsVoid")), 1, 0)
             chkIsQualifiedContract.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsQualifiedContract")), 1, 0)
             chkIsPerDiem.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsPerDiem")), 1, 0)
             chkIsReimbursed.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsReimbursed")), 1, 0)
@@ -225,7 +226,7 @@ Partial Public Class IrsForm1099LtcUc
             CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0).Item("TaxId").ToString)
             CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName1").ToString
             CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName2").ToString
-            txtFederalNum.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.TaxId
+            txtTaxpayerNo.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.TaxId
             ' As of TaxRight2012, combine the names for display
             txtFilerName.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName1 & " " & CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName2
             If CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress Is Nothing Then
@@ -262,7 +263,7 @@ Partial Public Class IrsForm1099LtcUc
             txtFilerPhone.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Phone.Number
             CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.ContactPerson = BaseIrsFormVm.DtFiler.Rows(0).Item("CompContactName").ToString
             ' The filer Id is overwritten from the row's filerId column.
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id = BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString
+            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id = CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString)
 
         End If
     End Sub

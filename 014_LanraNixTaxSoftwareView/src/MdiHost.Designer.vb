@@ -27,12 +27,14 @@ Partial Class MdiHost
         Me.mnuEfiledStatus = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuEfileSite = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuEfileSettings = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnuForms = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu1099Ltc = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuEfile})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnuForms, Me.mnuEfile})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -74,6 +76,18 @@ Partial Class MdiHost
         Me.mnuEfileSettings.Name = "mnuEfileSettings"
         Me.mnuEfileSettings.Text = "E-file Settings"
         '
+        'mnuForms
+        '
+        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc})
+        Me.mnuForms.Name = "mnuForms"
+        Me.mnuForms.Text = "Forms"
+        '
+        'mnu1099Ltc
+        '
+        Me.mnu1099Ltc.Name = "mnu1099Ltc"
+        Me.mnu1099Ltc.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Ltc
+        Me.mnu1099Ltc.Text = "1099-LTC"
+        '
         'MdiHost
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
@@ -100,4 +114,6 @@ Partial Class MdiHost
     Friend WithEvents mnuEfiledStatus As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEfileSite As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuEfileSettings As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnuForms As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1099Ltc As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -27,6 +27,14 @@ Public Class MdiHost
         Next
     End Sub
 
+    ''' <summary>
+    ''' A form type's item opens its window (DataList) for the form type in its Tag.
+    ''' </summary>
+    Private Sub mnuForm_Click(sender As Object, e As EventArgs) Handles mnu1099Ltc.Click
+        Dim list As New DataList(Vm, CType(CType(sender, ToolStripItem).Tag, LanraNix.TaxSoftware.Enums.IrsFormTypeEnum)) With {.MdiParent = Me}
+        list.Show()
+    End Sub
+
     Private Sub mnuEfileAccount_Click(sender As Object, e As EventArgs) Handles mnuEfileAccount.Click
         Dim wizard As New CreateAcount(Vm)
         wizard.ShowDialog(Me)

@@ -75,21 +75,66 @@ CREATE TABLE IrsFormDataW2 (
     StateCode1     VARCHAR (2) COLLATE NOCASE,
     StateCode2     VARCHAR (2) COLLATE NOCASE);
 
+-- A payer's or recipient's names, TIN (encrypted), address and phone.
 CREATE TABLE BusinessEntity (
-    Id             INTEGER      PRIMARY KEY AUTOINCREMENT NOT NULL,
-    EntityName1    VARCHAR (50) COLLATE NOCASE,
-    EntityName2    VARCHAR (50) COLLATE NOCASE,
-    CompOfficeCode VARCHAR (10) COLLATE NOCASE,
-    TaxId          VARCHAR (100) COLLATE NOCASE,
-    Phone          VARCHAR (15) COLLATE NOCASE);
+    Id                     INTEGER      PRIMARY KEY AUTOINCREMENT NOT NULL,
+    EntityName1            VARCHAR (50) COLLATE NOCASE,
+    EntityName2            VARCHAR (50) COLLATE NOCASE,
+    CompOfficeCode         VARCHAR (10) COLLATE NOCASE,
+    TaxId                  VARCHAR (100) COLLATE NOCASE,
+    Phone                  VARCHAR (15) COLLATE NOCASE,
+    PersNameFirst          VARCHAR (20) COLLATE NOCASE,
+    PersNameMiddle         VARCHAR (1)  COLLATE NOCASE,
+    PersNameLast           VARCHAR (30) COLLATE NOCASE,
+    PersNameSuffix         VARCHAR (4)  COLLATE NOCASE,
+    AddressStreetLine1     VARCHAR (40) COLLATE NOCASE,
+    AddressStreetLine2     VARCHAR (40) COLLATE NOCASE,
+    AddressCity            VARCHAR (40) COLLATE NOCASE,
+    AddressStateOrProvince VARCHAR (30) COLLATE NOCASE,
+    AddressCountryCode     VARCHAR (2)  COLLATE NOCASE,
+    AddressPostalCode      VARCHAR (15) COLLATE NOCASE,
+    CompContactName        VARCHAR (50) COLLATE NOCASE);
 
 CREATE TABLE Filer (
-    Id            INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
-    FilerEntityId INTEGER NOT NULL REFERENCES BusinessEntity (Id));
+    Id             INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
+    FilerEntityId  INTEGER NOT NULL REFERENCES BusinessEntity (Id),
+    KindOfPayer    VARCHAR (20) COLLATE NOCASE,
+    KindOfEmployer VARCHAR (20) COLLATE NOCASE);
 
 CREATE TABLE Recipient (
-    Id      INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
-    FilerId INTEGER NOT NULL REFERENCES Filer (Id));
+    Id                INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
+    FilerId           INTEGER NOT NULL REFERENCES Filer (Id),
+    RecipientEntityId INTEGER REFERENCES BusinessEntity (Id),
+    ControlId         VARCHAR (20) COLLATE NOCASE);
+
+-- The returns of the data-entry panels: one row a return, ClientId its id (TransId).
+CREATE TABLE IrsFormData1099Ltc (
+    Id                  INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
+    RecipientId         INTEGER         NOT NULL REFERENCES Recipient (Id),
+    ClientId            VARCHAR (32)    NOT NULL COLLATE NOCASE,
+    AccountNumber       VARCHAR (20)    COLLATE NOCASE,
+    IsVoid              BOOLEAN         NOT NULL DEFAULT 0,
+    IsCorrected         BOOLEAN         NOT NULL DEFAULT 0,
+    IsPrinted           BOOLEAN         NOT NULL DEFAULT 0,
+    TaxYear             INT             NOT NULL,
+    IsEFile             BOOLEAN         NOT NULL DEFAULT 0,
+    IsFinished          BOOLEAN         NOT NULL DEFAULT 0,
+    AmtGrossBenefits    DECIMAL (13, 2),
+    AmtDeathBenefits    DECIMAL (13, 2),
+    IsPerDiem           BOOLEAN         NOT NULL DEFAULT 0,
+    IsReimbursed        BOOLEAN         NOT NULL DEFAULT 0,
+    IsQualifiedContract BOOLEAN         NOT NULL DEFAULT 0,
+    IsChronically       BOOLEAN         NOT NULL DEFAULT 0,
+    IsTerminally        BOOLEAN         NOT NULL DEFAULT 0,
+    DateCertified       VARCHAR (10),
+    InsuredTaxId        VARCHAR (11)    COLLATE NOCASE,
+    InsuredName1        VARCHAR (40)    COLLATE NOCASE,
+    InsuredAddress1     VARCHAR (40)    COLLATE NOCASE,
+    InsuredCity         VARCHAR (40)    COLLATE NOCASE,
+    InsuredState        VARCHAR (2)     COLLATE NOCASE,
+    InsuredProvince     VARCHAR (30)    COLLATE NOCASE,
+    InsuredZip          VARCHAR (10)    COLLATE NOCASE,
+    InsuredPostal       VARCHAR (15)    COLLATE NOCASE);
 
 CREATE TABLE IrsFormData1099Sa (
     Id                   INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,

@@ -1,3 +1,4 @@
+Imports System.Configuration
 Imports System.IO
 
 Namespace Global.LanraNix.TaxSoftware.ViewModel
@@ -5,6 +6,17 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
     ''' What every view model shares.
     ''' </summary>
     Public Class BaseVm
+        ''' <summary>
+        ''' The tax year of the forms this software files.
+        ''' </summary>
+        Public Shared ReadOnly SoftwareTaxYear As Integer = 2022
+
+        Protected Shared ReadOnly Property Connection As String
+            Get
+                Return ConfigurationManager.ConnectionStrings("TaxSoftwareConnection").ToString
+            End Get
+        End Property
+
         ''' <summary>
         ''' The e-file folder (efile.log, the e-file info file) inside the program's data folder;
         ''' it ends with a separator.

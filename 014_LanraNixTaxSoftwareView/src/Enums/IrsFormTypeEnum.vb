@@ -1,0 +1,10 @@
+Imports System.ComponentModel
+
+Namespace Global.LanraNix.TaxSoftware.Enums
+    ''' <summary>
+    ''' The form types that have a data-entry panel; the description is the form's name.
+    ''' </summary>
+    Public Enum IrsFormTypeEnum
+        <Description("1099-LTC")> F1099Ltc
+    End Enum
+End Namespace

@@ -1,0 +1,223 @@
+Imports LanraNix.TaxSoftware.View
+Imports LanraNix.TaxSoftware.ViewModel
+Imports LanraNix.Utilities
+Imports Xunit
+
+''' <summary>
+''' The 1099-LTC panel on its window, opened from the main window's menu on a new database: the
+''' payer and two recipients are entered through the payer and recipient dialog.
+''' </summary>
+Public Class IrsForm1099LtcTests
+    Implements IDisposable
+
+    Private ReadOnly _list As DataList
+
+    Private ReadOnly Property MainWindow As MdiHost
+        Get
+            Return LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
+        End Get
+    End Property
+
+    Private ReadOnly Property Panel As IrsForm1099LtcUc
+        Get
+            Return _list.IrsForm1099LtcUc1
+        End Get
+    End Property
+
+    Sub New()
+        StartTests.NewDataFolder()
+        Program.OpenDatabase()
+        MainWindow.Show()
+        Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, "Northwind Traders", "12-3456780")}
+            MainWindow.mnu1099Ltc.PerformClick()
+        End Using
+        _list = MainWindow.MdiChildren.OfType(Of DataList)().Single()
+        For Each recipient In {("Lovelace", "123-45-6788"), ("Hopper", "234-56-7899")}
+            Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, recipient.Item1, recipient.Item2)}
+                _list.btnNew.PerformClick()
+                Dialogs.Raise(Panel.txtRecipientNameLast, "OnClick", EventArgs.Empty)
+            End Using
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        MainWindow.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the payer or recipient dialog and saves.
+    ''' </summary>
+    Private Shared Sub Fill(dialog As Form, name As String, taxId As String)
+        Dim filer As Filer = TryCast(dialog, Filer)
+        If filer Is Nothing Then Return
+        filer.txtName1.Text = name
+        filer.txtLast.Text = name
+        filer.txtTaxId.Text = taxId
+        filer.txtAddress1.Text = "1 Main St"
+        filer.txtCity.Text = "Springfield"
+        filer.txtState.Text = "IL"
+        filer.txtPostal.Text = "62701"
+        Dialogs.Press(filer, "Save")
+    End Sub
+
+    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
+        Dialogs.Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(1, row))
+    End Sub
+
+    ''' <summary>
+    ''' Enters a return for the first recipient without one and saves it; returns what the save
+    ''' showed.
+    ''' </summary>
+    Private Function SaveReturn(Optional grossBenefits As String = "1234.5") As List(Of String)
+        ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
+        Panel.txtAmtGrossBenefits.Text = grossBenefits
+        Panel.txtAmtDeathBenefits.Text = "99"
+        Panel.chkIsPerDiem.Checked = True
+        Panel.chkIsChronically.Checked = True
+        Panel.chkIsQualifiedContract.Checked = True
+        Panel.DtpCertified.Text = "03/15/2022"
+        Panel.txtInsuredTaxId.Text = "123-45-6788"
+        Panel.txtInsuredName1.Text = "Charles Babbage"
+        Panel.txtInsuredAddress1.Text = "5 Analytical Way"
+        Panel.txtInsuredCity.Text = "London"
+        Panel.txtInsuredProvince.Text = "Westminster"
+        Panel.txtInsuredZip.Text = "SW1A 1AA"
+        Panel.txtAccountNumber.Text = "LTC1"
+        Using dialogs As New Dialogs
+            _list.btnSave.PerformClick()
+            Return dialogs.Seen
+        End Using
+    End Function
+
+    Private Function Query(sql As String) As DataTable
+        Return DbUtils.ExecuteSqLiteDataset(StartTests.Connection, sql).Tables(0)
+    End Function
+
+    <Fact>
+    Public Sub AReturnIsSavedAndReopensWithItsValues()
+        Assert.Equal({"Northwind Traders ", "12-3456780"}, {Panel.txtFilerName.Text, Panel.txtTaxpayerNo.Text})
+        Assert.Equal(2, _list.dgvRecipFormsNotReadyForFiling.Rows.Count)
+
+        Assert.Empty(SaveReturn())
+
+        Assert.Equal(1, _list.dgvRecipFormsNotReadyForFiling.Rows.Count)
+        Assert.Equal(1, _list.dgvRecipFormsReadyForFiling.Rows.Count)
+        _list.btnNew.PerformClick()
+        ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
+        Assert.Equal({"Lovelace", "123-45-6788", "1,234.50", "99.00", "03/15/2022", "123-45-6788", "Charles Babbage", "5 Analytical Way", "London", "Westminster", "SW1A 1AA", "LTC1"},
+                     {Panel.txtRecipientNameLast.Text, Panel.txtFederalNum.Text, Panel.txtAmtGrossBenefits.Text, Panel.txtAmtDeathBenefits.Text, Panel.DtpCertified.Text,
+                      Panel.txtInsuredTaxId.Text, Panel.txtInsuredName1.Text, Panel.txtInsuredAddress1.Text, Panel.txtInsuredCity.Text, Panel.txtInsuredProvince.Text,
+                      Panel.txtInsuredZip.Text, Panel.txtAccountNumber.Text})
+        Assert.Equal({True, False, True, False, True}, {Panel.chkIsPerDiem.Checked, Panel.chkIsReimbursed.Checked, Panel.chkIsChronically.Checked,
+                                                       Panel.chkIsTerminally.Checked, Panel.chkIsQualifiedContract.Checked})
+
+        ' The TINs are kept encrypted.
+        Dim payerTaxId As String = Query("SELECT TaxId FROM BusinessEntity ORDER BY Id").Rows(0)(0)
+        Assert.NotEqual("12-3456780", payerTaxId)
+        Assert.Equal("12-3456780", DataEncryption.Decrypt(payerTaxId))
+    End Sub
+
+    <Fact>
+    Public Sub SaveStopsOnWhatTheValidatorRefuses()
+        Assert.Equal({"Please correct the following: MessagePresenter"}, SaveReturn(grossBenefits:="1.234"))
+        Assert.Equal(0, _list.dgvRecipFormsReadyForFiling.Rows.Count)
+
+        Dim validator As New Validator1099Ltc
+        Dim vm As New IrsForm1099LtcVm(Nothing) With {.AmtGrossBenefits = "100", .AmtDeathBenefits = "", .InsuredTaxId = "123-45-6788",
+            .InsuredName1 = "Charles Babbage", .DateCertified = "03/15/2022"}
+        Assert.Empty(validator.Valid(vm))
+        vm.AmtGrossBenefits = ""
+        Assert.Equal({"AmtGrossBenefits"}, validator.Valid(vm).Keys)
+        vm.AmtDeathBenefits = "-5"
+        Assert.Equal({"AmtDeathBenefits"}, validator.Valid(vm).Keys)
+        vm.AmtDeathBenefits = "5"
+        vm.IsPerDiem = True
+        vm.IsReimbursed = True
+        vm.InsuredTaxId = "666-12-3456"
+        vm.InsuredName1 = " "
+        vm.DateCertified = "13/45/2022"
+        Assert.Equal({"IsPerDiem", "InsuredTaxId", "InsuredName1", "DateCertified"}, validator.Valid(vm).Keys)
+    End Sub
+
+    <Fact>
+    Public Sub InputHelpersFilterAndFormatWhatIsTyped()
+        ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
+        Dim typed = Function(box As TextBox, key As Char)
+                        Dim e As New KeyPressEventArgs(key)
+                        Dialogs.Raise(box, "OnKeyPress", e)
+                        Return Not e.Handled
+                    End Function
+        Assert.Equal({True, True, False, False}, {typed(Panel.txtAmtGrossBenefits, "5"c), typed(Panel.txtAmtGrossBenefits, "."c), typed(Panel.txtAmtGrossBenefits, "-"c), typed(Panel.txtAmtGrossBenefits, "a"c)})
+        Assert.Equal({True, False}, {typed(Panel.DtpCertified, "1"c), typed(Panel.DtpCertified, "/"c)})
+        Assert.Equal({True, True, False}, {typed(Panel.txtInsuredTaxId, "1"c), typed(Panel.txtInsuredTaxId, "-"c), typed(Panel.txtInsuredTaxId, "a"c)})
+        Assert.Equal({True, True, False}, {typed(Panel.txtInsuredZip, "A"c), typed(Panel.txtInsuredZip, " "c), typed(Panel.txtInsuredZip, "#"c)})
+
+        Panel.txtAmtGrossBenefits.Text = "1234567.5"
+        Dialogs.Raise(Panel.txtAmtGrossBenefits, "OnLeave", EventArgs.Empty)
+        Assert.Equal("1,234,567.50", Panel.txtAmtGrossBenefits.Text)
+        Panel.txtAccountNumber.Text = "ab-12 3"
+        Dialogs.Raise(Panel.txtAccountNumber, "OnLeave", EventArgs.Empty)
+        Assert.Equal("ab123", Panel.txtAccountNumber.Text)
+
+        ' Box 3 takes one of its two boxes.
+        Panel.chkIsReimbursed.Checked = True
+        Panel.chkIsPerDiem.Checked = True
+        Assert.False(Panel.chkIsReimbursed.Checked)
+
+        ' A formatted insured TIN is checked as it is left.
+        Using dialogs As New Dialogs
+            Panel.txtInsuredTaxId.Text = "123456788"
+            Dialogs.Raise(Panel.txtInsuredTaxId, "OnLeave", EventArgs.Empty)
+            Assert.Empty(dialogs.Seen)
+            Panel.txtInsuredTaxId.Text = "666123456"
+            Dialogs.Raise(Panel.txtInsuredTaxId, "OnLeave", EventArgs.Empty)
+            Assert.Equal("666-12-3456", Panel.txtInsuredTaxId.Text)
+            Assert.Single(dialogs.Seen)
+            Assert.StartsWith("Error: Please enter a valid TIN.", dialogs.Seen(0))
+        End Using
+        Assert.Equal({True, False, False, False, False, False}, {"123-45-6788", "666-12-3456", "000-12-3456", "123-00-4567", "123-45-6789", "111-11-1111"}.
+                     Select(Function(tin) ValidationTaxId.IsValidTaxId(tin, True, False)))
+    End Sub
+
+    <Fact>
+    Public Sub CorrectedVoidAndDeleteWorkOnASavedReturn()
+        SaveReturn()
+        ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
+
+        ' Corrected clears the tax fields; unchecked, the saved ones come back.
+        Dialogs.Raise(Panel.chkIsCorrected, "OnClick", EventArgs.Empty)
+        Assert.Equal({"", "", "LTC1"}, {Panel.txtAmtGrossBenefits.Text, Panel.txtInsuredName1.Text, Panel.txtAccountNumber.Text})
+        Dialogs.Raise(Panel.chkIsCorrected, "OnClick", EventArgs.Empty)
+        Assert.Equal({"1,234.50", "Charles Babbage"}, {Panel.txtAmtGrossBenefits.Text, Panel.txtInsuredName1.Text})
+
+        ' A printed return offers a correction instead.
+        DbUtils.ExecuteSqLiteDataset(StartTests.Connection, "UPDATE IrsFormData1099Ltc SET IsPrinted = 1;")
+        Using dialogs As New Dialogs With {.Answer = Sub(d) If d.Text = "1099-LTC" Then Dialogs.Press(d, "Correct Form")}
+            Panel.chkIsVoid.Checked = True
+            Assert.Equal({"1099-LTC: Form", "Correct Form: CorrectMessage"}, dialogs.Seen)
+        End Using
+        Assert.True(Panel.chkIsCorrected.Checked)
+        Assert.False(Panel.chkIsVoid.Checked)
+        Assert.Equal(1, _list.dgvRecipFormsReadyForFiling.Rows.Count)
+
+        ' A corrected return can't be voided.
+        Using dialogs As New Dialogs
+            Panel.chkIsVoid.Checked = True
+            Assert.Equal({"1099-LTC: " & BaseIrsFormVm.VoidCorrectedForm}, dialogs.Seen)
+        End Using
+
+        ' Unprinted, it is deleted after the question; Delete removes the other.
+        DbUtils.ExecuteSqLiteDataset(StartTests.Connection, "UPDATE IrsFormData1099Ltc SET IsPrinted = 0;")
+        ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
+        Using dialogs As New Dialogs With {.Answer = Sub(d) If d.Text = "1099-LTC" Then Dialogs.Press(d, "Delete Form")}
+            Panel.chkIsVoid.Checked = True
+        End Using
+        Assert.Equal(0, _list.dgvRecipFormsReadyForFiling.Rows.Count)
+        Assert.True(_list.IsDeleted)
+        SaveReturn()
+        ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
+        _list.btnDelete.PerformClick()
+        Assert.Equal(0, _list.dgvRecipFormsReadyForFiling.Rows.Count)
+        Assert.Equal(2, _list.dgvRecipFormsNotReadyForFiling.Rows.Count)
+    End Sub
+End Class
