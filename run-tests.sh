@@ -9,7 +9,7 @@ runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tool
 results=$(mktemp -d)
 status=0
 for dll in tests/*/bin/Release/net48/*.Tests.dll; do
-  (cd "$(dirname "$dll")" && mono "$runner" "$(basename "$dll")" -xml "$results/$(basename "$dll").xml") || status=1
+  (cd "$(dirname "$dll")" && mono "$runner" "$(basename "$dll")" -noshadow -xml "$results/$(basename "$dll").xml") || status=1
 done
 sum() { grep -ho "<assembly [^>]*" "$results"/*.xml 2>/dev/null | grep -o " $1=\"[0-9]*\"" | grep -o "[0-9]*" | awk '{s+=$1} END {print s+0}'; }
 passed=$(sum passed); failed=$(( $(sum failed) + $(sum errors) ))

@@ -12,6 +12,7 @@ Public Class DataList
     Public SelectedFiler As FilerVm
     Public IsDeleted As Boolean
     Friend WithEvents IrsForm1099LtcUc1 As IrsForm1099LtcUc
+    Friend WithEvents IrsForm1099Quc1 As IrsForm1099Quc
     Private ReadOnly _mdiHostVm As MdiHostVm
     ''' <summary>
     ''' The panel shown; the panels share the names of their members, not a type.
@@ -26,6 +27,9 @@ Public Class DataList
             Case IrsFormTypeEnum.F1099Ltc
                 IrsForm1099LtcUc1 = New IrsForm1099LtcUc With {.CurrentMdiHostVm = mdiHostVm}
                 _panel = IrsForm1099LtcUc1
+            Case IrsFormTypeEnum.F1099Q
+                IrsForm1099Quc1 = New IrsForm1099Quc With {.CurrentMdiHostVm = mdiHostVm}
+                _panel = IrsForm1099Quc1
         End Select
         _panel.Enabled = False
         pnlForm.Controls.Add(_panel)

@@ -218,9 +218,9 @@ Partial Public Class IrsForm1099Quc
 
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
         Dim applicationFolder As String = My.Application.Info.DirectoryPath
-        ' Opens the instructions file with its associated program. The path is the application
-        ' folder, then Vm.StrFolder, then the file name.
-        System.Diagnostics.Process.Start(applicationFolder + "\" + Vm.StrFolder + "\" + Vm.F1099QInstruction)
+        ' Opens the instructions file with the desktop's program for it (xdg-open). The path is the
+        ' application folder, then Vm.StrFolder, then the file name.
+        System.Diagnostics.Process.Start("xdg-open", """" + System.IO.Path.Combine(applicationFolder, Vm.StrFolder, Vm.F1099QInstruction) + """")
         Me.Cursor = Cursors.Default
     End Sub
     Private Sub TextBox_TextChanged(sender As Object, e As EventArgs)

@@ -344,7 +344,7 @@ Partial Public Class IrsForm1099Quc
             ' Cancel.
             If Vm.IsPrinted1099Q(EnumUtil.GetEnumDescription(m.SelectedIrsForm)) = True.ToString Then
                 StringUtil.RetVar = MyMsg.XMsgBox(BaseIrsFormVm.VoidPrintedForm, EnumUtil.GetEnumDescription(m.SelectedIrsForm),
-                        MyMsg.FlagType.MF_NORETURN And MyMsg.FlagType.MF_NOREGISTRY And MyMsg.FlagType.MF_NOLOCATION,
+                        MyMsg.FlagType.MF_NORETURN Or MyMsg.FlagType.MF_NOREGISTRY Or MyMsg.FlagType.MF_NOLOCATION,
                         MyMsg.DefaultButton.DefaultButton3, 0, 0, "Correct Form", "Delete Form", "Cancel", Nothing, 0)
                 ' In this three-button box, No stands for Delete Form and Yes for Correct Form.
                 ' Any other result, including Cancel, falls to the last branch and leaves the form
@@ -368,13 +368,14 @@ Partial Public Class IrsForm1099Quc
                 End If
             Else
                 StringUtil.RetVar = MyMsg.XMsgBox(BaseIrsFormVm.VoidRegularForm, EnumUtil.GetEnumDescription(m.SelectedIrsForm),
-                        MyMsg.FlagType.MF_NORETURN And MyMsg.FlagType.MF_NOREGISTRY And MyMsg.FlagType.MF_NOLOCATION,
+                        MyMsg.FlagType.MF_NORETURN Or MyMsg.FlagType.MF_NOREGISTRY Or MyMsg.FlagType.MF_NOLOCATION,
                         MyMsg.DefaultButton.DefaultButton2, 0, 0, "Cancel", "Delete Form", Nothing, Nothing, 0)
                 ' Here the buttons are Cancel and Delete Form, and only No (Delete Form) deletes.
                 ' Any other result unchecks Void.
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     CanDelete = True
                     Delete()
+                    m.IsDeleted = True
                 Else
                     chkIsVoid.CheckState = CheckState.Unchecked
                     CanDelete = False

@@ -32,4 +32,6 @@ Partial Public Class IrsForm1099Quc
     Private _readyFillNum As Integer
     Private _fillNum As Integer
     Private _payerId As Integer
+    Private _dataListRaiseCollectData As Boolean
+    Private _dataListRaiseCollectDataReadyForFiling As Boolean
 End Class

@@ -29,6 +29,7 @@ Partial Class MdiHost
         Me.mnuEfileSettings = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnuForms = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Ltc = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu1099Q = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -78,7 +79,7 @@ Partial Class MdiHost
         '
         'mnuForms
         '
-        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc})
+        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q})
         Me.mnuForms.Name = "mnuForms"
         Me.mnuForms.Text = "Forms"
         '
@@ -87,6 +88,12 @@ Partial Class MdiHost
         Me.mnu1099Ltc.Name = "mnu1099Ltc"
         Me.mnu1099Ltc.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Ltc
         Me.mnu1099Ltc.Text = "1099-LTC"
+        '
+        'mnu1099Q
+        '
+        Me.mnu1099Q.Name = "mnu1099Q"
+        Me.mnu1099Q.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Q
+        Me.mnu1099Q.Text = "1099-Q"
         '
         'MdiHost
         '
@@ -116,4 +123,5 @@ Partial Class MdiHost
     Friend WithEvents mnuEfileSettings As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnuForms As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Ltc As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1099Q As System.Windows.Forms.ToolStripMenuItem
 End Class

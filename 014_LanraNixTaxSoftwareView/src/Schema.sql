@@ -108,6 +108,28 @@ CREATE TABLE Recipient (
     ControlId         VARCHAR (20) COLLATE NOCASE);
 
 -- The returns of the data-entry panels: one row a return, ClientId its id (TransId).
+CREATE TABLE IrsFormData1099Q (
+    Id                   INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
+    RecipientId          INTEGER         NOT NULL REFERENCES Recipient (Id),
+    ClientId             VARCHAR (32)    NOT NULL COLLATE NOCASE,
+    AccountNumber        VARCHAR (20)    COLLATE NOCASE,
+    IsVoid               BOOLEAN         NOT NULL DEFAULT 0,
+    IsCorrected          BOOLEAN         NOT NULL DEFAULT 0,
+    IsPrinted            BOOLEAN         NOT NULL DEFAULT 0,
+    TaxYear              INT             NOT NULL,
+    IsEFile              BOOLEAN         NOT NULL DEFAULT 0,
+    IsFinished           BOOLEAN         NOT NULL DEFAULT 0,
+    DistributionCode     VARCHAR (2)     COLLATE NOCASE,
+    IsTrustee            BOOLEAN         NOT NULL DEFAULT 0,
+    IsPrivate            BOOLEAN         NOT NULL DEFAULT 0,
+    IsState              BOOLEAN         NOT NULL DEFAULT 0,
+    IsCoverdell          BOOLEAN         NOT NULL DEFAULT 0,
+    IsBeneficiary        BOOLEAN         NOT NULL DEFAULT 0,
+    AmtGrossDistribution DECIMAL (13, 2),
+    AmtEarnings          DECIMAL (13, 2),
+    AmtBasis             DECIMAL (13, 2),
+    AmtFair              DECIMAL (13, 2));
+
 CREATE TABLE IrsFormData1099Ltc (
     Id                  INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
     RecipientId         INTEGER         NOT NULL REFERENCES Recipient (Id),

@@ -4,65 +4,20 @@ Imports LanraNix.Utilities
 Imports Xunit
 
 ''' <summary>
-''' The 1099-LTC panel on its window, opened from the main window's menu on a new database: the
-''' payer and two recipients are entered through the payer and recipient dialog.
+''' The 1099-LTC panel on its window (FormWindow).
 ''' </summary>
 Public Class IrsForm1099LtcTests
-    Implements IDisposable
+    Inherits FormWindow
 
-    Private ReadOnly _list As DataList
-
-    Private ReadOnly Property MainWindow As MdiHost
-        Get
-            Return LanraNix.TaxSoftware.View.My.MyProject.Forms.MdiHost
-        End Get
-    End Property
+    Sub New()
+        MyBase.New(Function(host) host.mnu1099Ltc)
+    End Sub
 
     Private ReadOnly Property Panel As IrsForm1099LtcUc
         Get
             Return _list.IrsForm1099LtcUc1
         End Get
     End Property
-
-    Sub New()
-        StartTests.NewDataFolder()
-        Program.OpenDatabase()
-        MainWindow.Show()
-        Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, "Northwind Traders", "12-3456780")}
-            MainWindow.mnu1099Ltc.PerformClick()
-        End Using
-        _list = MainWindow.MdiChildren.OfType(Of DataList)().Single()
-        For Each recipient In {("Lovelace", "123-45-6788"), ("Hopper", "234-56-7899")}
-            Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, recipient.Item1, recipient.Item2)}
-                _list.btnNew.PerformClick()
-                Dialogs.Raise(Panel.txtRecipientNameLast, "OnClick", EventArgs.Empty)
-            End Using
-        Next
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        MainWindow.Close()
-    End Sub
-
-    ''' <summary>
-    ''' Fills the payer or recipient dialog and saves.
-    ''' </summary>
-    Private Shared Sub Fill(dialog As Form, name As String, taxId As String)
-        Dim filer As Filer = TryCast(dialog, Filer)
-        If filer Is Nothing Then Return
-        filer.txtName1.Text = name
-        filer.txtLast.Text = name
-        filer.txtTaxId.Text = taxId
-        filer.txtAddress1.Text = "1 Main St"
-        filer.txtCity.Text = "Springfield"
-        filer.txtState.Text = "IL"
-        filer.txtPostal.Text = "62701"
-        Dialogs.Press(filer, "Save")
-    End Sub
-
-    Private Shared Sub ClickRow(grid As DataGridView, row As Integer)
-        Dialogs.Raise(grid, "OnCellClick", New DataGridViewCellEventArgs(1, row))
-    End Sub
 
     ''' <summary>
     ''' Enters a return for the first recipient without one and saves it; returns what the save
@@ -83,14 +38,7 @@ Public Class IrsForm1099LtcTests
         Panel.txtInsuredProvince.Text = "Westminster"
         Panel.txtInsuredZip.Text = "SW1A 1AA"
         Panel.txtAccountNumber.Text = "LTC1"
-        Using dialogs As New Dialogs
-            _list.btnSave.PerformClick()
-            Return dialogs.Seen
-        End Using
-    End Function
-
-    Private Function Query(sql As String) As DataTable
-        Return DbUtils.ExecuteSqLiteDataset(StartTests.Connection, sql).Tables(0)
+        Return Save()
     End Function
 
     <Fact>
@@ -191,7 +139,7 @@ Public Class IrsForm1099LtcTests
         Assert.Equal({"1,234.50", "Charles Babbage"}, {Panel.txtAmtGrossBenefits.Text, Panel.txtInsuredName1.Text})
 
         ' A printed return offers a correction instead.
-        DbUtils.ExecuteSqLiteDataset(StartTests.Connection, "UPDATE IrsFormData1099Ltc SET IsPrinted = 1;")
+        Execute("UPDATE IrsFormData1099Ltc SET IsPrinted = 1;")
         Using dialogs As New Dialogs With {.Answer = Sub(d) If d.Text = "1099-LTC" Then Dialogs.Press(d, "Correct Form")}
             Panel.chkIsVoid.Checked = True
             Assert.Equal({"1099-LTC: Form", "Correct Form: CorrectMessage"}, dialogs.Seen)
@@ -207,7 +155,7 @@ Public Class IrsForm1099LtcTests
         End Using
 
         ' Unprinted, it is deleted after the question; Delete removes the other.
-        DbUtils.ExecuteSqLiteDataset(StartTests.Connection, "UPDATE IrsFormData1099Ltc SET IsPrinted = 0;")
+        Execute("UPDATE IrsFormData1099Ltc SET IsPrinted = 0;")
         ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
         Using dialogs As New Dialogs With {.Answer = Sub(d) If d.Text = "1099-LTC" Then Dialogs.Press(d, "Delete Form")}
             Panel.chkIsVoid.Checked = True

@@ -6,5 +6,6 @@ Namespace Global.LanraNix.TaxSoftware.Enums
     ''' </summary>
     Public Enum IrsFormTypeEnum
         <Description("1099-LTC")> F1099Ltc
+        <Description("1099-Q")> F1099Q
     End Enum
 End Namespace
