@@ -52,15 +52,17 @@ Public Class IrsForm1099QTests
 
         ' Its instructions open in the desktop's viewer.
         Dialogs.Raise(Panel.lblInstruction, "OnClick", EventArgs.Empty)
-        Dim viewer As Integer = 0
+        Dim opened As Integer() = {}
         For wait As Integer = 1 To 50
-            viewer = Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(pid) pid.All(AddressOf Char.IsDigit)).
-                Select(AddressOf Integer.Parse).FirstOrDefault(Function(pid) CommandLine(pid).Contains("i1099q.pdf") AndAlso Not CommandLine(pid).Contains("xdg-open"))
-            If viewer <> 0 Then Exit For
+            opened = Directory.GetDirectories("/proc").Select(Function(d) Path.GetFileName(d)).Where(Function(pid) pid.All(AddressOf Char.IsDigit)).
+                Select(AddressOf Integer.Parse).Where(Function(pid) CommandLine(pid).Contains("i1099q.pdf")).ToArray()
+            If opened.Any(Function(pid) Not CommandLine(pid).Contains("xdg-open")) Then Exit For
             Threading.Thread.Sleep(100)
         Next
-        Assert.NotEqual(0, viewer)
-        Process.GetProcessById(viewer).Kill()
+        Assert.Contains(opened, Function(pid) Not CommandLine(pid).Contains("xdg-open"))
+        For Each pid As Integer In opened
+            Process.GetProcessById(pid).Kill()
+        Next
     End Sub
 
     Private Shared Function CommandLine(pid As Integer) As String
