@@ -13,6 +13,7 @@ Public Class DataList
     Public IsDeleted As Boolean
     Friend WithEvents IrsForm1099LtcUc1 As IrsForm1099LtcUc
     Friend WithEvents IrsForm1099Quc1 As IrsForm1099Quc
+    Friend WithEvents IrsForm1099OidUc1 As IrsForm1099OidUc
     Private ReadOnly _mdiHostVm As MdiHostVm
     ''' <summary>
     ''' The panel shown; the panels share the names of their members, not a type.
@@ -30,6 +31,9 @@ Public Class DataList
             Case IrsFormTypeEnum.F1099Q
                 IrsForm1099Quc1 = New IrsForm1099Quc With {.CurrentMdiHostVm = mdiHostVm}
                 _panel = IrsForm1099Quc1
+            Case IrsFormTypeEnum.F1099Oid
+                IrsForm1099OidUc1 = New IrsForm1099OidUc With {.CurrentMdiHostVm = mdiHostVm}
+                _panel = IrsForm1099OidUc1
         End Select
         _panel.Enabled = False
         pnlForm.Controls.Add(_panel)

@@ -28,6 +28,8 @@ Partial Class Filer
         Me.txtContact = New System.Windows.Forms.TextBox()
         Me.lblOfficeCode = New System.Windows.Forms.Label()
         Me.txtOfficeCode = New System.Windows.Forms.TextBox()
+        Me.lblStateId = New System.Windows.Forms.Label()
+        Me.txtStateId = New System.Windows.Forms.TextBox()
         Me.lblKindOfPayer = New System.Windows.Forms.Label()
         Me.cboKindOfPayer = New System.Windows.Forms.ComboBox()
         Me.lblKindOfEmployer = New System.Windows.Forms.Label()
@@ -68,7 +70,7 @@ Partial Class Filer
         'grpPayer
         '
         Me.grpPayer.Location = New System.Drawing.Point(12, 8)
-        Me.grpPayer.Size = New System.Drawing.Size(436, 186)
+        Me.grpPayer.Size = New System.Drawing.Size(436, 212)
         Me.grpPayer.Text = "Payer"
         Me.grpPayer.TabIndex = 0
         Me.grpPayer.Name = "grpPayer"
@@ -76,6 +78,8 @@ Partial Class Filer
         Me.grpPayer.Controls.Add(Me.lblKindOfEmployer)
         Me.grpPayer.Controls.Add(Me.cboKindOfPayer)
         Me.grpPayer.Controls.Add(Me.lblKindOfPayer)
+        Me.grpPayer.Controls.Add(Me.txtStateId)
+        Me.grpPayer.Controls.Add(Me.lblStateId)
         Me.grpPayer.Controls.Add(Me.txtOfficeCode)
         Me.grpPayer.Controls.Add(Me.lblOfficeCode)
         Me.grpPayer.Controls.Add(Me.txtContact)
@@ -149,42 +153,58 @@ Partial Class Filer
         Me.txtOfficeCode.MaxLength = 10
         Me.txtOfficeCode.Name = "txtOfficeCode"
         '
+        'lblStateId
+        '
+        Me.lblStateId.Location = New System.Drawing.Point(10, 129)
+        Me.lblStateId.Size = New System.Drawing.Size(124, 16)
+        Me.lblStateId.Text = "State ID no."
+        Me.lblStateId.TabIndex = 8
+        Me.lblStateId.Name = "lblStateId"
+        '
+        'txtStateId
+        '
+        Me.txtStateId.Location = New System.Drawing.Point(136, 126)
+        Me.txtStateId.Size = New System.Drawing.Size(286, 20)
+        Me.txtStateId.TabIndex = 9
+        Me.txtStateId.MaxLength = 20
+        Me.txtStateId.Name = "txtStateId"
+        '
         'lblKindOfPayer
         '
-        Me.lblKindOfPayer.Location = New System.Drawing.Point(10, 129)
+        Me.lblKindOfPayer.Location = New System.Drawing.Point(10, 155)
         Me.lblKindOfPayer.Size = New System.Drawing.Size(124, 16)
         Me.lblKindOfPayer.Text = "Kind of payer"
-        Me.lblKindOfPayer.TabIndex = 8
+        Me.lblKindOfPayer.TabIndex = 10
         Me.lblKindOfPayer.Name = "lblKindOfPayer"
         '
         'cboKindOfPayer
         '
-        Me.cboKindOfPayer.Location = New System.Drawing.Point(136, 126)
+        Me.cboKindOfPayer.Location = New System.Drawing.Point(136, 152)
         Me.cboKindOfPayer.Size = New System.Drawing.Size(286, 20)
-        Me.cboKindOfPayer.TabIndex = 9
+        Me.cboKindOfPayer.TabIndex = 11
         Me.cboKindOfPayer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboKindOfPayer.Name = "cboKindOfPayer"
         '
         'lblKindOfEmployer
         '
-        Me.lblKindOfEmployer.Location = New System.Drawing.Point(10, 155)
+        Me.lblKindOfEmployer.Location = New System.Drawing.Point(10, 181)
         Me.lblKindOfEmployer.Size = New System.Drawing.Size(124, 16)
         Me.lblKindOfEmployer.Text = "Kind of employer"
-        Me.lblKindOfEmployer.TabIndex = 10
+        Me.lblKindOfEmployer.TabIndex = 12
         Me.lblKindOfEmployer.Name = "lblKindOfEmployer"
         '
         'cboKindOfEmployer
         '
-        Me.cboKindOfEmployer.Location = New System.Drawing.Point(136, 152)
+        Me.cboKindOfEmployer.Location = New System.Drawing.Point(136, 178)
         Me.cboKindOfEmployer.Size = New System.Drawing.Size(286, 20)
-        Me.cboKindOfEmployer.TabIndex = 11
+        Me.cboKindOfEmployer.TabIndex = 13
         Me.cboKindOfEmployer.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cboKindOfEmployer.Name = "cboKindOfEmployer"
         '
         'grpRecipient
         '
         Me.grpRecipient.Location = New System.Drawing.Point(12, 8)
-        Me.grpRecipient.Size = New System.Drawing.Size(436, 186)
+        Me.grpRecipient.Size = New System.Drawing.Size(436, 212)
         Me.grpRecipient.Text = "Recipient"
         Me.grpRecipient.TabIndex = 1
         Me.grpRecipient.Name = "grpRecipient"
@@ -204,14 +224,14 @@ Partial Class Filer
         Me.lblFirst.Location = New System.Drawing.Point(10, 25)
         Me.lblFirst.Size = New System.Drawing.Size(124, 16)
         Me.lblFirst.Text = "First name"
-        Me.lblFirst.TabIndex = 12
+        Me.lblFirst.TabIndex = 14
         Me.lblFirst.Name = "lblFirst"
         '
         'txtFirst
         '
         Me.txtFirst.Location = New System.Drawing.Point(136, 22)
         Me.txtFirst.Size = New System.Drawing.Size(286, 20)
-        Me.txtFirst.TabIndex = 13
+        Me.txtFirst.TabIndex = 15
         Me.txtFirst.MaxLength = 20
         Me.txtFirst.Name = "txtFirst"
         '
@@ -220,14 +240,14 @@ Partial Class Filer
         Me.lblMiddle.Location = New System.Drawing.Point(10, 51)
         Me.lblMiddle.Size = New System.Drawing.Size(124, 16)
         Me.lblMiddle.Text = "Middle initial"
-        Me.lblMiddle.TabIndex = 14
+        Me.lblMiddle.TabIndex = 16
         Me.lblMiddle.Name = "lblMiddle"
         '
         'txtMiddle
         '
         Me.txtMiddle.Location = New System.Drawing.Point(136, 48)
         Me.txtMiddle.Size = New System.Drawing.Size(286, 20)
-        Me.txtMiddle.TabIndex = 15
+        Me.txtMiddle.TabIndex = 17
         Me.txtMiddle.MaxLength = 1
         Me.txtMiddle.Name = "txtMiddle"
         '
@@ -236,14 +256,14 @@ Partial Class Filer
         Me.lblLast.Location = New System.Drawing.Point(10, 77)
         Me.lblLast.Size = New System.Drawing.Size(124, 16)
         Me.lblLast.Text = "Last name"
-        Me.lblLast.TabIndex = 16
+        Me.lblLast.TabIndex = 18
         Me.lblLast.Name = "lblLast"
         '
         'txtLast
         '
         Me.txtLast.Location = New System.Drawing.Point(136, 74)
         Me.txtLast.Size = New System.Drawing.Size(286, 20)
-        Me.txtLast.TabIndex = 17
+        Me.txtLast.TabIndex = 19
         Me.txtLast.MaxLength = 30
         Me.txtLast.Name = "txtLast"
         '
@@ -252,14 +272,14 @@ Partial Class Filer
         Me.lblSuffix.Location = New System.Drawing.Point(10, 103)
         Me.lblSuffix.Size = New System.Drawing.Size(124, 16)
         Me.lblSuffix.Text = "Suffix"
-        Me.lblSuffix.TabIndex = 18
+        Me.lblSuffix.TabIndex = 20
         Me.lblSuffix.Name = "lblSuffix"
         '
         'txtSuffix
         '
         Me.txtSuffix.Location = New System.Drawing.Point(136, 100)
         Me.txtSuffix.Size = New System.Drawing.Size(286, 20)
-        Me.txtSuffix.TabIndex = 19
+        Me.txtSuffix.TabIndex = 21
         Me.txtSuffix.MaxLength = 4
         Me.txtSuffix.Name = "txtSuffix"
         '
@@ -268,167 +288,167 @@ Partial Class Filer
         Me.lblCompany.Location = New System.Drawing.Point(10, 129)
         Me.lblCompany.Size = New System.Drawing.Size(124, 16)
         Me.lblCompany.Text = "Company name"
-        Me.lblCompany.TabIndex = 20
+        Me.lblCompany.TabIndex = 22
         Me.lblCompany.Name = "lblCompany"
         '
         'txtCompany
         '
         Me.txtCompany.Location = New System.Drawing.Point(136, 126)
         Me.txtCompany.Size = New System.Drawing.Size(286, 20)
-        Me.txtCompany.TabIndex = 21
+        Me.txtCompany.TabIndex = 23
         Me.txtCompany.MaxLength = 50
         Me.txtCompany.Name = "txtCompany"
         '
         'lblTaxId
         '
-        Me.lblTaxId.Location = New System.Drawing.Point(22, 207)
+        Me.lblTaxId.Location = New System.Drawing.Point(22, 233)
         Me.lblTaxId.Size = New System.Drawing.Size(124, 16)
         Me.lblTaxId.Text = "TIN"
-        Me.lblTaxId.TabIndex = 22
+        Me.lblTaxId.TabIndex = 24
         Me.lblTaxId.Name = "lblTaxId"
         '
         'txtTaxId
         '
-        Me.txtTaxId.Location = New System.Drawing.Point(148, 204)
+        Me.txtTaxId.Location = New System.Drawing.Point(148, 230)
         Me.txtTaxId.Size = New System.Drawing.Size(286, 20)
-        Me.txtTaxId.TabIndex = 23
+        Me.txtTaxId.TabIndex = 25
         Me.txtTaxId.MaxLength = 11
         Me.txtTaxId.Name = "txtTaxId"
         '
         'lblAddress1
         '
-        Me.lblAddress1.Location = New System.Drawing.Point(22, 233)
+        Me.lblAddress1.Location = New System.Drawing.Point(22, 259)
         Me.lblAddress1.Size = New System.Drawing.Size(124, 16)
         Me.lblAddress1.Text = "Street address"
-        Me.lblAddress1.TabIndex = 24
+        Me.lblAddress1.TabIndex = 26
         Me.lblAddress1.Name = "lblAddress1"
         '
         'txtAddress1
         '
-        Me.txtAddress1.Location = New System.Drawing.Point(148, 230)
+        Me.txtAddress1.Location = New System.Drawing.Point(148, 256)
         Me.txtAddress1.Size = New System.Drawing.Size(286, 20)
-        Me.txtAddress1.TabIndex = 25
+        Me.txtAddress1.TabIndex = 27
         Me.txtAddress1.MaxLength = 40
         Me.txtAddress1.Name = "txtAddress1"
         '
         'lblAddress2
         '
-        Me.lblAddress2.Location = New System.Drawing.Point(22, 259)
+        Me.lblAddress2.Location = New System.Drawing.Point(22, 285)
         Me.lblAddress2.Size = New System.Drawing.Size(124, 16)
         Me.lblAddress2.Text = "Address line 2"
-        Me.lblAddress2.TabIndex = 26
+        Me.lblAddress2.TabIndex = 28
         Me.lblAddress2.Name = "lblAddress2"
         '
         'txtAddress2
         '
-        Me.txtAddress2.Location = New System.Drawing.Point(148, 256)
+        Me.txtAddress2.Location = New System.Drawing.Point(148, 282)
         Me.txtAddress2.Size = New System.Drawing.Size(286, 20)
-        Me.txtAddress2.TabIndex = 27
+        Me.txtAddress2.TabIndex = 29
         Me.txtAddress2.MaxLength = 40
         Me.txtAddress2.Name = "txtAddress2"
         '
         'lblCity
         '
-        Me.lblCity.Location = New System.Drawing.Point(22, 285)
+        Me.lblCity.Location = New System.Drawing.Point(22, 311)
         Me.lblCity.Size = New System.Drawing.Size(124, 16)
         Me.lblCity.Text = "City or town"
-        Me.lblCity.TabIndex = 28
+        Me.lblCity.TabIndex = 30
         Me.lblCity.Name = "lblCity"
         '
         'txtCity
         '
-        Me.txtCity.Location = New System.Drawing.Point(148, 282)
+        Me.txtCity.Location = New System.Drawing.Point(148, 308)
         Me.txtCity.Size = New System.Drawing.Size(286, 20)
-        Me.txtCity.TabIndex = 29
+        Me.txtCity.TabIndex = 31
         Me.txtCity.MaxLength = 40
         Me.txtCity.Name = "txtCity"
         '
         'lblState
         '
-        Me.lblState.Location = New System.Drawing.Point(22, 311)
+        Me.lblState.Location = New System.Drawing.Point(22, 337)
         Me.lblState.Size = New System.Drawing.Size(124, 16)
         Me.lblState.Text = "State or province"
-        Me.lblState.TabIndex = 30
+        Me.lblState.TabIndex = 32
         Me.lblState.Name = "lblState"
         '
         'txtState
         '
-        Me.txtState.Location = New System.Drawing.Point(148, 308)
+        Me.txtState.Location = New System.Drawing.Point(148, 334)
         Me.txtState.Size = New System.Drawing.Size(286, 20)
-        Me.txtState.TabIndex = 31
+        Me.txtState.TabIndex = 33
         Me.txtState.MaxLength = 30
         Me.txtState.Name = "txtState"
         '
         'lblCountry
         '
-        Me.lblCountry.Location = New System.Drawing.Point(22, 337)
+        Me.lblCountry.Location = New System.Drawing.Point(22, 363)
         Me.lblCountry.Size = New System.Drawing.Size(124, 16)
         Me.lblCountry.Text = "Country code"
-        Me.lblCountry.TabIndex = 32
+        Me.lblCountry.TabIndex = 34
         Me.lblCountry.Name = "lblCountry"
         '
         'txtCountry
         '
-        Me.txtCountry.Location = New System.Drawing.Point(148, 334)
+        Me.txtCountry.Location = New System.Drawing.Point(148, 360)
         Me.txtCountry.Size = New System.Drawing.Size(286, 20)
-        Me.txtCountry.TabIndex = 33
+        Me.txtCountry.TabIndex = 35
         Me.txtCountry.MaxLength = 2
         Me.txtCountry.Name = "txtCountry"
         '
         'lblPostal
         '
-        Me.lblPostal.Location = New System.Drawing.Point(22, 363)
+        Me.lblPostal.Location = New System.Drawing.Point(22, 389)
         Me.lblPostal.Size = New System.Drawing.Size(124, 16)
         Me.lblPostal.Text = "ZIP or postal code"
-        Me.lblPostal.TabIndex = 34
+        Me.lblPostal.TabIndex = 36
         Me.lblPostal.Name = "lblPostal"
         '
         'txtPostal
         '
-        Me.txtPostal.Location = New System.Drawing.Point(148, 360)
+        Me.txtPostal.Location = New System.Drawing.Point(148, 386)
         Me.txtPostal.Size = New System.Drawing.Size(286, 20)
-        Me.txtPostal.TabIndex = 35
+        Me.txtPostal.TabIndex = 37
         Me.txtPostal.MaxLength = 15
         Me.txtPostal.Name = "txtPostal"
         '
         'lblPhone
         '
-        Me.lblPhone.Location = New System.Drawing.Point(22, 389)
+        Me.lblPhone.Location = New System.Drawing.Point(22, 415)
         Me.lblPhone.Size = New System.Drawing.Size(124, 16)
         Me.lblPhone.Text = "Phone"
-        Me.lblPhone.TabIndex = 36
+        Me.lblPhone.TabIndex = 38
         Me.lblPhone.Name = "lblPhone"
         '
         'txtPhone
         '
-        Me.txtPhone.Location = New System.Drawing.Point(148, 386)
+        Me.txtPhone.Location = New System.Drawing.Point(148, 412)
         Me.txtPhone.Size = New System.Drawing.Size(286, 20)
-        Me.txtPhone.TabIndex = 37
+        Me.txtPhone.TabIndex = 39
         Me.txtPhone.MaxLength = 15
         Me.txtPhone.Name = "txtPhone"
         '
         'btnOk
         '
-        Me.btnOk.Location = New System.Drawing.Point(292, 420)
+        Me.btnOk.Location = New System.Drawing.Point(292, 446)
         Me.btnOk.Size = New System.Drawing.Size(75, 27)
         Me.btnOk.Text = "Save"
-        Me.btnOk.TabIndex = 38
+        Me.btnOk.TabIndex = 40
         Me.btnOk.Name = "btnOk"
         '
         'btnCancel
         '
-        Me.btnCancel.Location = New System.Drawing.Point(373, 420)
+        Me.btnCancel.Location = New System.Drawing.Point(373, 446)
         Me.btnCancel.Size = New System.Drawing.Size(75, 27)
         Me.btnCancel.Text = "Cancel"
         Me.btnCancel.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.btnCancel.TabIndex = 39
+        Me.btnCancel.TabIndex = 41
         Me.btnCancel.Name = "btnCancel"
         '
         'Filer
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(460, 459)
+        Me.ClientSize = New System.Drawing.Size(460, 485)
         Me.AcceptButton = Me.btnOk
         Me.CancelButton = Me.btnCancel
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -475,6 +495,8 @@ Partial Class Filer
     Friend WithEvents txtContact As System.Windows.Forms.TextBox
     Friend WithEvents lblOfficeCode As System.Windows.Forms.Label
     Friend WithEvents txtOfficeCode As System.Windows.Forms.TextBox
+    Friend WithEvents lblStateId As System.Windows.Forms.Label
+    Friend WithEvents txtStateId As System.Windows.Forms.TextBox
     Friend WithEvents lblKindOfPayer As System.Windows.Forms.Label
     Friend WithEvents cboKindOfPayer As System.Windows.Forms.ComboBox
     Friend WithEvents lblKindOfEmployer As System.Windows.Forms.Label

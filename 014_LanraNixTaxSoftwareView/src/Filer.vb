@@ -39,6 +39,7 @@ Public Class Filer
             txtName2.Text = _filerVm.EntityName2
             txtContact.Text = _filerVm.ContactPerson
             txtOfficeCode.Text = _filerVm.OfficeLocationCode
+            txtStateId.Text = _filerVm.StateId
             If cboKindOfPayer.DataSource IsNot Nothing AndAlso Not String.IsNullOrEmpty(_filerVm.KindOfPayer) Then cboKindOfPayer.SelectedValue = _filerVm.KindOfPayer
             If cboKindOfEmployer.DataSource IsNot Nothing AndAlso Not String.IsNullOrEmpty(_filerVm.KindOfEmployer) Then cboKindOfEmployer.SelectedValue = _filerVm.KindOfEmployer
             txtTaxId.Text = _filerVm.TaxId
@@ -86,6 +87,7 @@ Public Class Filer
             _filerVm.EntityName2 = txtName2.Text.Trim
             _filerVm.ContactPerson = txtContact.Text.Trim
             _filerVm.OfficeLocationCode = txtOfficeCode.Text.Trim
+            _filerVm.StateId = txtStateId.Text.Trim.ToUpper
             _filerVm.KindOfPayer = CStr(cboKindOfPayer.SelectedValue)
             _filerVm.KindOfEmployer = CStr(cboKindOfEmployer.SelectedValue)
             _filerVm.TaxId = txtTaxId.Text.Trim

@@ -59,9 +59,9 @@ Partial Public Class IrsForm1099OidUc
     End Sub
 
     Private Sub lbInstruction_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblInstruction.Click
-        ' Opens the instruction file with the shell's default handler for its type, using a path
-        ' relative to the application folder.
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F1099OidInstruction)
+        ' Opens the instruction file with the desktop's program for its type (xdg-open), using a
+        ' path relative to the application folder.
+        Process.Start("xdg-open", """" & System.IO.Path.Combine(My.Application.Info.DirectoryPath, Vm.StrFolder, Vm.F1099OidInstruction) & """")
         Cursor = Cursors.Default
         Exit Sub
     End Sub

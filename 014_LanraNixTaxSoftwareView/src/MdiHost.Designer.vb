@@ -30,6 +30,7 @@ Partial Class MdiHost
         Me.mnuForms = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Ltc = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Q = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu1099Oid = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -79,7 +80,7 @@ Partial Class MdiHost
         '
         'mnuForms
         '
-        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q})
+        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q, Me.mnu1099Oid})
         Me.mnuForms.Name = "mnuForms"
         Me.mnuForms.Text = "Forms"
         '
@@ -94,6 +95,12 @@ Partial Class MdiHost
         Me.mnu1099Q.Name = "mnu1099Q"
         Me.mnu1099Q.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Q
         Me.mnu1099Q.Text = "1099-Q"
+        '
+        'mnu1099Oid
+        '
+        Me.mnu1099Oid.Name = "mnu1099Oid"
+        Me.mnu1099Oid.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Oid
+        Me.mnu1099Oid.Text = "1099-OID"
         '
         'MdiHost
         '
@@ -124,4 +131,5 @@ Partial Class MdiHost
     Friend WithEvents mnuForms As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Ltc As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Q As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1099Oid As System.Windows.Forms.ToolStripMenuItem
 End Class

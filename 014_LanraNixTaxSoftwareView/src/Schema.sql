@@ -99,7 +99,8 @@ CREATE TABLE Filer (
     Id             INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
     FilerEntityId  INTEGER NOT NULL REFERENCES BusinessEntity (Id),
     KindOfPayer    VARCHAR (20) COLLATE NOCASE,
-    KindOfEmployer VARCHAR (20) COLLATE NOCASE);
+    KindOfEmployer VARCHAR (20) COLLATE NOCASE,
+    StateID        VARCHAR (20) COLLATE NOCASE);
 
 CREATE TABLE Recipient (
     Id                INTEGER PRIMARY KEY AUTOINCREMENT NOT NULL,
@@ -108,6 +109,38 @@ CREATE TABLE Recipient (
     ControlId         VARCHAR (20) COLLATE NOCASE);
 
 -- The returns of the data-entry panels: one row a return, ClientId its id (TransId).
+CREATE TABLE IrsFormData1099Oid (
+    Id                   INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
+    RecipientId          INTEGER         NOT NULL REFERENCES Recipient (Id),
+    ClientId             VARCHAR (32)    NOT NULL COLLATE NOCASE,
+    AccountNumber        VARCHAR (20)    COLLATE NOCASE,
+    IsVoid               BOOLEAN         NOT NULL DEFAULT 0,
+    IsCorrected          BOOLEAN         NOT NULL DEFAULT 0,
+    IsPrinted            BOOLEAN         NOT NULL DEFAULT 0,
+    TaxYear              INT             NOT NULL,
+    IsEFile              BOOLEAN         NOT NULL DEFAULT 0,
+    IsFinished           BOOLEAN         NOT NULL DEFAULT 0,
+    AmtOriginalIssue     DECIMAL (13, 2),
+    AmtPeriodicInterest  DECIMAL (13, 2),
+    AmtPenalty           DECIMAL (13, 2),
+    AmtFederalTax        DECIMAL (13, 2),
+    AmtMaketDiscount     DECIMAL (13, 2),
+    AmtAcquisition       DECIMAL (13, 2),
+    AmtUsTreasury        DECIMAL (13, 2),
+    AmtExpenses          DECIMAL (13, 2),
+    AmtBondPremium       DECIMAL (13, 2),
+    AmtExemptOid         DECIMAL (13, 2),
+    StateTaxWithheld1    DECIMAL (13, 2),
+    StateTaxWithheld2    DECIMAL (13, 2),
+    Description1         VARCHAR (39)    COLLATE NOCASE,
+    Description2         VARCHAR (39)    COLLATE NOCASE,
+    State1               VARCHAR (2)     COLLATE NOCASE,
+    State2               VARCHAR (2)     COLLATE NOCASE,
+    StateIdNo1           VARCHAR (20)    COLLATE NOCASE,
+    StateIdNo2           VARCHAR (20)    COLLATE NOCASE,
+    IsFatca              BOOLEAN         NOT NULL DEFAULT 0,
+    IsSecondTaxIdNoticed BOOLEAN         NOT NULL DEFAULT 0);
+
 CREATE TABLE IrsFormData1099Q (
     Id                   INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,
     RecipientId          INTEGER         NOT NULL REFERENCES Recipient (Id),

@@ -24,7 +24,7 @@ Public MustInherit Class FormWindow
             menuItem(MainWindow).PerformClick()
         End Using
         _list = MainWindow.MdiChildren.OfType(Of DataList)().Single()
-        Dim recipientBox As Control = CType(_list.pnlForm.Controls(0), Object).txtRecipientNameLast
+        Dim recipientBox As Control = CType(_list.pnlForm.Controls(0), Object).txtRecipientAddressCityStateZip
         For Each recipient In {("Lovelace", "123-45-6788"), ("Hopper", "234-56-7899")}
             Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, recipient.Item1, recipient.Item2)}
                 _list.btnNew.PerformClick()
@@ -50,6 +50,7 @@ Public MustInherit Class FormWindow
         filer.txtCity.Text = "Springfield"
         filer.txtState.Text = "IL"
         filer.txtPostal.Text = "62701"
+        filer.txtStateId.Text = "IL-1234567"
         Dialogs.Press(filer, "Save")
     End Sub
 

@@ -7,5 +7,6 @@ Namespace Global.LanraNix.TaxSoftware.Enums
     Public Enum IrsFormTypeEnum
         <Description("1099-LTC")> F1099Ltc
         <Description("1099-Q")> F1099Q
+        <Description("1099-OID")> F1099Oid
     End Enum
 End Namespace

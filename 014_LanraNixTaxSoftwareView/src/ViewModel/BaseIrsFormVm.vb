@@ -32,7 +32,7 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
         ''' </summary>
         Friend Const PayerSql As String = "SELECT be.TaxId, be.EntityName1, be.EntityName2, be.AddressStreetLine1, be.AddressStreetLine2, be.AddressCity,
             be.AddressStateOrProvince, be.AddressCountryCode, be.AddressPostalCode, be.Phone, be.CompContactName, be.CompOfficeCode,
-            f.Id AS filerId, f.KindOfPayer, f.KindOfEmployer
+            f.Id AS filerId, f.KindOfPayer, f.KindOfEmployer, f.StateID
             FROM Filer f JOIN BusinessEntity be ON be.Id = f.FilerEntityId WHERE f.Id = @filerId"
 
         ''' <summary>

@@ -14,6 +14,10 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
         Public EntityName2 As String
         Public ContactPerson As String
         Public OfficeLocationCode As String
+        ''' <summary>
+        ''' The payer's identification number of its state.
+        ''' </summary>
+        Public StateId As String
         Public KindOfPayer As String
         Public KindOfEmployer As String
         Public EntityAddress As New AddressInfo
@@ -34,6 +38,7 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
             EntityName2 = row("EntityName2").ToString
             ContactPerson = row("CompContactName").ToString
             OfficeLocationCode = row("CompOfficeCode").ToString
+            StateId = row("StateID").ToString
             KindOfPayer = row("KindOfPayer").ToString
             KindOfEmployer = row("KindOfEmployer").ToString
             EntityAddress = New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString, .AddressLine2 = row("AddressStreetLine2").ToString,
@@ -51,19 +56,19 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
                 {"@line1", EntityAddress.AddressLine1}, {"@line2", EntityAddress.AddressLine2}, {"@city", EntityAddress.City},
                 {"@state", EntityAddress.StateOrProvince}, {"@country", EntityAddress.CountryCode}, {"@postal", EntityAddress.PostalCode},
                 {"@phone", Phone.Number}, {"@contact", ContactPerson}, {"@office", OfficeLocationCode},
-                {"@kindOfPayer", KindOfPayer}, {"@kindOfEmployer", KindOfEmployer}}
+                {"@kindOfPayer", KindOfPayer}, {"@kindOfEmployer", KindOfEmployer}, {"@stateId", StateId}}
             If Id = 0 Then
                 Id = CInt(BaseIrsFormVm.Query("INSERT INTO BusinessEntity (TaxId, EntityName1, EntityName2, AddressStreetLine1, AddressStreetLine2, AddressCity,
                         AddressStateOrProvince, AddressCountryCode, AddressPostalCode, Phone, CompContactName, CompOfficeCode)
                     VALUES (@taxId, @name1, @name2, @line1, @line2, @city, @state, @country, @postal, @phone, @contact, @office);
-                    INSERT INTO Filer (FilerEntityId, KindOfPayer, KindOfEmployer) VALUES (last_insert_rowid(), @kindOfPayer, @kindOfEmployer);
+                    INSERT INTO Filer (FilerEntityId, KindOfPayer, KindOfEmployer, StateID) VALUES (last_insert_rowid(), @kindOfPayer, @kindOfEmployer, @stateId);
                     SELECT last_insert_rowid();", values).Rows(0)(0))
             Else
                 DbUtils.ExecuteSqLiteDataset(Connection, "UPDATE BusinessEntity SET TaxId = @taxId, EntityName1 = @name1, EntityName2 = @name2,
                         AddressStreetLine1 = @line1, AddressStreetLine2 = @line2, AddressCity = @city, AddressStateOrProvince = @state,
                         AddressCountryCode = @country, AddressPostalCode = @postal, Phone = @phone, CompContactName = @contact, CompOfficeCode = @office
                     WHERE Id = (SELECT FilerEntityId FROM Filer WHERE Id = @id);
-                    UPDATE Filer SET KindOfPayer = @kindOfPayer, KindOfEmployer = @kindOfEmployer WHERE Id = @id;", values)
+                    UPDATE Filer SET KindOfPayer = @kindOfPayer, KindOfEmployer = @kindOfEmployer, StateID = @stateId WHERE Id = @id;", values)
             End If
         End Sub
     End Class
