@@ -61,7 +61,11 @@ Public Class IrsForm1099QTests
         Next
         Assert.Contains(opened, Function(pid) Not CommandLine(pid).Contains("xdg-open"))
         For Each pid As Integer In opened
-            Process.GetProcessById(pid).Kill()
+            Try
+                Process.GetProcessById(pid).Kill()
+            Catch ex As ArgumentException
+                ' The helper processes of xdg-open end by themselves.
+            End Try
         Next
     End Sub
 
