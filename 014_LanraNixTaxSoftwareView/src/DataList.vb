@@ -14,6 +14,7 @@ Public Class DataList
     Friend WithEvents IrsForm1099LtcUc1 As IrsForm1099LtcUc
     Friend WithEvents IrsForm1099Quc1 As IrsForm1099Quc
     Friend WithEvents IrsForm1099OidUc1 As IrsForm1099OidUc
+    Friend WithEvents IrsForm3922Uc1 As IrsForm3922Uc
     Private ReadOnly _mdiHostVm As MdiHostVm
     ''' <summary>
     ''' The panel shown; the panels share the names of their members, not a type.
@@ -34,6 +35,9 @@ Public Class DataList
             Case IrsFormTypeEnum.F1099Oid
                 IrsForm1099OidUc1 = New IrsForm1099OidUc With {.CurrentMdiHostVm = mdiHostVm}
                 _panel = IrsForm1099OidUc1
+            Case IrsFormTypeEnum.F3922
+                IrsForm3922Uc1 = New IrsForm3922Uc With {.CurrentMdiHostVm = mdiHostVm}
+                _panel = IrsForm3922Uc1
         End Select
         _panel.Enabled = False
         pnlForm.Controls.Add(_panel)

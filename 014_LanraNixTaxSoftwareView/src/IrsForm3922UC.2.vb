@@ -77,8 +77,8 @@ Partial Public Class IrsForm3922Uc
     Public Function Save() As Dictionary(Of String, String)
 
         ' Nothing, not an empty dictionary, tells the caller that no save was tried because no
-        ' recipient is loaded.
-        If (String.IsNullOrEmpty(txtRecipientNameLast.Text))
+        ' recipient is loaded: no last name and no TIN (a company has no last name).
+        If String.IsNullOrEmpty(txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(txtFederalNum.Text) Then
             MsgBox("Please select a recipient first.",MsgBoxStyle.Information, "Form 3922")
             Return Nothing
         End If

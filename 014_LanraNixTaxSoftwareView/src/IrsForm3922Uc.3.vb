@@ -198,9 +198,9 @@ Partial Public Class IrsForm3922Uc
     End Sub
 
     Private Sub lbInstruction_Click(sender As Object, e As EventArgs) Handles lblInstruction.Click
-        ' Opens the instruction file with its associated program, using a path relative to the
-        ' application folder.
-        Process.Start(My.Application.Info.DirectoryPath & "\" & Vm.StrFolder & "\" & Vm.F3921Instruction)
+        ' Opens the form's instruction file with the desktop's program for it (xdg-open), using a
+        ' path relative to the application folder.
+        Process.Start("xdg-open", """" & System.IO.Path.Combine(My.Application.Info.DirectoryPath, Vm.StrFolder, Vm.F3922Instruction) & """")
         Me.Cursor = Cursors.Default
     End Sub
 

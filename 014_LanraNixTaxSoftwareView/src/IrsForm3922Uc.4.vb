@@ -114,9 +114,9 @@ Partial Public Class IrsForm3922Uc
         frm.ShowDialog(Me)
 
 
-        ' An empty first name is read as no recipient on the form. The form is then reset for a
-        ' new entry under this payer instead of reloading a recipient.
-        If String.IsNullOrEmpty(txtRecipientNameFirst.Text) Then
+        ' An empty first and last name is read as no recipient on the form. The form is then reset
+        ' for a new entry under this payer instead of reloading a recipient.
+        If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtRecipientNameLast.Text) Then
             SetNewViewModelByBtn(Vm.CurrRecipientVm.ParentFilerVm.Id)
         Else
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)

@@ -102,6 +102,7 @@ Partial Public Class IrsForm3922Uc
                 If StringUtil.RetVar = MsgBoxResult.No Then
                     retVal = True
                     Me.Delete()
+                    parentFrm.IsDeleted = True
                 Else
                     Me.chkIsVoid.CheckState = CheckState.Unchecked
                     retVal = False

@@ -31,6 +31,7 @@ Partial Class MdiHost
         Me.mnu1099Ltc = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Q = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Oid = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu3922 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -80,7 +81,7 @@ Partial Class MdiHost
         '
         'mnuForms
         '
-        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q, Me.mnu1099Oid})
+        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q, Me.mnu1099Oid, Me.mnu3922})
         Me.mnuForms.Name = "mnuForms"
         Me.mnuForms.Text = "Forms"
         '
@@ -101,6 +102,12 @@ Partial Class MdiHost
         Me.mnu1099Oid.Name = "mnu1099Oid"
         Me.mnu1099Oid.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1099Oid
         Me.mnu1099Oid.Text = "1099-OID"
+        '
+        'mnu3922
+        '
+        Me.mnu3922.Name = "mnu3922"
+        Me.mnu3922.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F3922
+        Me.mnu3922.Text = "3922"
         '
         'MdiHost
         '
@@ -132,4 +139,5 @@ Partial Class MdiHost
     Friend WithEvents mnu1099Ltc As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Q As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Oid As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu3922 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -218,7 +218,16 @@ CREATE TABLE IrsFormData3922 (
     NumberOfShares      INT,
     AmtDeterminedOption DECIMAL (13, 2),
     IsEFile             BOOLEAN         NOT NULL DEFAULT 0,
-    IsFinished          BOOLEAN         NOT NULL DEFAULT 0);
+    IsFinished          BOOLEAN         NOT NULL DEFAULT 0,
+    ClientId            VARCHAR (32)    COLLATE NOCASE,
+    AccountNumber       VARCHAR (20)    COLLATE NOCASE,
+    IsVoid              BOOLEAN         NOT NULL DEFAULT 0,
+    IsCorrected         BOOLEAN         NOT NULL DEFAULT 0,
+    IsPrinted           BOOLEAN         NOT NULL DEFAULT 0,
+    TaxYear             INT,
+    Dategranted         VARCHAR (10),
+    DateExercised       VARCHAR (10),
+    DateTransferred     VARCHAR (10));
 
 CREATE TABLE IrsFormData5498 (
     Id                   INTEGER         PRIMARY KEY AUTOINCREMENT NOT NULL,

@@ -8,5 +8,6 @@ Namespace Global.LanraNix.TaxSoftware.Enums
         <Description("1099-LTC")> F1099Ltc
         <Description("1099-Q")> F1099Q
         <Description("1099-OID")> F1099Oid
+        <Description("3922")> F3922
     End Enum
 End Namespace
