@@ -15,6 +15,7 @@ Public Class DataList
     Friend WithEvents IrsForm1099Quc1 As IrsForm1099Quc
     Friend WithEvents IrsForm1099OidUc1 As IrsForm1099OidUc
     Friend WithEvents IrsForm3922Uc1 As IrsForm3922Uc
+    Friend WithEvents IrsForm1095Buc1 As IrsForm1095Buc
     Private ReadOnly _mdiHostVm As MdiHostVm
     ''' <summary>
     ''' The panel shown; the panels share the names of their members, not a type.
@@ -38,6 +39,9 @@ Public Class DataList
             Case IrsFormTypeEnum.F3922
                 IrsForm3922Uc1 = New IrsForm3922Uc With {.CurrentMdiHostVm = mdiHostVm}
                 _panel = IrsForm3922Uc1
+            Case IrsFormTypeEnum.F1095B
+                IrsForm1095Buc1 = New IrsForm1095Buc
+                _panel = IrsForm1095Buc1
         End Select
         _panel.Enabled = False
         pnlForm.Controls.Add(_panel)
@@ -64,6 +68,15 @@ Public Class DataList
             Return
         End If
         SelectedFiler = New FilerVm(_mdiHostVm, CInt(first), String.Empty)
+        If IrsForm1095Buc1 IsNot Nothing Then
+            ' The 1095-B panel is laid out only: it takes no returns, so it fills the window alone.
+            For Each control As Control In {lblNotReady, dgvRecipFormsNotReadyForFiling, lblReady, dgvRecipFormsReadyForFiling, btnNew, btnSave, btnDelete, lblHint}
+                control.Visible = False
+            Next
+            pnlForm.Dock = DockStyle.Fill
+            IrsForm1095Buc1.Enabled = True
+            Return
+        End If
         _panel.SetNewViewModelByBtn(SelectedFiler.Id)
         CollectingRecipients()
     End Sub

@@ -32,6 +32,7 @@ Partial Class MdiHost
         Me.mnu1099Q = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu1099Oid = New System.Windows.Forms.ToolStripMenuItem()
         Me.mnu3922 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mnu1095B = New System.Windows.Forms.ToolStripMenuItem()
         Me.MenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -81,7 +82,7 @@ Partial Class MdiHost
         '
         'mnuForms
         '
-        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q, Me.mnu1099Oid, Me.mnu3922})
+        Me.mnuForms.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mnu1099Ltc, Me.mnu1099Q, Me.mnu1099Oid, Me.mnu3922, Me.mnu1095B})
         Me.mnuForms.Name = "mnuForms"
         Me.mnuForms.Text = "Forms"
         '
@@ -108,6 +109,12 @@ Partial Class MdiHost
         Me.mnu3922.Name = "mnu3922"
         Me.mnu3922.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F3922
         Me.mnu3922.Text = "3922"
+        '
+        'mnu1095B
+        '
+        Me.mnu1095B.Name = "mnu1095B"
+        Me.mnu1095B.Tag = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1095B
+        Me.mnu1095B.Text = "1095-B"
         '
         'MdiHost
         '
@@ -140,4 +147,5 @@ Partial Class MdiHost
     Friend WithEvents mnu1099Q As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu1099Oid As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents mnu3922 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents mnu1095B As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -30,7 +30,7 @@ Public Class MdiHost
     ''' <summary>
     ''' A form type's item opens its window (DataList) for the form type in its Tag.
     ''' </summary>
-    Private Sub mnuForm_Click(sender As Object, e As EventArgs) Handles mnu1099Ltc.Click, mnu1099Q.Click, mnu1099Oid.Click, mnu3922.Click
+    Private Sub mnuForm_Click(sender As Object, e As EventArgs) Handles mnu1099Ltc.Click, mnu1099Q.Click, mnu1099Oid.Click, mnu3922.Click, mnu1095B.Click
         Dim list As New DataList(Vm, CType(CType(sender, ToolStripItem).Tag, LanraNix.TaxSoftware.Enums.IrsFormTypeEnum)) With {.MdiParent = Me}
         list.Show()
     End Sub

@@ -24,6 +24,7 @@ Public MustInherit Class FormWindow
             menuItem(MainWindow).PerformClick()
         End Using
         _list = MainWindow.MdiChildren.OfType(Of DataList)().Single()
+        If _list.SelectedIrsForm = LanraNix.TaxSoftware.Enums.IrsFormTypeEnum.F1095B Then Return
         Dim recipientBox As Control = CType(_list.pnlForm.Controls(0), Object).txtRecipientAddressCityStateZip
         For Each recipient In {("Lovelace", "123-45-6788"), ("Hopper", "234-56-7899")}
             Using dialogs As New Dialogs With {.Answer = Sub(d) Fill(d, recipient.Item1, recipient.Item2)}

@@ -50,7 +50,7 @@ Public Class StartTests
         Program.Main()
 
         Assert.True(isMdi)
-        Assert.Equal({"mnu1099Ltc", "mnu1099Q", "mnu1099Oid", "mnu3922", "mnuEfileAccount", "mnuElectronicFiling", "mnuEfileProgress", "mnuEfiledStatus", "mnuEfileSite", "mnuEfileSettings"}, menus)
+        Assert.Equal({"mnu1099Ltc", "mnu1099Q", "mnu1099Oid", "mnu3922", "mnu1095B", "mnuEfileAccount", "mnuElectronicFiling", "mnuEfileProgress", "mnuEfiledStatus", "mnuEfileSite", "mnuEfileSettings"}, menus)
         Assert.True(File.Exists(folder & "LanraNixTaxSoftware.db"))
         Assert.Equal("NotNow", Query("SELECT OptionToEfile FROM Preparer").Rows(0)(0))
         Assert.Equal(35, Query("SELECT * FROM SoftwareProductKey WHERE IsAvailableQA = 'Yes'").Rows.Count)
@@ -58,7 +58,7 @@ Public Class StartTests
         Assert.Equal(0, Query("SELECT * FROM TopDomainList").Rows.Count)
         Assert.Equal("", Query(QueryBuilder.GetPreparer()).Rows(0)("PartnerSite"))
         ' No account yet: only the account item; once the Preparer row has one, the other five.
-        Assert.Equal({"mnu1099Ltc", "mnu1099Q", "mnu1099Oid", "mnu3922", "mnuEfileAccount"}, enabled)
+        Assert.Equal({"mnu1099Ltc", "mnu1099Q", "mnu1099Oid", "mnu3922", "mnu1095B", "mnuEfileAccount"}, enabled)
         DbUtils.ExecuteSqLiteDataset(Connection, "UPDATE Preparer SET IsAccountCreated = 1;")
         Using restarted As New MdiHost
             restarted.Show()

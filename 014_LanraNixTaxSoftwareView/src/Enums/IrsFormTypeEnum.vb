@@ -9,5 +9,6 @@ Namespace Global.LanraNix.TaxSoftware.Enums
         <Description("1099-Q")> F1099Q
         <Description("1099-OID")> F1099Oid
         <Description("3922")> F3922
+        <Description("1095-B")> F1095B
     End Enum
 End Namespace
