@@ -46,9 +46,10 @@ namespace LanraNix.Utilities
                     box.Controls.Add(new PictureBox { Image = SystemIcons.Question.ToBitmap(), Location = new Point(12, 12), Size = new Size(32, 32) });
                     textLeft = 56;
                 }
-                Label text = new Label { Text = prompt, Location = new Point(textLeft, 16), AutoSize = true, MaximumSize = new Size(440 - textLeft - 12, 0) };
-                box.Controls.Add(text);
-                int buttonsTop = Math.Max(16 + text.PreferredSize.Height, 44) + 16;
+                int textWidth = 440 - textLeft - 12;
+                int textHeight = TextRenderer.MeasureText(prompt, box.Font, new Size(textWidth, 0), TextFormatFlags.WordBreak).Height + 4;
+                box.Controls.Add(new Label { Text = prompt, Location = new Point(textLeft, 16), Size = new Size(textWidth, textHeight) });
+                int buttonsTop = Math.Max(16 + textHeight, 44) + 16;
                 DialogResult[] answers = { DialogResult.Yes, DialogResult.No, DialogResult.Cancel };
                 string[] labels = { button1, button2, button3 };
                 Button[] shown = new Button[3];
