@@ -12,13 +12,7 @@ Partial Public Class IrsForm1099OidUc
             Vm.CurrRecipientVm = New RecipientVm
         End If
         If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then
-            Dim row As DataRow = BaseIrsFormVm.DtFiler.Rows(0)
-            Dim payer As New FilerVm With {.Id = CInt(row("filerId").ToString), .TaxId = DataEncryption.Decrypt(row("TaxId").ToString),
-                .EntityName1 = row("EntityName1").ToString, .EntityName2 = row("EntityName2").ToString, .ContactPerson = row("CompContactName").ToString}
-            payer.EntityAddress = New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString, .AddressLine2 = row("AddressStreetLine2").ToString,
-                .City = row("AddressCity").ToString, .StateOrProvince = row("AddressStateOrProvince").ToString,
-                .CountryCode = row("AddressCountryCode").ToString, .PostalCode = row("AddressPostalCode").ToString}
-            payer.Phone.Number = row("Phone").ToString
+            Dim payer As New FilerVm(BaseIrsFormVm.DtFiler.Rows(0))
             Vm.CurrRecipientVm.ParentFilerVm = payer
             txtTaxpayerNo.Text = payer.TaxId
             txtFilerName.Text = payer.EntityName1 & " " & payer.EntityName2

@@ -31,8 +31,14 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
         ''' nothing reads it.
         ''' </summary>
         Sub New(mdiHostVm As MdiHostVm, filerId As Integer, unused As String)
-            Dim row As DataRow = BaseIrsFormVm.Query(BaseIrsFormVm.PayerSql, New Dictionary(Of String, Object) From {{"@filerId", filerId}}).Rows(0)
-            Id = filerId
+            Me.New(BaseIrsFormVm.Query(BaseIrsFormVm.PayerSql, New Dictionary(Of String, Object) From {{"@filerId", filerId}}).Rows(0))
+        End Sub
+
+        ''' <summary>
+        ''' The payer of a row of BaseIrsFormVm.PayerSql.
+        ''' </summary>
+        Friend Sub New(row As DataRow)
+            Id = CInt(row("filerId"))
             TaxId = DataEncryption.Decrypt(row("TaxId").ToString)
             EntityName1 = row("EntityName1").ToString
             EntityName2 = row("EntityName2").ToString
@@ -41,9 +47,7 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
             StateId = row("StateID").ToString
             KindOfPayer = row("KindOfPayer").ToString
             KindOfEmployer = row("KindOfEmployer").ToString
-            EntityAddress = New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString, .AddressLine2 = row("AddressStreetLine2").ToString,
-                .City = row("AddressCity").ToString, .StateOrProvince = row("AddressStateOrProvince").ToString,
-                .CountryCode = row("AddressCountryCode").ToString, .PostalCode = row("AddressPostalCode").ToString}
+            EntityAddress = AddressInfo.FromRow(row)
             Phone.Number = row("Phone").ToString
         End Sub
 

@@ -38,9 +38,7 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
             PersonNameMiddle = row("PersNameMiddle").ToString
             PersonNameLast = row("PersNameLast").ToString
             PersonNameSuffix = row("PersNameSuffix").ToString
-            EntityAddress = New AddressInfo With {.AddressLine1 = row("AddressStreetLine1").ToString, .AddressLine2 = row("AddressStreetLine2").ToString,
-                .City = row("AddressCity").ToString, .StateOrProvince = row("AddressStateOrProvince").ToString,
-                .CountryCode = row("AddressCountryCode").ToString, .PostalCode = row("AddressPostalCode").ToString}
+            EntityAddress = AddressInfo.FromRow(row)
             Phone.Number = row("Phone").ToString
         End Sub
 
