@@ -60,6 +60,15 @@ Public MustInherit Class FormWindow
     End Sub
 
     ''' <summary>
+    ''' Whether a key typed into box gets through its key filter.
+    ''' </summary>
+    Protected Shared Function Typed(box As TextBox, key As Char) As Boolean
+        Dim e As New KeyPressEventArgs(key)
+        Dialogs.Raise(box, "OnKeyPress", e)
+        Return Not e.Handled
+    End Function
+
+    ''' <summary>
     ''' Clicks Save; returns what it showed.
     ''' </summary>
     Protected Function Save() As List(Of String)

@@ -90,15 +90,10 @@ Public Class IrsForm1099LtcTests
     <Fact>
     Public Sub InputHelpersFilterAndFormatWhatIsTyped()
         ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
-        Dim typed = Function(box As TextBox, key As Char)
-                        Dim e As New KeyPressEventArgs(key)
-                        Dialogs.Raise(box, "OnKeyPress", e)
-                        Return Not e.Handled
-                    End Function
-        Assert.Equal({True, True, False, False}, {typed(Panel.txtAmtGrossBenefits, "5"c), typed(Panel.txtAmtGrossBenefits, "."c), typed(Panel.txtAmtGrossBenefits, "-"c), typed(Panel.txtAmtGrossBenefits, "a"c)})
-        Assert.Equal({True, False}, {typed(Panel.DtpCertified, "1"c), typed(Panel.DtpCertified, "/"c)})
-        Assert.Equal({True, True, False}, {typed(Panel.txtInsuredTaxId, "1"c), typed(Panel.txtInsuredTaxId, "-"c), typed(Panel.txtInsuredTaxId, "a"c)})
-        Assert.Equal({True, True, False}, {typed(Panel.txtInsuredZip, "A"c), typed(Panel.txtInsuredZip, " "c), typed(Panel.txtInsuredZip, "#"c)})
+        Assert.Equal({True, True, False, False}, {Typed(Panel.txtAmtGrossBenefits, "5"c), Typed(Panel.txtAmtGrossBenefits, "."c), Typed(Panel.txtAmtGrossBenefits, "-"c), Typed(Panel.txtAmtGrossBenefits, "a"c)})
+        Assert.Equal({True, False}, {Typed(Panel.DtpCertified, "1"c), Typed(Panel.DtpCertified, "/"c)})
+        Assert.Equal({True, True, False}, {Typed(Panel.txtInsuredTaxId, "1"c), Typed(Panel.txtInsuredTaxId, "-"c), Typed(Panel.txtInsuredTaxId, "a"c)})
+        Assert.Equal({True, True, False}, {Typed(Panel.txtInsuredZip, "A"c), Typed(Panel.txtInsuredZip, " "c), Typed(Panel.txtInsuredZip, "#"c)})
 
         Panel.txtAmtGrossBenefits.Text = "1234567.5"
         Dialogs.Raise(Panel.txtAmtGrossBenefits, "OnLeave", EventArgs.Empty)

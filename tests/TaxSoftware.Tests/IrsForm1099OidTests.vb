@@ -59,12 +59,7 @@ Public Class IrsForm1099OidTests
         Assert.Equal({"Please correct the following: MessagePresenter"}, SaveReturn(originalIssue:="12.345"))
         Assert.Equal(0, _list.dgvRecipFormsReadyForFiling.Rows.Count)
 
-        Dim typed = Function(box As TextBox, key As Char)
-                        Dim e As New KeyPressEventArgs(key)
-                        Dialogs.Raise(box, "OnKeyPress", e)
-                        Return Not e.Handled
-                    End Function
-        Assert.Equal({True, False, False}, {typed(Panel.txtState1, "w"c), typed(Panel.txtState1, "1"c), typed(Panel.txtAmtPenalty, "-"c)})
+        Assert.Equal({True, False, False}, {Typed(Panel.txtState1, "w"c), Typed(Panel.txtState1, "1"c), Typed(Panel.txtAmtPenalty, "-"c)})
         Panel.txtState2.Text = "mn"
         Dialogs.Raise(Panel.txtState2, "OnKeyUp", New KeyEventArgs(Keys.N))
         Assert.Equal("MN", Panel.txtState2.Text)
