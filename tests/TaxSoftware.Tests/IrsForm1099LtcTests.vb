@@ -88,6 +88,18 @@ Public Class IrsForm1099LtcTests
     End Sub
 
     <Fact>
+    Public Sub ASavedReturnOpensAfterARefusedSave()
+        SaveReturn()
+        ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
+        Panel.txtAmtGrossBenefits.Text = "1.2.3"
+        Panel.DtpCertified.Text = "02/30/2022"
+        Assert.Equal({"Please correct the following: MessagePresenter"}, Save())
+
+        ClickRow(_list.dgvRecipFormsReadyForFiling, 0)
+        Assert.Equal({"Lovelace", "1,234.50", "03/15/2022"}, {Panel.txtRecipientNameLast.Text, Panel.txtAmtGrossBenefits.Text, Panel.DtpCertified.Text})
+    End Sub
+
+    <Fact>
     Public Sub InputHelpersFilterAndFormatWhatIsTyped()
         ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
         Assert.Equal({True, True, False, False}, {Typed(Panel.txtAmtGrossBenefits, "5"c), Typed(Panel.txtAmtGrossBenefits, "."c), Typed(Panel.txtAmtGrossBenefits, "-"c), Typed(Panel.txtAmtGrossBenefits, "a"c)})

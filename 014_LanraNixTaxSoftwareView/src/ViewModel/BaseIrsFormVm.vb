@@ -71,11 +71,11 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
         End Sub
 
         ''' <summary>
-        ''' The recipient with the saved return trans.
+        ''' The recipient with the saved return trans. The return's columns are all taken as they are
+        ''' stored: the view model may still hold values that Save refused.
         ''' </summary>
         Public Sub RetrieveTaxData(recipientId As Integer, filerId As Integer, trans As String)
-            Dim columns As String = String.Concat(TaxValues().Keys.Select(Function(c) ", frm." & c))
-            DtTax = Query(String.Format(RecipientSql, ", frm.ClientId, frm.AccountNumber, frm.IsVoid, frm.IsCorrected, frm.IsPrinted" & columns,
+            DtTax = Query(String.Format(RecipientSql, ", frm.*",
                                         $" JOIN {TableName} frm ON frm.RecipientId = r.Id AND frm.ClientId = @trans"),
                           New Dictionary(Of String, Object) From {{"@recipientId", recipientId}, {"@filerId", filerId}, {"@trans", trans}})
         End Sub
