@@ -96,11 +96,12 @@ Public Class DataList
     End Sub
 
     ''' <summary>
-    ''' The ids stay in their cells, out of sight.
+    ''' The ids stay in their cells, out of sight, and leave their width to the name.
     ''' </summary>
     Private Sub Grid_DataBindingComplete(sender As Object, e As DataGridViewBindingCompleteEventArgs) Handles dgvRecipFormsNotReadyForFiling.DataBindingComplete, dgvRecipFormsReadyForFiling.DataBindingComplete
         For Each column As DataGridViewColumn In CType(sender, DataGridView).Columns
             column.Visible = column.DataPropertyName = "Recipient"
+            If Not column.Visible Then column.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
         Next
     End Sub
 

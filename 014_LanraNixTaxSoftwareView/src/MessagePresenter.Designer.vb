@@ -27,6 +27,7 @@ Partial Class MessagePresenter
         '
         Me.lblMessages.Location = New System.Drawing.Point(12, 12)
         Me.lblMessages.Size = New System.Drawing.Size(360, 150)
+        Me.lblMessages.Anchor = System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left Or System.Windows.Forms.AnchorStyles.Right
         Me.lblMessages.Text = ""
         Me.lblMessages.Name = "lblMessages"
         Me.lblMessages.TabIndex = 0
@@ -35,6 +36,7 @@ Partial Class MessagePresenter
         '
         Me.btnOk.Location = New System.Drawing.Point(297, 170)
         Me.btnOk.Size = New System.Drawing.Size(75, 27)
+        Me.btnOk.Anchor = System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right
         Me.btnOk.Text = "OK"
         Me.btnOk.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.btnOk.Name = "btnOk"

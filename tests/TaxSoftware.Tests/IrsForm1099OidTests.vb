@@ -55,6 +55,36 @@ Public Class IrsForm1099OidTests
     End Sub
 
     <Fact>
+    Public Sub TheListsShowWholeNamesAndEveryRefusalShowsWithItsBox()
+        SaveReturn()
+        For Each grid In {_list.dgvRecipFormsNotReadyForFiling, _list.dgvRecipFormsReadyForFiling}
+            Assert.InRange(grid.Columns("Recipient").Width, grid.ClientSize.Width - 10, grid.ClientSize.Width)
+        Next
+
+        ClickRow(_list.dgvRecipFormsNotReadyForFiling, 0)
+        For Each box In {Panel.txtAmtOriginalIssue, Panel.txtAmtPeriodicInterest, Panel.txtAmtPenalty, Panel.txtAmtFederalTax, Panel.txtAmtMaketDiscount, Panel.txtAmtAcquisition,
+                         Panel.txtAmtUsTreasury, Panel.txtAmtExpenses, Panel.txtAmtBondPremium, Panel.txtAmtExemptOid, Panel.txtStateTaxWithheld1, Panel.txtStateTaxWithheld2}
+            box.Text = "1.2.3"
+        Next
+        Panel.txtStateIDNo2.Text = "WI-998877"
+        Dim lines As String() = {}
+        Dim shown As Boolean
+        Using dialogs As New Dialogs With {.Answer = Sub(d)
+                                                        Dim presenter As MessagePresenter = CType(d, MessagePresenter)
+                                                        lines = presenter.lblMessages.Text.Split({vbNewLine}, StringSplitOptions.None)
+                                                        shown = presenter.lblMessages.Height >= TextRenderer.MeasureText(presenter.lblMessages.Text, presenter.lblMessages.Font,
+                                                                    New Drawing.Size(presenter.lblMessages.Width, 0), TextFormatFlags.WordBreak).Height AndAlso
+                                                                presenter.btnOk.Top >= presenter.lblMessages.Bottom AndAlso presenter.btnOk.Bottom <= presenter.ClientSize.Height
+                                                    End Sub}
+            _list.btnSave.PerformClick()
+        End Using
+        Assert.True(shown)
+        Assert.Equal(13, lines.Length)
+        Assert.Equal("Box 5 market discount: enter an amount in dollars and cents, at most 9,999,999,999.99.", lines(4))
+        Assert.All(lines.Take(12), Sub(line) Assert.StartsWith("Box ", line))
+    End Sub
+
+    <Fact>
     Public Sub AmountsAndStatesFollowTheFormsRules()
         Assert.Equal({"Please correct the following: MessagePresenter"}, SaveReturn(originalIssue:="12.345"))
         Assert.Equal(0, _list.dgvRecipFormsReadyForFiling.Rows.Count)

@@ -5,15 +5,16 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
     Public Class Validator1099Oid
         Public Function Valid(vm As IrsForm1099OidVm) As Dictionary(Of String, String)
             Dim errors As New Dictionary(Of String, String)
-            Dim amounts As New Dictionary(Of String, String) From {
-                {"AmtOriginalIssue", vm.AmtOriginalIssue}, {"AmtPeriodicInterest", vm.AmtPeriodicInterest}, {"AmtPenalty", vm.AmtPenalty},
-                {"AmtFederalTax", vm.AmtFederalTax}, {"AmtMaketDiscount", vm.AmtMaketDiscount}, {"AmtAcquisition", vm.AmtAcquisition},
-                {"AmtUsTreasury", vm.AmtUsTreasury}, {"AmtExpenses", vm.AmtExpenses}, {"AmtBondPremium", vm.AmtBondPremium},
-                {"AmtExemptOid", vm.AmtExemptOid}, {"StateTaxWithheld1", vm.StateTaxWithheld1}, {"StateTaxWithheld2", vm.StateTaxWithheld2}}
-            For Each amount In amounts.Where(Function(a) Not ValidationList.IsAmount(a.Value, False))
-                errors(amount.Key) = amount.Key.Replace("Amt", "") & ": enter an amount in dollars and cents, at most 9,999,999,999.99."
+            Dim amounts = {("AmtOriginalIssue", vm.AmtOriginalIssue, "Box 1 original issue discount"), ("AmtPeriodicInterest", vm.AmtPeriodicInterest, "Box 2 other periodic interest"),
+                ("AmtPenalty", vm.AmtPenalty, "Box 3 early withdrawal penalty"), ("AmtFederalTax", vm.AmtFederalTax, "Box 4 federal income tax withheld"),
+                ("AmtMaketDiscount", vm.AmtMaketDiscount, "Box 5 market discount"), ("AmtAcquisition", vm.AmtAcquisition, "Box 6 acquisition premium"),
+                ("AmtUsTreasury", vm.AmtUsTreasury, "Box 8 original issue discount on U.S. Treasury obligations"), ("AmtExpenses", vm.AmtExpenses, "Box 9 investment expenses"),
+                ("AmtBondPremium", vm.AmtBondPremium, "Box 10 bond premium"), ("AmtExemptOid", vm.AmtExemptOid, "Box 11 tax-exempt OID"),
+                ("StateTaxWithheld1", vm.StateTaxWithheld1, "Box 14 state tax withheld, first line"), ("StateTaxWithheld2", vm.StateTaxWithheld2, "Box 14 state tax withheld, second line")}
+            For Each amount In amounts.Where(Function(a) Not ValidationList.IsAmount(a.Item2, False))
+                errors(amount.Item1) = amount.Item3 & ": enter an amount in dollars and cents, at most 9,999,999,999.99."
             Next
-            If errors.Count = 0 AndAlso amounts.Values.All(Function(a) Val(a) = 0) Then
+            If errors.Count = 0 AndAlso amounts.All(Function(a) Val(a.Item2) = 0) Then
                 errors("AmtOriginalIssue") = "Enter at least one amount."
             End If
             For Each line In {(vm.State1, vm.StateIdNo1, vm.StateTaxWithheld1, "State1"), (vm.State2, vm.StateIdNo2, vm.StateTaxWithheld2, "State2")}
