@@ -163,7 +163,6 @@ Public Class CreateAcount
                     EfileMenu(True)
                 ElseIf verifyUser = "ValidUser" Then
                     Vm.CreateNewEfileAccount(sEmail, efileSite, True, efileSite & "/forgot-password", True)
-                    GetLoginin = "getchange"
                     CreateAccountStep31.Label6.Text = "Valid E-File Account"
                     CreateAccountStep31.lblAccountMsg.Visible = False
                     CreateAccountStep31.lbCreateAcct.Visible = False
@@ -178,6 +177,7 @@ Public Class CreateAcount
                     Else
                         btnNextStep.Text = "E-file My Forms"
                     End If
+                    GetLoginin = "getchange"
 
                 ElseIf verifyUser = "InValidUser" Then
                     ' The token request is retried once. If both attempts return Nothing, Nothing
@@ -191,18 +191,18 @@ Public Class CreateAcount
                                                            sName2, sCompany)
                     ' Only the exact string "true" counts as a successful registration.
                     If create = "true" Then
-                        ' Failures in the label update and the local save are caught and ignored,
-                        ' so the success message below still appears.
+                        ' Failures in the label update are caught and ignored, so the success
+                        ' message below still appears.
                         Try
                             ' With sCouponName "50" and sPrice "$1.00", this reads "First 50
                             ' filings are free. After the 50th filing you will be charged $1.00
                             ' per form...".
                             CreateAccountStep31.lblEfileCost.Text = String.Format("Note:  First {0} filings are free.  After the {0}th filing you will be charged " & sPrice & " per form for E-file Only.", sCouponName.ToString())
                             CreateAccountStep31.lblEfileCost.Visible = True
-                            Vm.CreateNewEfileAccount(sEmail, efileSite, True, efileSite & "/forgot-password", True)
                         Catch ex As Exception
 
                         End Try
+                        Vm.CreateNewEfileAccount(sEmail, efileSite, True, efileSite & "/forgot-password", True)
                         MsgBox("Your account is successfully created.", MsgBoxStyle.Information, "Create E-file Account")
                         CreateAccountStep31.Label6.Text = "Account Successfully Created!"
                         CreateAccountStep31.lblAccountMsg.Visible = False
@@ -298,8 +298,7 @@ Public Class CreateAcount
         End If
     End Sub
     ''' <summary>
-    ''' Reverses the steps taken by btnNextStep. The Close state with "Upload Payers/Recipients"
-    ''' matches no branch here, so this button does nothing in that state.
+    ''' Reverses the steps taken by btnNextStep, and closes the form in the Close states.
     ''' </summary>
     Private Sub btnPreStep_Click(sender As Object, e As EventArgs) Handles btnPreStep.Click
         If btnPreStep.Text = "Cancel" AndAlso btnNextStep.Text = "Continue to Next Step" Then
@@ -314,7 +313,7 @@ Public Class CreateAcount
             CreateAccountStep21.Visible = True
             CreateAccountStep31.Visible = False
             CollapseFrame()
-        ElseIf btnPreStep.Text = "Close" AndAlso btnNextStep.Text = "E-file My Forms" Then
+        ElseIf btnPreStep.Text = "Close" AndAlso (btnNextStep.Text = "E-file My Forms" OrElse btnNextStep.Text = "Upload Payers/Recipients") Then
             Me.Close()
         ElseIf btnPreStep.Text = "Close" AndAlso btnNextStep.Visible = False Then
             Me.Close()
