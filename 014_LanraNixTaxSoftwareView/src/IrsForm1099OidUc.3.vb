@@ -238,6 +238,7 @@ Partial Public Class IrsForm1099OidUc
             ' list from SaveData leads to the reload and selection of the first row below.
             fromRecipient.CheckSave = "return"
             Dim iReturn As List(Of String) = fromRecipient.SaveData()
+            fromRecipient.Dispose()
             If iReturn.Count = 0 Then
                 dataListForm.CollectingRecipients()
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -257,6 +258,7 @@ Partial Public Class IrsForm1099OidUc
                                                        Vm.RecipientId)
             Dim frm As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, oneRa, Filer.EntityTypeEnum.F1099Recipient)
             frm.ShowDialog()
+            frm.Dispose()
             ' Payer and recipient are both reloaded because the dialog may have changed either
             ' one.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -294,6 +296,7 @@ Partial Public Class IrsForm1099OidUc
         frm.GetData()
         frm.StartPosition = FormStartPosition.CenterParent
         frm.ShowDialog(Me)
+        frm.Dispose()
         ' With neither a first name nor a company name shown, the panel is reset to a blank
         ' recipient for this payer instead of reloading a recipient.
         If (String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text)) Then
