@@ -127,7 +127,9 @@ Partial Public Class IrsForm1099Quc
 
             ' When nothing was saved and the not-ready list has rows, the first row is selected
             ' and its recipient is loaded.
-            If popUpNewRecipient.SaveData.Count <> 0 Then
+            Dim savedCount = popUpNewRecipient.SaveData.Count
+            popUpNewRecipient.Dispose()
+            If savedCount <> 0 Then
             Else
                 m.CollectingRecipients()
 
@@ -288,10 +290,9 @@ Partial Public Class IrsForm1099Quc
         If chkIsVoid.Checked Then
             ' When CanDelete returns False, it has already shown its message and unchecked Void.
             ' Setting the state again here keeps the box unchecked either way.
+            ' When CanDelete returns True, it has already deleted the form.
             If Not CanDelete() Then
                 chkIsVoid.CheckState = CheckState.Unchecked
-            Else
-                Delete()
             End If
         End If
     End Sub
