@@ -110,7 +110,7 @@ Partial Public Class IrsForm3922Uc
             ' Data is written only when validation returns no errors, and the change flag is
             ' cleared only then, so a failed save keeps the record marked as changed.
             If (errs.Count =  0) Then errs = Vm.UpdateTaxData()
-            BChange =  false
+            If (errs.Count =  0) Then BChange =  false
         End If
         Return errs
     End Function
