@@ -46,7 +46,9 @@ Partial Public Class IrsForm3922Uc
             frm.CheckSave = "return"
             ' The grid is reloaded and its first row loaded only when SaveData returns an empty
             ' collection.
-            If frm.SaveData().Count = 0 Then
+            Dim saveCount = frm.SaveData().Count
+            frm.Dispose()
+            If saveCount = 0 Then
                 dataList.CollectingRecipients()
 
                 If dataList.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -67,6 +69,7 @@ Partial Public Class IrsForm3922Uc
             Dim recipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             frm = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientVm, Filer.EntityTypeEnum.F1099Recipient)
             frm.ShowDialog()
+            frm.Dispose()
             ' Payer and recipient are reloaded whatever the dialog result, so edits saved in the
             ' editor appear.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.id)
@@ -112,6 +115,7 @@ Partial Public Class IrsForm3922Uc
 
 
         frm.ShowDialog(Me)
+        frm.Dispose()
 
 
         ' An empty first and last name is read as no recipient on the form. The form is then reset
