@@ -255,7 +255,6 @@ Partial Public Class IrsForm3922Uc
                 chkIsVoid.CheckState = System.Windows.Forms.CheckState.Unchecked
                 Return
             End If
-            Delete()
         End If
 
     End Sub
