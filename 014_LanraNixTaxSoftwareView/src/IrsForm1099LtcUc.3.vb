@@ -117,6 +117,7 @@ Partial Public Class IrsForm1099LtcUc
             frmFiler.CheckSave = "return"
 
             Dim result = frmFiler.SaveData()
+            frmFiler.Dispose()
             ' After an empty SaveData result, the recipient lists are reloaded and the first
             ' not-ready row is selected and loaded into the form.
             If result.Count = 0 Then
@@ -142,6 +143,7 @@ Partial Public Class IrsForm1099LtcUc
             Dim FrmFilers As New Filer(_currMdiHostVm, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm, objRecipientVm,
                                        Filer.EntityTypeEnum.F1099Recipient)
             FrmFilers.ShowDialog()
+            FrmFilers.Dispose()
             ' Payer and recipient are re-read after the dialog closes, so edits made in it show on
             ' this form.
             Vm.RetrievePayerData(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
@@ -183,6 +185,7 @@ Partial Public Class IrsForm1099LtcUc
         frmFilers.GetData()
         frmFilers.StartPosition = FormStartPosition.CenterParent
         frmFilers.ShowDialog(Me)
+        frmFilers.Dispose()
         ' When no recipient is shown, the form is reset to the payer alone. Otherwise payer and
         ' recipient are re-read to pick up dialog edits.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then

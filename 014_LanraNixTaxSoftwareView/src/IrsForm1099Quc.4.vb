@@ -151,6 +151,7 @@ Partial Public Class IrsForm1099Quc
             Dim updateRecipientVm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
             Dim frmShowOne As New Filer(_currMdiHostVm, (Vm.CurrRecipientVm.ParentFilerVm), updateRecipientVm, Filer.EntityTypeEnum.F1099Recipient)
             frmShowOne.ShowDialog()
+            frmShowOne.Dispose()
             ' The editor may have changed the payer as well as the recipient, so both are reloaded
             ' before the grid is refreshed.
             Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
@@ -196,6 +197,7 @@ Partial Public Class IrsForm1099Quc
 
         frmShowOne.StartPosition = FormStartPosition.CenterParent
         frmShowOne.ShowDialog(Me)
+        frmShowOne.Dispose()
 
         ' With no recipient name or company shown, only the payer is reloaded and the recipient
         ' and tax fields stay empty.
