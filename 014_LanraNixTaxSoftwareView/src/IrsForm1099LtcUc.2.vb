@@ -99,7 +99,7 @@ Partial Public Class IrsForm1099LtcUc
         End If
         If result.Count = 0 Then
             result = Vm.UpdateTaxData()
-            BChange = False
+            If result.Count = 0 Then BChange = False
         End If
         Return result
     End Function

@@ -45,10 +45,10 @@ Partial Public Class IrsForm1099OidUc
             Return errList
         End If
         If errList.Count = 0 Then
-            ' The update result becomes the return value. BChange is cleared whatever the update
-            ' returns.
+            ' The update result becomes the return value. BChange is cleared only when the update
+            ' returns no errors.
             errList = Vm.UpdateTaxData()
-            BChange = False
+            If errList.Count = 0 Then BChange = False
         End If
         Return errList
     End Function

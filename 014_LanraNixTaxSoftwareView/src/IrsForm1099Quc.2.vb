@@ -114,7 +114,7 @@ Partial Public Class IrsForm1099Quc
         Else
             If dict.Count = 0 Then
                 dict = Vm.UpdateTaxData()
-                BChange = False
+                If dict.Count = 0 Then BChange = False
             End If
             Return dict
         End If
