@@ -173,7 +173,7 @@ Partial Public Class IrsForm1099LtcUc
     End Sub
 
     ''' <summary>
-    ''' The date takes digits and Backspace; its slashes come from dtpOrigination_KeyUp.
+    ''' The date takes digits and Backspace; its slashes come from DtpCertified_KeyUp.
     ''' </summary>
     Private Sub DtpCertified_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DtpCertified.KeyPress
         If Not Char.IsNumber(e.KeyChar) AndAlso e.KeyChar <> ControlChars.Back Then

@@ -38,7 +38,7 @@ Partial Public Class IrsForm1099LtcUc
             If Not String.IsNullOrEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("DateCertified").ToString()) Then
 
                 ' The date is reshaped to MM/dd/yyyy, the same pattern the auto-slash typing in
-                ' dtpOrigination_KeyUp produces.
+                ' DtpCertified_KeyUp produces.
                 DtpCertified.Text = CDate(BaseIrsFormVm.DtTax.Rows(0).Item("DateCertified").ToString()).ToString("MM/dd/yyyy")
 
             End If
@@ -287,7 +287,7 @@ Partial Public Class IrsForm1099LtcUc
     ''' This runs on both KeyUp and TextChanged. Setting sender.Text below raises TextChanged again.
     ''' That nested call stops because the text then ends in "/".
     ''' </summary>
-    Private Sub dtpOrigination_KeyUp(sender As Object, e As EventArgs) Handles DtpCertified.KeyUp, DtpCertified.TextChanged
+    Private Sub DtpCertified_KeyUp(sender As Object, e As EventArgs) Handles DtpCertified.KeyUp, DtpCertified.TextChanged
         'Selected key is -Delete OR -Backspace OR n/a
         If _changeCode = Keys.Back Or String.IsNullOrEmpty(sender.text) Then Exit Sub
         DtpCertified.ForeColor = Color.Black 'Show text 
@@ -307,11 +307,11 @@ Partial Public Class IrsForm1099LtcUc
 
     End Sub
 
-    Private Sub dtpOrigination_KeyDown(sender As Object, e As KeyEventArgs) Handles DtpCertified.KeyDown
+    Private Sub DtpCertified_KeyDown(sender As Object, e As KeyEventArgs) Handles DtpCertified.KeyDown
         _changeCode = e.KeyCode
     End Sub
 
-    Private Sub dtpOrigination_Click(sender As Object, e As EventArgs) Handles DtpCertified.Click
+    Private Sub DtpCertified_Click(sender As Object, e As EventArgs) Handles DtpCertified.Click
 
         ' "MM/DD/YYYY" is the hint text. It is cleared on first click so the typed date does not
         ' get appended to it.

@@ -157,7 +157,7 @@ Partial Public Class IrsForm1099LtcUc
     Public BChange As Boolean = False
     Public Vm As IrsForm1099LtcVm = New IrsForm1099LtcVm(_currentRecipientVm)
 
-    Private Sub IrsFor1099INTUC_Load(eventSender As Object, eventArgs As EventArgs) Handles MyBase.Load
+    Private Sub IrsForm1099LtcUc_Load(eventSender As Object, eventArgs As EventArgs) Handles MyBase.Load
         Style.ChangeFormColors(Me)
         Style.ChangeControlColors(Me)
         BChange = False

@@ -84,7 +84,7 @@ Partial Public Class IrsForm1099Quc
     ''' Every character that is not a letter is dropped for key presses this control receives,
     ''' including digits and Backspace.
     ''' </summary>
-    Private Sub IrsForm1099ptarUC_KeyPressletter(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
+    Private Sub IrsForm1099Quc_KeyPress(sender As Object, e As KeyPressEventArgs) Handles Me.KeyPress
         If Not Char.IsLetter(e.KeyChar) Then
             e.Handled = True
         End If

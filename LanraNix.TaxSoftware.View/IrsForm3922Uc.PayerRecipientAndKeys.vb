@@ -215,7 +215,7 @@ Partial Public Class IrsForm3922Uc
     ''' then the last character is "/", so it stops. Example: "12" becomes "12/" and "12/34" becomes
     ''' "12/34/".
     ''' </summary>
-    Private Sub txtDateAcquired_KeyUp(sender As Object, e As EventArgs) Handles txtDategranted.TextChanged, txtDateExercised.TextChanged, txtDateTransferred.TextChanged
+    Private Sub DateBox_TextChanged(sender As Object, e As EventArgs) Handles txtDategranted.TextChanged, txtDateExercised.TextChanged, txtDateTransferred.TextChanged
         ' _changeCode holds the last key from KeyDown. After Backspace no slash is added, so "12/"
         ' backspaced to "12" stays "12". The code keeps that value until the next KeyDown, so text
         ' set from code right after a Backspace is not recolored.
@@ -228,13 +228,13 @@ Partial Public Class IrsForm3922Uc
             End If
         End If
     End Sub
-    Private Sub dtpOrigination_KeyDown(sender As Object, e As KeyEventArgs) Handles txtDategranted.KeyDown, txtDateExercised.KeyDown, txtDateTransferred.KeyDown
+    Private Sub DateBox_KeyDown(sender As Object, e As KeyEventArgs) Handles txtDategranted.KeyDown, txtDateExercised.KeyDown, txtDateTransferred.KeyDown
         ' KeyDown fires before KeyPress, TextChanged and KeyUp, so the key is recorded before the
         ' slash rule reads it.
         _changeCode = e.KeyCode
     End Sub
 
-    Private Sub dtpOrigination_Click(sender As Object, e As EventArgs) Handles txtDategranted.Click, txtDateExercised.Click, txtDateTransferred.Click
+    Private Sub DateBox_Click(sender As Object, e As EventArgs) Handles txtDategranted.Click, txtDateExercised.Click, txtDateTransferred.Click
         If sender.text = "MM/DD/YYYY" Then
             sender.text = ""
             sender.ForeColor = Color.Black
