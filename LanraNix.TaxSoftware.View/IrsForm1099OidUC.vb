@@ -84,7 +84,7 @@ Partial Public Class IrsForm1099OidUc
     ''' <summary>
     ''' This is a plain public field, so setting it from outside raises no event or notification.
     ''' </summary>
-    Public BChange As Boolean = False '2788NG
+    Public BChange As Boolean = False
     ''' <summary>
     ''' Field initializers run before the constructor body, and nothing in this class assigns
     ''' _currentRecipientVm first, so this view model is always constructed with Nothing as its
@@ -101,7 +101,7 @@ Partial Public Class IrsForm1099OidUc
         ' This call is required by the designer.
         InitializeComponent()
         ' Add any initialization after the InitializeComponent() call.
-        BChange = False '2788NG
+        BChange = False
     End Sub
 
 
