@@ -108,7 +108,7 @@ Partial Public Class IrsForm1099LtcUc
         ' With no last name and no city/state/zip, there is no recipient yet, so the Filer dialog
         ' opens to add a new one.
         If String.IsNullOrEmpty(txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then 'Added once user click other tab
-            Dim frmFiler As New Filer(_currMdiHostVm, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}
+            Dim frmFiler As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}
             If frmFiler.ShowDialog() <> DialogResult.Cancel Then
                 DirectCast(ParentForm, DataList).CollectingRecipients()
                 ResetPayerAndRecipientData()
@@ -138,16 +138,16 @@ Partial Public Class IrsForm1099LtcUc
             End If
         Else
             '' added after capture data  
-            Dim objRecipientVm As New RecipientVm(_currMdiHostVm, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
+            Dim objRecipientVm As New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Vm.RecipientId)
 
-            Dim FrmFilers As New Filer(_currMdiHostVm, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm, objRecipientVm,
+            Dim FrmFilers As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, objRecipientVm,
                                        Filer.EntityTypeEnum.F1099Recipient)
             FrmFilers.ShowDialog()
             FrmFilers.Dispose()
             ' Payer and recipient are re-read after the dialog closes, so edits made in it show on
             ' this form.
-            Vm.RetrievePayerData(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
-            Vm.RetrieveRecipientData(CType(Vm, BaseIrsFormVm).CurrRecipientVm.Id, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
+            Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
+            Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             '' added after capture data
             FillData()
 
@@ -172,7 +172,7 @@ Partial Public Class IrsForm1099LtcUc
     End Sub
 
     Private Sub Payer_Click(sender As Object, e As EventArgs) Handles txtFilerName.Click, txtFilerAddressCityStateZip.Click, txtFilerAddressLine2.Click, txtFilerAddressLine1.Click, txtTaxpayerNo.Click, txtFilerPhone.Click
-        Dim objFilerVm As New FilerVm(_currMdiHostVm, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id, String.Empty)
+        Dim objFilerVm As New FilerVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm.Id, String.Empty)
         Dim frmFilers As New Filer(_currMdiHostVm, objFilerVm, Nothing, Filer.EntityTypeEnum.FFiler)
         With frmFilers
             .cboKindOfPayer.DataSource = EnumUtil.GetListEnumDescriptions(Of KindOfPayerEnum)
@@ -189,10 +189,10 @@ Partial Public Class IrsForm1099LtcUc
         ' When no recipient is shown, the form is reset to the payer alone. Otherwise payer and
         ' recipient are re-read to pick up dialog edits.
         If String.IsNullOrEmpty(txtRecipientNameFirst.Text) AndAlso String.IsNullOrEmpty(txtCompanyName.Text) Then
-            SetNewViewModelByBtn(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
+            SetNewViewModelByBtn(Vm.CurrRecipientVm.ParentFilerVm.Id)
         Else
-            Vm.RetrievePayerData(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
-            Vm.RetrieveRecipientData(CType(Vm, BaseIrsFormVm).CurrRecipientVm.Id, CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id)
+            Vm.RetrievePayerData(Vm.CurrRecipientVm.ParentFilerVm.Id)
+            Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
             FillData()
         End If
     End Sub
@@ -218,55 +218,55 @@ Partial Public Class IrsForm1099LtcUc
     ''' below cannot hit Nothing. With no filer row, nothing is changed.
     ''' </summary>
     Private Sub FillPayerData()
-        If CType(Vm, BaseIrsFormVm).CurrRecipientVm Is Nothing Then
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm = New RecipientVm
+        If Vm.CurrRecipientVm Is Nothing Then
+            Vm.CurrRecipientVm = New RecipientVm
         End If
         If BaseIrsFormVm.DtFiler.Rows.Count > 0 Then
-            If CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm Is Nothing Then
-                CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm = New FilerVm()
+            If Vm.CurrRecipientVm.ParentFilerVm Is Nothing Then
+                Vm.CurrRecipientVm.ParentFilerVm = New FilerVm()
             End If
             ' TaxId is stored encrypted and is decrypted before display.
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0).Item("TaxId").ToString)
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName1").ToString
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName2").ToString
-            txtTaxpayerNo.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.TaxId
+            Vm.CurrRecipientVm.ParentFilerVm.TaxId = DataEncryption.Decrypt(BaseIrsFormVm.DtFiler.Rows(0).Item("TaxId").ToString)
+            Vm.CurrRecipientVm.ParentFilerVm.EntityName1 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName1").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.EntityName2 = BaseIrsFormVm.DtFiler.Rows(0).Item("EntityName2").ToString
+            txtTaxpayerNo.Text = Vm.CurrRecipientVm.ParentFilerVm.TaxId
             ' As of TaxRight2012, combine the names for display
-            txtFilerName.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName1 & " " & CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityName2
-            If CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress Is Nothing Then
-                CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress = New AddressInfo
+            txtFilerName.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityName1 & " " & Vm.CurrRecipientVm.ParentFilerVm.EntityName2
+            If Vm.CurrRecipientVm.ParentFilerVm.EntityAddress Is Nothing Then
+                Vm.CurrRecipientVm.ParentFilerVm.EntityAddress = New AddressInfo
             End If
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine1 = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStreetLine1").ToString
-            txtFilerAddressLine1.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine1
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine2 = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStreetLine2").ToString
-            txtFilerAddressLine2.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine2
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.City = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressCity").ToString
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStateOrProvince").ToString
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressCountryCode").ToString
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressPostalCode").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine1 = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStreetLine1").ToString
+            txtFilerAddressLine1.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine1
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine2 = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStreetLine2").ToString
+            txtFilerAddressLine2.Text = Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.AddressLine2
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.City = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressCity").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressStateOrProvince").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressCountryCode").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode = BaseIrsFormVm.DtFiler.Rows(0).Item("AddressPostalCode").ToString
 
             Dim CountryInfo As String
             ' UCase lets "us" match too. US addresses leave the country out, giving "City, ST
             ' 12345". Others read "City, ST, Country, 12345", with the country name from
             ' GetCountry.
-            If UCase(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) = "US" Then
+            If UCase(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) = "US" Then
                 CountryInfo = " "
             Else
-                CountryInfo = ", " & Vm.GetCountry(CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) & ", "
+                CountryInfo = ", " & Vm.GetCountry(Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.CountryCode) & ", "
             End If
             txtFilerAddressCityStateZip.Text =
-                CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.City & ", " &
-                    CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince &
+                Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.City & ", " &
+                    Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.StateOrProvince &
                     CountryInfo &
-                        CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode
+                        Vm.CurrRecipientVm.ParentFilerVm.EntityAddress.PostalCode
 
-            If CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Phone Is Nothing Then
-                CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Phone = New PhoneNumberVm
+            If Vm.CurrRecipientVm.ParentFilerVm.Phone Is Nothing Then
+                Vm.CurrRecipientVm.ParentFilerVm.Phone = New PhoneNumberVm
             End If
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Phone.Number = BaseIrsFormVm.DtFiler.Rows(0).Item("Phone").ToString
-            txtFilerPhone.Text = CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Phone.Number
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.ContactPerson = BaseIrsFormVm.DtFiler.Rows(0).Item("CompContactName").ToString
+            Vm.CurrRecipientVm.ParentFilerVm.Phone.Number = BaseIrsFormVm.DtFiler.Rows(0).Item("Phone").ToString
+            txtFilerPhone.Text = Vm.CurrRecipientVm.ParentFilerVm.Phone.Number
+            Vm.CurrRecipientVm.ParentFilerVm.ContactPerson = BaseIrsFormVm.DtFiler.Rows(0).Item("CompContactName").ToString
             ' The filer Id is overwritten from the row's filerId column.
-            CType(Vm, BaseIrsFormVm).CurrRecipientVm.ParentFilerVm.Id = CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString)
+            Vm.CurrRecipientVm.ParentFilerVm.Id = CInt(BaseIrsFormVm.DtFiler.Rows(0).Item("filerId").ToString)
 
         End If
     End Sub
