@@ -200,11 +200,11 @@ Partial Public Class IrsForm1099LtcUc
         If txtInsuredTaxId.Text.Length = 11 Then
             If Not ValidationTaxId.IsValidTaxId(txtInsuredTaxId.Text, True, False) Then
                 'Show the Validation warning message.
-                MsgBox("Please enter a valid TIN." & Chr(13) & Chr(10) & _
-                       "-TIN could not be:" & Chr(13) & Chr(10) & _
-                       "*First 3-digit: 666. " & Chr(13) & Chr(10) & _
-                       "*000-XX-XXXX, XXX-00-XXXX, XXX-XX-0000." & Chr(13) & Chr(10) & _
-                       "*123-45-6789, 219-09-9999, 078-05-1120." & Chr(13) & Chr(10) & _
+                MsgBox("Please enter a valid TIN." & vbCrLf & _
+                       "-TIN could not be:" & vbCrLf & _
+                       "*First 3-digit: 666. " & vbCrLf & _
+                       "*000-XX-XXXX, XXX-00-XXXX, XXX-XX-0000." & vbCrLf & _
+                       "*123-45-6789, 219-09-9999, 078-05-1120." & vbCrLf & _
                        "*111-11-1111, 222-22-2222, 333-33-3333, etc.", MsgBoxStyle.Exclamation, "Error")
 
             End If
