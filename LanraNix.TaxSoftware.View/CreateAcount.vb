@@ -247,7 +247,7 @@ Public Class CreateAcount
                     ' A downloaded update takes priority over logging in, because e-filing
                     ' requires the updated application.
                     If MdiHost.CheckUpdater() = MdiHost.UpdaterStatus.Downloaded Then
-                        If MsgBox(MdiHost.GetProductName().ToString() & " has new update ready to install. Click " & Chr(34) & "OK" & Chr(34) & " to close the application and install the update. " & vbCrLf & "Note: The application needs to be updated to e-file the forms.", MsgBoxStyle.OkCancel, "New version found") = MsgBoxResult.Ok Then
+                        If MsgBox(MdiHost.GetProductName() & " has new update ready to install. Click " & ControlChars.Quote & "OK" & ControlChars.Quote & " to close the application and install the update. " & vbCrLf & "Note: The application needs to be updated to e-file the forms.", MsgBoxStyle.OkCancel, "New version found") = MsgBoxResult.Ok Then
                             MdiHost.RunUpdater(MdiHost.GetUpdater())
                         End If
                     Else

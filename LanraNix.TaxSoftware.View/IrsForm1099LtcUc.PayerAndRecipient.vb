@@ -10,18 +10,17 @@ Partial Public Class IrsForm1099LtcUc
         ' read. The year box below is set either way.
         If BaseIrsFormVm.DtTax.Rows.Count > 0 Then
             chkIsVoid.Enabled = True
-            ' CheckState 1 is Checked and 0 is Unchecked. CBool throws if the column holds DBNull,
-            ' so these flag columns must always be filled.
-            chkIsCorrected.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsCorrected")), 1, 0)
+            ' CBool throws if the column holds DBNull, so these flag columns must always be filled.
+            chkIsCorrected.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsCorrected")), CheckState.Checked, CheckState.Unchecked)
             Vm.RecipientId = CInt(BaseIrsFormVm.DtTax.Rows(0).Item("RecipientId").ToString())
             Vm.TransId = BaseIrsFormVm.DtTax.Rows(0).Item("ClientId").ToString()
             txtAccountNumber.Text = BaseIrsFormVm.DtTax.Rows(0).Item("AccountNumber").ToString().Trim()
-            chkIsVoid.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsVoid")), 1, 0)
-            chkIsQualifiedContract.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsQualifiedContract")), 1, 0)
-            chkIsPerDiem.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsPerDiem")), 1, 0)
-            chkIsReimbursed.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsReimbursed")), 1, 0)
-            chkIsChronically.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsChronically")), 1, 0)
-            chkIsTerminally.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsTerminally")), 1, 0)
+            chkIsVoid.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsVoid")), CheckState.Checked, CheckState.Unchecked)
+            chkIsQualifiedContract.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsQualifiedContract")), CheckState.Checked, CheckState.Unchecked)
+            chkIsPerDiem.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsPerDiem")), CheckState.Checked, CheckState.Unchecked)
+            chkIsReimbursed.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsReimbursed")), CheckState.Checked, CheckState.Unchecked)
+            chkIsChronically.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsChronically")), CheckState.Checked, CheckState.Unchecked)
+            chkIsTerminally.CheckState = If(CBool(BaseIrsFormVm.DtTax.Rows(0).Item("IsTerminally")), CheckState.Checked, CheckState.Unchecked)
             txtAmtGrossBenefits.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("AmtGrossBenefits").ToString().Trim())
             txtAmtDeathBenefits.Text = GetNumEmpty(BaseIrsFormVm.DtTax.Rows(0).Item("AmtDeathBenefits").ToString().Trim())
             txtInsuredTaxId.Text = BaseIrsFormVm.DtTax.Rows(0).Item("InsuredTaxId").ToString().Trim()
@@ -110,7 +109,7 @@ Partial Public Class IrsForm1099LtcUc
         If String.IsNullOrEmpty(txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then 'Added once user click other tab
             Dim frmFiler As New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}
             If frmFiler.ShowDialog() <> DialogResult.Cancel Then
-                DirectCast(ParentForm, DataList).CollectingRecipients()
+                theDataList.CollectingRecipients()
                 ResetPayerAndRecipientData()
                 Enabled = False
             End If

@@ -100,12 +100,11 @@ Partial Public Class IrsForm1099OidUc
         ' year.
         If IrsForm1099OidVm.DtTax.Rows.Count > 0 Then
             chkIsVoid.Enabled = True
-            ' If(..., 1, 0) maps to CheckState.Checked and CheckState.Unchecked.
-            chkIsCorrected.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsCorrected")), 1, 0)
+            chkIsCorrected.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsCorrected")), CheckState.Checked, CheckState.Unchecked)
             Vm.RecipientId = CInt(IrsForm1099OidVm.DtTax.Rows(0)("RecipientId").ToString)
             ' An empty TransId later decides that Recipient_Click works on the not-ready grid.
             Vm.TransId = IrsForm1099OidVm.DtTax.Rows(0)("ClientId").ToString()
-            chkIsVoid.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsVoid")), 1, 0)
+            chkIsVoid.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsVoid")), CheckState.Checked, CheckState.Unchecked)
             txtAccountNumber.Text = IrsForm1099OidVm.DtTax.Rows(0)("AccountNumber").ToString().Trim()
             txtAmtOriginalIssue.Text = GetNumEmpty(IrsForm1099OidVm.DtTax.Rows(0)("AmtOriginalIssue").ToString())
             txtAmtPeriodicInterest.Text = GetNumEmpty(IrsForm1099OidVm.DtTax.Rows(0)("AmtPeriodicInterest").ToString())
@@ -125,9 +124,9 @@ Partial Public Class IrsForm1099OidUc
             txtStateIDNo2.Text = IrsForm1099OidVm.DtTax.Rows(0)("StateIDNo2").ToString().Trim()
             txtStateTaxWithheld1.Text = GetNumEmpty(IrsForm1099OidVm.DtTax.Rows(0)("StateTaxWithheld1").ToString())
             txtStateTaxWithheld2.Text = GetNumEmpty(IrsForm1099OidVm.DtTax.Rows(0)("StateTaxWithheld2").ToString())
-            chkIsFATCA.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsFATCA")), 1, 0)
+            chkIsFATCA.CheckState = If(CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsFATCA")), CheckState.Checked, CheckState.Unchecked)
             chkIsSecondTaxIdNoticed.CheckState = If(
-                CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsSecondTaxIdNoticed")), 1, 0)
+                CBool(IrsForm1099OidVm.DtTax.Rows(0)("IsSecondTaxIdNoticed")), CheckState.Checked, CheckState.Unchecked)
         End If
         ' Takes the last two digits of the tax year, so 2023 becomes "23". The year needs at least
         ' four characters, and this runs even when there is no tax row.
@@ -228,7 +227,7 @@ Partial Public Class IrsForm1099OidUc
             Dim dr As DialogResult = fromRecipient.ShowDialog()
             'this filled the data grid with values of a recipient record just been added.
             If dr <> System.Windows.Forms.DialogResult.Cancel Then
-                TryCast(ParentForm, DataList).CollectingRecipients()
+                dataListForm.CollectingRecipients()
                 ResetPayerAndRecipientData()
                 ' The panel stays disabled after an add until SetNewViewModelByBtn enables it
                 ' again.

@@ -277,8 +277,8 @@ Partial Public Class IrsForm1099Quc
             ' The void box is enabled only once a saved row is loaded; both reset methods disable
             ' it again.
             chkIsVoid.Enabled = True
-            ' Maps the flag to CheckState 1 (Checked) or 0 (Unchecked). CBool throws on DBNull.
-            chkIsCorrected.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsCorrected")), 1, 0)
+            ' CBool throws on DBNull.
+            chkIsCorrected.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsCorrected")), CheckState.Checked, CheckState.Unchecked)
 
             Vm.RecipientId = CInt(Vm.DtTax.Rows(0)("RecipientId").ToString())
             Vm.TransId = Vm.DtTax.Rows(0)("ClientId").ToString()
@@ -291,13 +291,13 @@ Partial Public Class IrsForm1099Quc
             txtAmtEarnings.Text = GetNumEmpty(Vm.DtTax.Rows(0)("AmtEarnings").ToString())
             txtAmtBasis.Text = GetNumEmpty(Vm.DtTax.Rows(0)("AmtBasis").ToString())
 
-            chkIsTrustee.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsTrustee")), 1, 0)
-            chkIsPrivate.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsPrivate")), 1, 0)
-            chkIsState.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsState")), 1, 0)
-            chkIsCoverdell.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsCoverdell")), 1, 0)
-            chkIsBeneficiary.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsBeneficiary")), 1, 0)
+            chkIsTrustee.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsTrustee")), CheckState.Checked, CheckState.Unchecked)
+            chkIsPrivate.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsPrivate")), CheckState.Checked, CheckState.Unchecked)
+            chkIsState.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsState")), CheckState.Checked, CheckState.Unchecked)
+            chkIsCoverdell.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsCoverdell")), CheckState.Checked, CheckState.Unchecked)
+            chkIsBeneficiary.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsBeneficiary")), CheckState.Checked, CheckState.Unchecked)
 
-            chkIsVoid.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsVoid")), 1, 0)
+            chkIsVoid.CheckState = If(CBool(Vm.DtTax.Rows(0)("IsVoid")), CheckState.Checked, CheckState.Unchecked)
             txtAccountNumber.Text = Vm.DtTax.Rows(0)("AccountNumber").ToString()
         End If
         TxtYear.Text = BaseVm.SoftwareTaxYear.ToString().Substring(2, 2)

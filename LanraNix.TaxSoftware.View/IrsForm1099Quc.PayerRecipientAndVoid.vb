@@ -43,7 +43,7 @@ Partial Public Class IrsForm1099Quc
 
     Private Sub ComboBox_SelectedValueChanged(sender As Object, e As EventArgs)
 
-        GetDistribution(cbbDistributionCode.Text.ToString())
+        GetDistribution(cbbDistributionCode.Text)
         ' Any code change marks the form as changed.
         BChange = True
     End Sub
@@ -119,7 +119,7 @@ Partial Public Class IrsForm1099Quc
             ' Unless the dialog was cancelled, the list is refreshed, the fields are cleared and
             ' this control is disabled. SetNewViewModelByBtn enables it again.
             If popUpNewRecipient.ShowDialog() <> DialogResult.Cancel Then
-                CType(Me.ParentForm, DataList).CollectingRecipients()
+                m.CollectingRecipients()
                 ResetPayerAndRecipientData()
                 Me.Enabled = False
             End If
@@ -158,7 +158,7 @@ Partial Public Class IrsForm1099Quc
             Vm.RetrieveRecipientData(Vm.CurrRecipientVm.Id, Vm.CurrRecipientVm.ParentFilerVm.Id)
 
             FillData()
-            CType(Me.ParentForm, DataList).CollectingRecipients()
+            m.CollectingRecipients()
             If Not String.IsNullOrEmpty(Vm.TransId) Then
                 ' The row index saved before the dialog is reused on the refreshed list, so it
                 ' assumes the row order did not change.

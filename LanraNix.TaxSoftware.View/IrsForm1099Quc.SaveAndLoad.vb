@@ -149,7 +149,7 @@ Partial Public Class IrsForm1099Quc
         FillData()
         FillTaxData()
         _payerId = filer
-        GetDistribution(cbbDistributionCode.Text.ToString)
+        GetDistribution(cbbDistributionCode.Text)
         BChange = False
         Me.Enabled = True
     End Sub

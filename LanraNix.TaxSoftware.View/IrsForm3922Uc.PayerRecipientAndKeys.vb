@@ -38,7 +38,7 @@ Partial Public Class IrsForm3922Uc
         If String.IsNullOrEmpty(txtRecipientNameLast.Text) AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
             frm = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}
             If frm.ShowDialog() <> DialogResult.Cancel Then
-                TryCast(ParentForm, DataList).CollectingRecipients()
+                dataList.CollectingRecipients()
                 ResetPayerAndRecipientData()
                 Me.Enabled = False
             End If
