@@ -182,7 +182,7 @@ Partial Public Class IrsForm1099LtcUc
     End Sub
 
     ''' <summary>
-    ''' The TIN takes digits, "-" and Backspace; txtTaxId_Leave formats it.
+    ''' The TIN takes digits, "-" and Backspace; txtInsuredTaxId_Leave formats it.
     ''' </summary>
     Private Sub txtInsuredTaxId_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtInsuredTaxId.KeyPress
         If Not Char.IsDigit(e.KeyChar) AndAlso e.KeyChar <> "-"c AndAlso e.KeyChar <> ControlChars.Back Then

@@ -126,10 +126,10 @@ Partial Public Class IrsForm1099LtcUc
                 If theDataList.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     theDataList.dgvRecipFormsNotReadyForFiling.Rows.Item(0).Selected = True
                     ' Cell 0 of the row holds the recipient id passed to RetrieveRecipientData.
-                    Dim obFillNum = theDataList.dgvRecipFormsNotReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
+                    Dim recipientId = theDataList.dgvRecipFormsNotReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
                     Vm.RecipientId = theDataList.dgvRecipFormsNotReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
                     theDataList.dgvRecipFormsNotReadyForFiling.CurrentCell = theDataList.dgvRecipFormsNotReadyForFiling.Item(1, 0)
-                    Vm.RetrieveRecipientData(obFillNum, theDataList.SelectedFiler.Id)
+                    Vm.RetrieveRecipientData(recipientId, theDataList.SelectedFiler.Id)
                     FillData()
                     Return
                 End If
@@ -158,9 +158,9 @@ Partial Public Class IrsForm1099LtcUc
                 ' selected again by index.
                 theDataList.dgvRecipFormsReadyForFiling.Rows.Item(_readyFillNum).Selected = True
                 theDataList.dgvRecipFormsReadyForFiling.CurrentCell = theDataList.dgvRecipFormsReadyForFiling.Item(1, _readyFillNum)
-                Dim obFillNum = theDataList.dgvRecipFormsReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
+                Dim recipientId = theDataList.dgvRecipFormsReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
                 Vm.RecipientId = theDataList.dgvRecipFormsReadyForFiling.SelectedRows.Item(0).Cells.Item(0).Value
-                Vm.RetrieveRecipientData(obFillNum, theDataList.SelectedFiler.Id)
+                Vm.RetrieveRecipientData(recipientId, theDataList.SelectedFiler.Id)
 
                 FillData()
 

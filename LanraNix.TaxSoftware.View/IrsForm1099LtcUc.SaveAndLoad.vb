@@ -191,7 +191,7 @@ Partial Public Class IrsForm1099LtcUc
         Vm.InsuredState = String.Empty
         Vm.InsuredZip = String.Empty
     End Sub
-    Private Sub txtTaxId_Leave(sender As Object, e As EventArgs) Handles txtInsuredTaxId.Leave
+    Private Sub txtInsuredTaxId_Leave(sender As Object, e As EventArgs) Handles txtInsuredTaxId.Leave
 
         txtInsuredTaxId.Text = StringUtil.GetFormattedTaxId(txtInsuredTaxId.Text, True)
         ' A formatted taxpayer number is 11 characters, 9 digits plus two hyphens as in

@@ -200,8 +200,7 @@ Partial Public Class IrsForm1099OidUc
 
     Private Sub StateBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
         Dim txtBox As TextBox = DirectCast(sender, TextBox)
-        Dim s As String = txtBox.Text
-        txtBox.Text = UCase(s)
+        txtBox.Text = UCase(txtBox.Text)
     End Sub
     Private Sub Recipient_Click(sender As Object, e As EventArgs) Handles txtRecipientAddressCityStateZip.Click, txtFederalNum.Click
         'Find the win form of the user control
@@ -224,9 +223,8 @@ Partial Public Class IrsForm1099OidUc
         If String.IsNullOrEmpty(txtRecipientNameLast.Text) _
             AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
             Dim fromRecipient As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}
-            Dim dr As DialogResult = fromRecipient.ShowDialog()
             'this filled the data grid with values of a recipient record just been added.
-            If dr <> System.Windows.Forms.DialogResult.Cancel Then
+            If fromRecipient.ShowDialog() <> System.Windows.Forms.DialogResult.Cancel Then
                 dataListForm.CollectingRecipients()
                 ResetPayerAndRecipientData()
                 ' The panel stays disabled after an add until SetNewViewModelByBtn enables it
@@ -236,9 +234,9 @@ Partial Public Class IrsForm1099OidUc
             ' Once the dialog closes, the same form is switched to "return" mode. Only an empty
             ' list from SaveData leads to the reload and selection of the first row below.
             fromRecipient.CheckSave = "return"
-            Dim iReturn As List(Of String) = fromRecipient.SaveData()
+            Dim messages As List(Of String) = fromRecipient.SaveData()
             fromRecipient.Dispose()
-            If iReturn.Count = 0 Then
+            If messages.Count = 0 Then
                 dataListForm.CollectingRecipients()
                 If dataListForm.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
                     dataListForm.dgvRecipFormsNotReadyForFiling.Rows(0).Selected = True
@@ -253,9 +251,9 @@ Partial Public Class IrsForm1099OidUc
             End If
 
         Else
-            Dim oneRa As RecipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm,
+            Dim recipientVm As RecipientVm = New RecipientVm(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm,
                                                        Vm.RecipientId)
-            Dim frm As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, oneRa, Filer.EntityTypeEnum.F1099Recipient)
+            Dim frm As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, recipientVm, Filer.EntityTypeEnum.F1099Recipient)
             frm.ShowDialog()
             frm.Dispose()
             ' Payer and recipient are both reloaded because the dialog may have changed either

@@ -127,9 +127,9 @@ Partial Public Class IrsForm1099Quc
 
             ' When nothing was saved and the not-ready list has rows, the first row is selected
             ' and its recipient is loaded.
-            Dim savedCount = popUpNewRecipient.SaveData.Count
+            Dim messageCount = popUpNewRecipient.SaveData.Count
             popUpNewRecipient.Dispose()
-            If savedCount <> 0 Then
+            If messageCount <> 0 Then
             Else
                 m.CollectingRecipients()
 

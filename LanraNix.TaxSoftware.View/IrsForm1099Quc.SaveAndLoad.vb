@@ -105,8 +105,7 @@ Partial Public Class IrsForm1099Quc
         End If
         CopyViewToVm()
 
-        Dim objValidator As New Validator1099Q()
-        Dim dict As Dictionary(Of String, String) = objValidator.Valid(Vm)
+        Dim dict As Dictionary(Of String, String) = New Validator1099Q().Valid(Vm)
 
         ' BChange stays True on failed validation, so the panel still reports unsaved edits.
         If (dict.Count > 0) Then

@@ -128,8 +128,7 @@ Partial Public Class IrsForm3922Uc
             Return ""
         Else
             dbDataNum = Replace(dbDataNum, ",", String.Empty)
-            Dim result As String = CDec(dbDataNum).ToString("#,###,###,##0.00")
-            Return result
+            Return CDec(dbDataNum).ToString("#,###,###,##0.00")
         End If
     End Function
 

@@ -46,9 +46,9 @@ Partial Public Class IrsForm3922Uc
             frm.CheckSave = "return"
             ' The grid is reloaded and its first row loaded only when SaveData returns an empty
             ' collection.
-            Dim saveCount = frm.SaveData().Count
+            Dim messageCount = frm.SaveData().Count
             frm.Dispose()
-            If saveCount = 0 Then
+            If messageCount = 0 Then
                 dataList.CollectingRecipients()
 
                 If dataList.dgvRecipFormsNotReadyForFiling.Rows.Count > 0 Then
@@ -295,14 +295,14 @@ Partial Public Class IrsForm3922Uc
         End If
     End Sub
 
-    Private Sub txtDateTransferred_Enter(sender As Object, e As EventArgs) Handles txtDategranted.Enter, txtDateExercised.Enter, txtDateTransferred.Enter
+    Private Sub DateBox_Enter(sender As Object, e As EventArgs) Handles txtDategranted.Enter, txtDateExercised.Enter, txtDateTransferred.Enter
         If sender.text = "MM/DD/YYYY" Then
             sender.text = ""
         End If
         sender.ForeColor = Color.Black
     End Sub
 
-    Private Sub txtDateTransferred_KeyUp(sender As Object, e As KeyEventArgs) Handles txtDategranted.KeyUp, txtDateExercised.KeyUp, txtDateTransferred.KeyUp
+    Private Sub DateBox_KeyUp(sender As Object, e As KeyEventArgs) Handles txtDategranted.KeyUp, txtDateExercised.KeyUp, txtDateTransferred.KeyUp
 
         If Not (_changeCode = Keys.Back Or String.IsNullOrEmpty(sender.text)) Then
             sender.ForeColor = Color.Black
