@@ -287,7 +287,7 @@ Partial Public Class IrsForm1099LtcUc
     ''' That nested call stops because the text then ends in "/".
     ''' </summary>
     Private Sub DtpCertified_KeyUp(sender As Object, e As EventArgs) Handles DtpCertified.KeyUp, DtpCertified.TextChanged
-        'Selected key is -Delete OR -Backspace OR n/a
+        'Selected key is Backspace, or the box is empty
         If _changeCode = Keys.Back Or String.IsNullOrEmpty(sender.text) Then Exit Sub
         DtpCertified.ForeColor = Color.Black 'Show text 
 

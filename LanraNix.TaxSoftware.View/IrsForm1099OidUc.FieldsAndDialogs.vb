@@ -219,7 +219,7 @@ Partial Public Class IrsForm1099OidUc
             _readyFillNum = dataListForm.dgvRecipFormsReadyForFiling.CurrentCell.RowIndex
         End If
 
-        'this portion is the event when the user clicks the add button
+        'with no recipient shown, the dialog opens to add one
         If String.IsNullOrEmpty(txtRecipientNameLast.Text) _
             AndAlso String.IsNullOrEmpty(txtRecipientAddressCityStateZip.Text) Then
             Dim fromRecipient As Filer = New Filer(_currMdiHostVm, Vm.CurrRecipientVm.ParentFilerVm, Nothing, Filer.EntityTypeEnum.F1099Recipient) With {.CheckSave = "save", .StartPosition = FormStartPosition.CenterParent}

@@ -126,7 +126,7 @@ Namespace Global.LanraNix.TaxSoftware.ViewModel
         End Function
 
         ''' <summary>
-        ''' An amount as the database keeps it: Nothing for an empty box.
+        ''' An amount as the database keeps it: DBNull for an empty box.
         ''' </summary>
         Protected Shared Function Amount(text As String) As Object
             Return If(String.IsNullOrEmpty(text), DBNull.Value, CObj(CDec(text)))
