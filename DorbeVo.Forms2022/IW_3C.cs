@@ -27,7 +27,7 @@ namespace DorbeVo.Forms2022
     }
 
     [DataInterface]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     [FormType("W-3C")]
     [ImportExportTitle("W-3C")]
     [DisplayOrder(27)]

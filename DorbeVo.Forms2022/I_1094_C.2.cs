@@ -5,7 +5,7 @@ namespace DorbeVo.Forms2022
     using System.ComponentModel.DataAnnotations;
     
     [FormType("1094-C")]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [ImportExportTitle("1094-C")]
     [DataInterface()]
     [DisplayOrder(28)]

@@ -3,7 +3,7 @@ using System.Collections.Generic;
 
 namespace DorbeVo.Forms2022
 {
-    [DataInterface, FormYear((short)2022), FormType("1095-C"), ImportExportTitle("1095-C"), DisplayOrder(29)]
+    [DataInterface, FormYear(2022), FormType("1095-C"), ImportExportTitle("1095-C"), DisplayOrder(29)]
     public interface I_1095_C : IId
     //Information that needs to be displayed to the user, and put into the model.
     {

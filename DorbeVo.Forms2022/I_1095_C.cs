@@ -11,7 +11,7 @@ namespace DorbeVo.Forms2022
 	/// "1095-C" form, so a field added here belongs to that year only.
 	/// </summary>
 	[DataInterface]
-	[FormYear((short) 2022)]
+	[FormYear(2022)]
 	[FormType("1095-C")]
 	[ImportExportTitle("1095-C")]
 	[DisplayOrder(29)]

@@ -7,7 +7,7 @@ namespace DorbeVo.Forms2022 {
 	/// Data interface for the 1099-C tax form that will be imported from the data file.
 	/// </summary>
 	[DataInterface]
-	[FormYear((short)2022)]
+	[FormYear(2022)]
 	[FormType("1099-C")]
 	[ImportExportTitle("1099-C")]
 	[DisplayOrder(8)] // Set to position 8 in the list.

@@ -7,7 +7,7 @@ namespace DorbeVo.Forms2022 {
 	/// Data interface for the 1099-CAP tax form that will be imported from the data file.
 	/// </summary>
 	[DataInterface]
-	[FormYear((short)2022)]
+	[FormYear(2022)]
 	[FormType("1099-CAP")]
 	[ImportExportTitle("1099-CAP")]
 	[DisplayOrder(15)] // Set to position 15 in the list.

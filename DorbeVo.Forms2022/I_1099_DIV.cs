@@ -7,7 +7,7 @@ using System.Linq.Expressions;
 namespace DorbeVo.Forms2022
 {
     [DataInterface]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-DIV")]
     [ImportExportTitle("1099-DIV")]
     [DisplayOrder(3)]

@@ -6,7 +6,7 @@ namespace DorbeVo.Forms2022
 {
 
     [DataInterface]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-G")]
     [ImportExportTitle("1099-G")]
     [DisplayOrder(14)]

@@ -8,7 +8,7 @@ namespace DorbeVo.Forms2022
     /// This interface associates with 2022 1099-INT.
     /// </summary>
     [DataInterface()]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-INT")]
     [ImportExportTitle("1099-INT")]
     [DisplayOrder(5)]

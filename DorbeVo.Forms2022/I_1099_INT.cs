@@ -20,7 +20,7 @@ namespace DorbeVo.Forms2022
     /// on the interface itself, apart from the 0–49 sequence on its properties.
     /// </summary>
     [DataInterface]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-INT")]
     [ImportExportTitle("1099-INT")]
     [DisplayOrder(5)]

@@ -5,7 +5,7 @@ using System.ComponentModel.DataAnnotations;
 
 namespace DorbeVo.Forms2022
 {
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-LTC")]
     [ImportExportTitle("1099-LTC")]
     [DisplayOrder(16)]

@@ -25,7 +25,7 @@ namespace DorbeVo.Forms2022
     /// 
     /// 4) these are the names that we can currently import from the CSV file.
     /// </summary>
-    [DataInterface, FormYear((Int16)2022), FormType("1099-Q"), ImportExportTitle("1099-Q"), DisplayOrder(22)]
+    [DataInterface, FormYear(2022), FormType("1099-Q"), ImportExportTitle("1099-Q"), DisplayOrder(22)]
     public interface I_1099_Q : IId
     {
         List<string> StateFilingList();

@@ -7,7 +7,7 @@ namespace DorbeVo.Forms2022
 {
     [DataInterface()] // This is used by the export/import methods
 
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [FormType("1099-SA")]
     [ImportExportTitle("1099-SA")]
     [DisplayOrder(23)]

@@ -12,7 +12,7 @@ namespace LanraNix.Utilities
         /// </summary>
         public static string ModifyView1099SaTotals()
         {
-            string qryInsertForm = @"BEGIN TRANSACTION;
+            string query = @"BEGIN TRANSACTION;
 				DROP VIEW IrsForm1099SaTotals;
                 CREATE VIEW IrsForm1099SaTotals AS
                 SELECT Filer.Id, FilerEntity.EntityName1 AS P_NAME, sa99.IsFinished AS FINISHED, FilerEntity.EntityName2 AS P_NAME2, 
@@ -27,7 +27,7 @@ namespace LanraNix.Utilities
                 GROUP BY FilerEntity.EntityName1, FilerEntity.EntityName2, FilerEntity.CompOfficeCode, FilerEntity.TaxId, sa99.IsFinished, Filer.Id
                 HAVING sa99.IsFinished = 1;
                 COMMIT;";
-            return qryInsertForm;
+            return query;
         }
         #endregion
 
@@ -229,7 +229,7 @@ namespace LanraNix.Utilities
         /// </summary>
         public static string ModifyTable5498Esa()
         {
-            string qryInsertForm = @"BEGIN TRANSACTION;
+            string query = @"BEGIN TRANSACTION;
 				DROP TABLE IF EXISTS sqlitestudio_temp_table;
 				PRAGMA foreign_keys = 0;
                 CREATE TABLE sqlitestudio_temp_table AS SELECT * FROM IrsFormData5498Esa;
@@ -267,7 +267,7 @@ namespace LanraNix.Utilities
                     PRAGMA foreign_keys = 1;
 		            COMMIT;";
 
-            return qryInsertForm;
+            return query;
         }
 
         /// <summary>

@@ -14,7 +14,7 @@ namespace LanviLor.Forms2022
 
     [PrintAttribute("5139_LCC-1099C-2022-OUTPUT.pdf")]
     [FormType("1099-C")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     public class Print_5139_LCC_1099C_2022_OUTPUT : IPrint
     {
         /// <summary>
@@ -34,11 +34,8 @@ namespace LanviLor.Forms2022
         /// </summary>
         public List<I_1099_C> ExtractOperableItems(List<object> objects)
         {
-            var tt = typeof(I_1099_C);
-            var film1 = objects.Where(q => tt.IsAssignableFrom(q.GetType()));
-            var film2 = film1.Select(q => (I_1099_C)q);
-            var film3 = film2.ToList();
-            return film3;
+            var formType = typeof(I_1099_C);
+            return objects.Where(q => formType.IsAssignableFrom(q.GetType())).Select(q => (I_1099_C)q).ToList();
         }
 
         /// <summary>
@@ -118,8 +115,8 @@ namespace LanviLor.Forms2022
             {
                 g.ApplyDataToPage(fdata);
             }
-            var tempFolder = g.SaveToFiles();
-            var render = new Render(tempFolder, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            var pageFiles = g.SaveToFiles();
+            var render = new Render(pageFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
             render.PrintPdf();
         }
 
@@ -200,7 +197,7 @@ namespace LanviLor.Forms2022
 
     [PrintAttribute("5138_LCB-1099C-Backer-2022-FrVwng.pdf")]
     [FormType("1099-C")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     public class Print_5138_LCB_1099C_Backer_2022_FrVwng : IPrint
     {
         /// <summary>
@@ -216,11 +213,8 @@ namespace LanviLor.Forms2022
 
         public List<I_1099_C> ExtractOperableItems(List<object> objects)
         {
-            var tt = typeof(I_1099_C);
-            var film1 = objects.Where(q => tt.IsAssignableFrom(q.GetType()));
-            var film2 = film1.Select(q => (I_1099_C)q);
-            var film3 = film2.ToList();
-            return film3;
+            var formType = typeof(I_1099_C);
+            return objects.Where(q => formType.IsAssignableFrom(q.GetType())).Select(q => (I_1099_C)q).ToList();
         }
 
         /// <summary>
@@ -296,8 +290,8 @@ namespace LanviLor.Forms2022
             {
                 g.ApplyDataToPage(fdata);
             }
-            var tempFolder = g.SaveToFiles();
-            var render = new Render(tempFolder, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            var pageFiles = g.SaveToFiles();
+            var render = new Render(pageFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
             render.PrintPdf();
         }
 
@@ -366,7 +360,7 @@ namespace LanviLor.Forms2022
 
     [PrintAttribute("5139_LCC-1099C-2022-FrVwng.pdf")]
     [FormType("1099-C")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     public class Print_5139_LCC_1099C_2022_FrVwng : IPrint
     {
         /// <summary>
@@ -381,11 +375,8 @@ namespace LanviLor.Forms2022
 
         public List<I_1099_C> ExtractOperableItems(List<object> objects)
         {
-            var tt = typeof(I_1099_C);
-            var film1 = objects.Where(q => tt.IsAssignableFrom(q.GetType()));
-            var film2 = film1.Select(q => (I_1099_C)q);
-            var film3 = film2.ToList();
-            return film3;
+            var formType = typeof(I_1099_C);
+            return objects.Where(q => formType.IsAssignableFrom(q.GetType())).Select(q => (I_1099_C)q).ToList();
         }
 
         public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
@@ -455,8 +446,8 @@ namespace LanviLor.Forms2022
             }
             // Pages are written to files in a temp folder, which Render prints using the
             // pre-printed offsets.
-            var tempFolder = g.SaveToFiles();
-            var render = new Render(tempFolder, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            var pageFiles = g.SaveToFiles();
+            var render = new Render(pageFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
             render.PrintPdf();
         }
 
@@ -523,7 +514,7 @@ namespace LanviLor.Forms2022
 
     [PrintAttribute("5139_LCC-1099C-Backer-2022-FrVwng.pdf")]
     [FormType("1099-C")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     public class Print_5139_LCC_1099C_Backer_2022_FrVwng : IPrint
     {
         /// <summary>
@@ -538,11 +529,8 @@ namespace LanviLor.Forms2022
 
         public List<I_1099_C> ExtractOperableItems(List<object> objects)
         {
-            var tt = typeof(I_1099_C);
-            var film1 = objects.Where(q => tt.IsAssignableFrom(q.GetType()));
-            var film2 = film1.Select(q => (I_1099_C)q);
-            var film3 = film2.ToList();
-            return film3;
+            var formType = typeof(I_1099_C);
+            return objects.Where(q => formType.IsAssignableFrom(q.GetType())).Select(q => (I_1099_C)q).ToList();
         }
 
         public Stream PrintToPDF(List<object> forms, PrintParameters parameters)
@@ -612,8 +600,8 @@ namespace LanviLor.Forms2022
             }
             // Pages are written to files in a temp folder, which Render prints using the
             // pre-printed offsets.
-            var tempFolder = g.SaveToFiles();
-            var render = new Render(tempFolder, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+            var pageFiles = g.SaveToFiles();
+            var render = new Render(pageFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
             render.PrintPdf();
         }
 

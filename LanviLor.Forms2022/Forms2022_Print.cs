@@ -64,8 +64,8 @@ namespace LanviLor.Forms2022
             // packs successive recipients into the slots.
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5131_LDB_1099DIV_2022_OUTPUT.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5131_LDB_1099DIV_2022_OUTPUT.RESOURCE_NAME);
             // Pages are applied in the order FillFormsData returns them, which follows input
             // order.
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
@@ -104,8 +104,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5131_LDB_1099DIV_2022_OUTPUT.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5131_LDB_1099DIV_2022_OUTPUT.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -223,8 +223,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(PrintL1099DIV_Copy2_FrVwng_2022.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(PrintL1099DIV_Copy2_FrVwng_2022.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -253,8 +253,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(PrintL1099DIV_Copy2_FrVwng_2022.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(PrintL1099DIV_Copy2_FrVwng_2022.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -352,8 +352,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_OUTPUT.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_OUTPUT.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -382,8 +382,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_OUTPUT.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_OUTPUT.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -481,8 +481,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_CopyC_Copy1_Copy2.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_CopyC_Copy1_Copy2.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {
@@ -511,8 +511,8 @@ namespace LanviLor.Forms2022
             }
             var fieldsWithData = FillFormsData(fieldsToPrint, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Copy_A64);
 
-            var resource = Assembly.GetExecutingAssembly();
-            var stream = resource.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_CopyC_Copy1_Copy2.RESOURCE_NAME);
+            var assembly = Assembly.GetExecutingAssembly();
+            var stream = assembly.GetManifestResourceStream(Print_5132_LDC_1099DIV_2022_CopyC_Copy1_Copy2.RESOURCE_NAME);
             var pdfPrint = new Generate(stream, parameters.IsDraft, parameters.PrintType == PrintParameters.PrintTypeEnum.Full);
             foreach (var item in fieldsWithData)
             {

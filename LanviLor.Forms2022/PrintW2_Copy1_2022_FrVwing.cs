@@ -12,7 +12,7 @@ namespace LanviLor.Forms2022
     /// Fills the single-copy W-2 layout embedded under RESOURCE_NAME, one record per page.
     /// </summary>
     [FormType("W-2")]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [Print("W2_Copy1-2022-FrVwing.pdf")]
     public class PrintW2_Copy1_2022_FrVwing : IPrint
     {

@@ -126,8 +126,8 @@ namespace LanviLor.Forms2022
           generate.ApplyDataToPage(d);
         }
 
-        var doubleStrikeFix = generate.SaveToFiles();
-        Render render = new Render(doubleStrikeFix, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
+        var pageFiles = generate.SaveToFiles();
+        Render render = new Render(pageFiles, parameters.PrePrintedOffset, parameters.PrePrintedSizeOffset);
         render.PrintPdf();
       }
 

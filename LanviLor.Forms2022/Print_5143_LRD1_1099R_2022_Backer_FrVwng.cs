@@ -140,7 +140,7 @@ namespace LanviLor.Forms2022
 					{
 						foreach (FieldData fieldData in formData)
 						{
-							FieldData newData = fieldData.Clone() as FieldData;
+							FieldData newData = fieldData.Clone();
 							if (newData.Name.Contains("#"))
 							{
 								newData.Name = newData.Name + i.ToString();
@@ -162,7 +162,7 @@ namespace LanviLor.Forms2022
 				{
 					foreach (FieldData fieldData in formData)
 					{
-						FieldData newData = fieldData.Clone() as FieldData;
+						FieldData newData = fieldData.Clone();
 						if (newData.Name.Contains("#"))
 						{
 							newData.Name = newData.Name + internalCounter.ToString();

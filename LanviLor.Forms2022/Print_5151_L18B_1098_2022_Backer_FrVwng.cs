@@ -14,7 +14,7 @@ namespace LanviLor.Forms2022
     /// FORMS_PER_PAGE matches the 1 passed to FillFormsData.
     /// </summary>
     [FormType("1098")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     [Print("5151_L18B-1098-2022-Backer-FrVwng.pdf")]
     public class Print_5151_L18B_1098_2022_Backer_FrVwng: IPrint
     {

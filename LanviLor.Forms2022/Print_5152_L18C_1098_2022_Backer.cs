@@ -14,7 +14,7 @@ namespace LanviLor.Forms2022
     /// FORMS_PER_PAGE matches the value this class passes to FillFormsData.
     /// </summary>
     [FormType("1098")]
-    [FormYear((Int16)2022)]
+    [FormYear(2022)]
     [Print("5152_L18C-1098-2022-Backer.pdf")]
     public class Print_5152_L18C_1098_2022_Backer: IPrint
     {

@@ -18,7 +18,7 @@ namespace LanviLor.Forms2022
   /// </summary>
   [FormType("1099-B")]
   [Print( "5153_LBA-1099B-2022-OUTPUT.pdf" )]
-  [FormYear((Int16)2022)]
+  [FormYear(2022)]
   public class Print_5153_LBA_1099B_2022_OUTPUT : IPrint
     {
         public const string RESOURCE_NAME = "b2bfac42-2d1d-470e-a543-6a54ed383330";

@@ -17,7 +17,7 @@ namespace LanviLor.Forms2022
   /// </summary>
   [FormType("1099-B")]
   [Print( "5154_LBB-1099B-2022-Backer.pdf" )]
-  [FormYear((Int16)2022)]
+  [FormYear(2022)]
   public class Print_5154_LBB_1099B_2022_Backer : IPrint
     {
         public const string RESOURCE_NAME = "616e7ac4-3ca7-4507-8bf6-614dc51c1c93";

@@ -18,7 +18,7 @@ namespace LanviLor.Forms2022
   /// </summary>
   [FormType("1099-B")]
   [Print( "5154_LBB-1099B-2022-FrVwng.pdf" )]
-  [FormYear((Int16)2022)]
+  [FormYear(2022)]
   public class Print_5154_LBB_1099B_2022_FrVwng : IPrint
   {
     public const string RESOURCE_NAME = "3d94b1b6-7d21-4c8d-a03a-a1ebaaad6e06";

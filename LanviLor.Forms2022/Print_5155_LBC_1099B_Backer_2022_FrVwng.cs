@@ -18,7 +18,7 @@ namespace LanviLor.Forms2022
   /// </summary>
   [FormType("1099-B")]
   [Print( "5155_LBC-1099B-Backer-2022-FrVwng.pdf" )]
-  [FormYear((Int16)2022)]
+  [FormYear(2022)]
   public class Print_5155_LBC_1099B_Backer_2022_FrVwng : IPrint
   {
     public const string RESOURCE_NAME = "ceea195d-9051-45cc-ac9c-bf8b63bdac2e";

@@ -15,7 +15,7 @@ namespace LanviLor.Forms2022{
 		/// with "#" names suffixed 1.
 		/// </summary>
 		[FormType("W-2")]
-		[FormYear((short)2022)]
+		[FormYear(2022)]
 		[Print("5202_LW2B_W2-2022-Backer_FrVwing.pdf")]
 		public class Print_5202_LW2B_W2_2022_Backer_FrVwing : IPrint
 		{

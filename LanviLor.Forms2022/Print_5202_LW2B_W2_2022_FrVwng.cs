@@ -15,7 +15,7 @@ namespace LanviLor.Forms2022{
 		/// field names suffixed 1.
 		/// </summary>
 		[FormType("W-2")]
-		[FormYear((short)2022)]
+		[FormYear(2022)]
 		[Print("5202_LW2B_W2_2022_FrVwng.pdf")]
 		public class Print_5202_LW2B_W2_2022_FrVwng : IPrint
 		{

@@ -15,7 +15,7 @@ namespace LanviLor.Forms2022{
 		/// 2. Otherwise records A, B, C give pages [A#1, B#2] and [C#1].
 		/// </summary>
 		[FormType("W-2")]
-		[FormYear((short)2022)]
+		[FormYear(2022)]
 		[Print("5204_LW2D1-2022_Output.pdf")]
 		public class Print_5204_LW2D1_2022_Output : IPrint
 		{

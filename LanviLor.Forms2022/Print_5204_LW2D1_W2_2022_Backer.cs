@@ -15,7 +15,7 @@ namespace LanviLor.Forms2022{
 		/// record; other kinds put each record on its own page, with "#" names suffixed 1.
 		/// </summary>
 		[FormType("W-2")]
-		[FormYear((short)2022)]
+		[FormYear(2022)]
 		[Print("5204_LW2D1-W2-2022-Backer.pdf")]
 		public class Print_5204_LW2D1_W2_2022_Backer : IPrint
 		{

@@ -13,7 +13,7 @@ namespace LanviLor.Forms2022
     /// groups records into pages.
     /// </summary>
     [FormType("W-2")]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [Print("5205_L4UP-W2-2022.pdf")]
     public class Print_5205_L4UP_W2_2022 : IPrint
     {

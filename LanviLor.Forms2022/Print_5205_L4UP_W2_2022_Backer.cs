@@ -15,7 +15,7 @@ namespace LanviLor.Forms2022{
 		/// record; other kinds give one page per record, with "#" names suffixed 1.
 		/// </summary>
 		[FormType("W-2")]
-		[FormYear((short)2022)]
+		[FormYear(2022)]
 		[Print("5205_L4UP-W2-2022_Backer.pdf")]
 		public class Print_5205_L4UP_W2_2022_Backer : IPrint
 		{

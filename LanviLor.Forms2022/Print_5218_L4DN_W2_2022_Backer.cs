@@ -13,7 +13,7 @@ namespace LanviLor.Forms2022
     /// FillFormsData groups records into pages.
     /// </summary>
     [FormType("W-2")]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [Print("5218_L4DN-W2-2022-Backer.pdf")]
     public class Print_5218_L4DN_W2_2022_Backer : IPrint
     {

@@ -12,7 +12,7 @@ namespace LanviLor.Forms2022
     /// Fills the four-per-page W-2 layout embedded under RESOURCE_NAME.
     /// </summary>
     [FormType("W-2")]
-    [FormYear((short)2022)]
+    [FormYear(2022)]
     [Print("5218_L4DN-W2-2022_Output.pdf")]
     public class Print_5218_L4DN_W2_2022_Output : IPrint
     {

@@ -283,16 +283,16 @@ namespace FireFormData.Forms2022
 			_recipientFields.Add("Recipient_phone_");
 			_recipientFields.Add("Recipient_email_");
 
-			// The cast always succeeds because this class implements both interfaces. Running the
-			// checks through the interface lets the shared rules use the interface member names,
-			// which PayerToField and RecipientToField map back.
-			IFireFormPayer us = this as IFireFormPayer;
-			if (us != null)
+			// This class implements both interfaces. Running the checks through the interface lets
+			// the shared rules use the interface member names, which PayerToField and
+			// RecipientToField map back.
+			IFireFormPayer payer = this;
+			if (payer != null)
 			{
-				PayerValidation(us);
+				PayerValidation(payer);
 			}
 
-			IFireFormRecipient recipient = this as IFireFormRecipient;
+			IFireFormRecipient recipient = this;
 			if (recipient != null)
 			{
 				RecipientValidation(recipient);
@@ -359,9 +359,7 @@ namespace FireFormData.Forms2022
 			// this is an interpolated string.
 			string jsonErrors = $"{{ {string.Join(", ", errors)} }}";
 
-			var result1 = new ValidationResult(Id, valid, jsonErrors);
-
-			return result1;
+			return new ValidationResult(Id, valid, jsonErrors);
 		}
 		/// <summary>
 		/// Each ValidateTrue states the error condition, not the valid one, and a rule naming
