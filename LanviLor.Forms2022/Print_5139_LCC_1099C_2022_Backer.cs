@@ -20,10 +20,10 @@ namespace LanviLor.Forms2022
         /// </summary>
         public List<DorbeVo.Forms2022.I_1099_C> ExtractOperableItems(List<object> objects)
         {
-            Type personType = typeof(DorbeVo.Forms2022.I_1099_C);
+            Type formType = typeof(DorbeVo.Forms2022.I_1099_C);
 
             List<DorbeVo.Forms2022.I_1099_C> ret = objects
-                          .Where(q => personType.IsAssignableFrom(q.GetType()))
+                          .Where(q => formType.IsAssignableFrom(q.GetType()))
                           .Select(q => (DorbeVo.Forms2022.I_1099_C)q).ToList();
 
             return ret;
@@ -38,11 +38,11 @@ namespace LanviLor.Forms2022
                 throw new Exception("No printable forms found");
             }
             List<List<FieldData>> listofdata = new List<List<FieldData>>();
-            foreach (DorbeVo.Forms2022.I_1099_C f_2023 in printable_forms)
+            foreach (DorbeVo.Forms2022.I_1099_C form in printable_forms)
             {
                 // Each item must be the concrete FireFormData _1099_C type; any other
                 // implementation of the interface leaves f_C null here.
-                FireFormData.Forms2022._1099_C f_C = f_2023 as FireFormData.Forms2022._1099_C;
+                FireFormData.Forms2022._1099_C f_C = form as FireFormData.Forms2022._1099_C;
                 listofdata.Add(f_C.ToFieldData());
             }
             var prepared_data = FillFormsData(listofdata, FORMS_PER_PAGE, (parameters.FormKind == PrintParameters.FormKindEnum.Stapled));
@@ -72,9 +72,9 @@ namespace LanviLor.Forms2022
                 throw new Exception("No printable forms found");
             }
             List<List<FieldData>> listofdata = new List<List<FieldData>>();
-            foreach (DorbeVo.Forms2022.I_1099_C f_2023 in printable_forms)
+            foreach (DorbeVo.Forms2022.I_1099_C form in printable_forms)
             {
-                FireFormData.Forms2022._1099_C f_C = f_2023 as FireFormData.Forms2022._1099_C;
+                FireFormData.Forms2022._1099_C f_C = form as FireFormData.Forms2022._1099_C;
                 listofdata.Add(f_C.ToFieldData());
             }
             var prepared_data = FillFormsData(listofdata, FORMS_PER_PAGE, (parameters.FormKind == PrintParameters.FormKindEnum.Stapled));

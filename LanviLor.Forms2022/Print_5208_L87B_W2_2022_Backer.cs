@@ -34,8 +34,8 @@ namespace LanviLor.Forms2022
         public List<IW_2> ExtractOperableItems(List<object> objects)
         {
             var type = typeof(IW_2);
-            var constraintForms2 = objects.Where(q => type.IsAssignableFrom(q.GetType())).Select(q => (IW_2)q).ToList();
-            return constraintForms2;
+            var w2Forms = objects.Where(q => type.IsAssignableFrom(q.GetType())).Select(q => (IW_2)q).ToList();
+            return w2Forms;
 
         }
 
@@ -57,9 +57,9 @@ namespace LanviLor.Forms2022
 
             foreach (var item in printForms)
             {
-                var companionForm = item as FireFormData.Forms2022.W_2;
+                var w2 = item as FireFormData.Forms2022.W_2;
 
-                formsData.Add(companionForm.ToFieldData());
+                formsData.Add(w2.ToFieldData());
             }
 
             // Original forms take the same-recipient path in FillFormsData. All other kinds take
@@ -98,9 +98,9 @@ namespace LanviLor.Forms2022
 
             foreach (var item in printForms)
             {
-                var companionForm = item as FireFormData.Forms2022.W_2;
+                var w2 = item as FireFormData.Forms2022.W_2;
 
-                formsData.Add(companionForm.ToFieldData());
+                formsData.Add(w2.ToFieldData());
             }
 
             var formsDataFormatted = FillFormsData(formsData, FORMS_PER_PAGE, parameters.FormKind == DorbeVo.PrintParameters.FormKindEnum.Original);

@@ -44,8 +44,8 @@ namespace LanviLor.Forms2022
 
             foreach (var fullForm in forms2022)
             {
-                var form2020 = fullForm as W_2;
-                data.Add(form2020.ToFieldData());
+                var w2 = fullForm as W_2;
+                data.Add(w2.ToFieldData());
             }
 
             var filledData = FillFormsData(data, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Combine);
