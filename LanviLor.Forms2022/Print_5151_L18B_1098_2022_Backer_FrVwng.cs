@@ -10,8 +10,8 @@ using DorbeVo.Forms2022;
 namespace LanviLor.Forms2022
 {
     /// <summary>
-    /// Fills the double-sided backer front-viewing template with one recipient per page.
-    /// FORMS_PER_PAGE matches the 1 passed to FillFormsData.
+    /// Fills the double-sided backer front-viewing template with one recipient per page,
+    /// FORMS_PER_PAGE, which it passes to FillFormsData.
     /// </summary>
     [FormType("1098")]
     [FormYear(2022)]
@@ -59,7 +59,7 @@ namespace LanviLor.Forms2022
 
             // At one per page, both modes give one page per recipient, and "#" fields become name
             // + "1".
-            var fGroups = FillFormsData(fData, 1, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 
@@ -106,7 +106,7 @@ namespace LanviLor.Forms2022
                 fData.Add(form.ToFieldData());
             }
 
-            var fGroups = FillFormsData(fData, 1, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 

@@ -10,8 +10,8 @@ using DorbeVo.Forms2022;
 namespace LanviLor.Forms2022
 {
     /// <summary>
-    /// Fills the duplex front-viewing template with one recipient per page. FORMS_PER_PAGE matches
-    /// the 1 passed to FillFormsData.
+    /// Fills the duplex front-viewing template with one recipient per page,
+    /// FORMS_PER_PAGE, which it passes to FillFormsData.
     /// </summary>
     [FormType("1098")]
     [FormYear(2022)]
@@ -59,7 +59,7 @@ namespace LanviLor.Forms2022
 
             // One per page: each recipient becomes its own page, and fields containing "#" end in
             // 1 in either mode.
-            var fGroups = FillFormsData(fData, 1, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 
@@ -106,7 +106,7 @@ namespace LanviLor.Forms2022
                 fData.Add(form.ToFieldData());
             }
 
-            var fGroups = FillFormsData(fData, 1, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 

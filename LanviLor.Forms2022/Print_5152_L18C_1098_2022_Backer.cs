@@ -11,7 +11,7 @@ namespace LanviLor.Forms2022
 {
     /// <summary>
     /// Fills the backer stock template, which is loaded from the embedded resource below.
-    /// FORMS_PER_PAGE matches the value this class passes to FillFormsData.
+    /// FillFormsData is passed FORMS_PER_PAGE.
     /// </summary>
     [FormType("1098")]
     [FormYear(2022)]
@@ -60,7 +60,7 @@ namespace LanviLor.Forms2022
 
             // With 0 per page in the mixed mode, every recipient gets its own page and its "#"
             // fields are suffixed 1.
-            var fGroups = FillFormsData(fData, 0, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 
@@ -108,7 +108,7 @@ namespace LanviLor.Forms2022
                 fData.Add(form.ToFieldData());
             }
 
-            var fGroups = FillFormsData(fData, 0, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 

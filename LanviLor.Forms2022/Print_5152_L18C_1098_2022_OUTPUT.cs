@@ -10,8 +10,8 @@ using DorbeVo.Forms2022;
 namespace LanviLor.Forms2022
 {
     /// <summary>
-    /// Fills the output template with two recipients per page. FORMS_PER_PAGE matches the 2 passed
-    /// to FillFormsData.
+    /// Fills the output template with two recipients per page,
+    /// FORMS_PER_PAGE, which it passes to FillFormsData.
     /// </summary>
     [FormType("1098")]
     [FormYear(2022)]
@@ -59,7 +59,7 @@ namespace LanviLor.Forms2022
 
             // Mixed mode example: 3 recipients give pages {A#1,B#2} and {C#1}. Same-recipient mode
             // instead gives one page per recipient, with its fields at #1 and #2.
-            var fGroups = FillFormsData(fData, 2, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 
@@ -104,7 +104,7 @@ namespace LanviLor.Forms2022
                 fData.Add(form.ToFieldData());
             }
 
-            var fGroups = FillFormsData(fData, 2, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
+            var fGroups = FillFormsData(fData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.SameRecipientPerPage);
 
             Assembly assembly = Assembly.GetExecutingAssembly();
 

@@ -23,8 +23,7 @@ namespace LanviLor.Forms2022
   {
     public const string RESOURCE_NAME = "3d94b1b6-7d21-4c8d-a03a-a1ebaaad6e06";
     /// <summary>
-    /// Unused. Both print paths pass the literal 1, so a new value here has no effect unless they
-    /// are changed too.
+    /// Recipients per page; both print paths pass it to FillFormsData.
     /// </summary>
     public const int FORMS_PER_PAGE = 1;
     public List<I_1099_B> ExtractOperableItems(List<object> objects)
@@ -54,7 +53,7 @@ namespace LanviLor.Forms2022
         recipientFieldData.Add(f.ToFieldData());
       }
       //fill empty forms
-      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, 1, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
+      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
 
       //Get embedded PDF
       Assembly assembly = Assembly.GetExecutingAssembly();
@@ -93,7 +92,7 @@ namespace LanviLor.Forms2022
         recipientFieldData.Add(f.ToFieldData());
       }
       //fill empty forms
-      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, 1, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
+      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
 
       //Get embedded PDF
       Assembly assembly = Assembly.GetExecutingAssembly();

@@ -23,8 +23,7 @@ namespace LanviLor.Forms2022
   {
     public const string RESOURCE_NAME = "ceea195d-9051-45cc-ac9c-bf8b63bdac2e";
     /// <summary>
-    /// This constant is not read. Both print paths pass 1 directly, so changing it alone does not
-    /// change the layout.
+    /// Recipients per page; both print paths pass it to FillFormsData.
     /// </summary>
     public const int FORMS_PER_PAGE = 1;
     public List<I_1099_B> ExtractOperableItems(List<object> objects)
@@ -55,7 +54,7 @@ namespace LanviLor.Forms2022
         recipientFieldData.Add(f.ToFieldData());
       }
       //fill empty forms
-      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, 1, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
+      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
 
       //Get embedded PDF
       Assembly assembly = Assembly.GetExecutingAssembly();
@@ -92,7 +91,7 @@ namespace LanviLor.Forms2022
         recipientFieldData.Add(f.ToFieldData());
       }
       //fill empty forms
-      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, 1, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
+      List<List<FieldData>> readyPages = this.FillFormsData(recipientFieldData, FORMS_PER_PAGE, parameters.FormKind == PrintParameters.FormKindEnum.Federal);
 
       //Get embedded PDF
       Assembly assembly = Assembly.GetExecutingAssembly();
