@@ -253,7 +253,6 @@ Partial Public Class IrsForm3922Uc
             ' Checked False, which does nothing.
             If CanDelete() = False Then
                 chkIsVoid.CheckState = System.Windows.Forms.CheckState.Unchecked
-                Return
             End If
         End If
 
