@@ -18,11 +18,7 @@ namespace LanviLor.Forms2022
     public class Print_5205_L4UP_W2_2022 : IPrint
     {
 		public const string RESOURCE_NAME = "05b459a0-00e6-42f5-becf-f74766709530";
-		/// <summary>
-		/// With 0, the grouping path closes a page after every record, because the slot counter
-		/// starts at 1 and 1 &gt;= 0.
-		/// </summary>
-		public const int FORMS_PER_PAGE = 0;
+		public const int FORMS_PER_PAGE = 1;
 
 		/// <summary>
 		/// Keeps the entries that implement IW_2, in input order, and drops the rest without error.

@@ -25,7 +25,7 @@ namespace LanviLor.Forms2022
         /// </summary>
         public const string RESOURCE_NAME = "da3bdb6f-2013-4cc4-83e5-4149faff82ed";
 
-        public const int FORMS_PER_PAGE = 0;
+        public const int FORMS_PER_PAGE = 1;
 
         /// <summary>
         /// Keeps only items implementing IW_2, in input order. Other objects are dropped without

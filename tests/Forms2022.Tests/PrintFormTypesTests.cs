@@ -60,5 +60,19 @@ namespace Forms2022.Tests
 				}
 			}
 		}
+
+		[Theory]
+		[InlineData("5205_L4UP-W2-2022.pdf", PrintParameters.FormKindEnum.SameRecipientPerPage)]
+		[InlineData("5208_L87B-W2-2022.pdf", PrintParameters.FormKindEnum.Original)]
+		public void AW2LayoutFillsItsPageForTheKindThatRepeatsOneRecord(string fileName, PrintParameters.FormKindEnum kind)
+		{
+			Type layout = Library.GetTypes().Single(t => t.GetCustomAttribute<PrintAttribute>()?.FileName == fileName);
+			IPrint printer = (IPrint)Activator.CreateInstance(layout);
+			string pdf = Pdf.Save(printer.PrintToPDF(Records(layout, "Employees_last_name_", "Wages_tips_other_"), new PrintParameters { FormKind = kind }));
+
+			Assert.Equal(3, Pdf.Pages(pdf));
+			Assert.Contains("Lovelace", Pdf.PageText(pdf, 1));
+			Assert.Contains("Hopper", Pdf.PageText(pdf, 3));
+		}
 	}
 }
