@@ -123,8 +123,8 @@ namespace LanraNix.Utilities
         public static string UpdateEfile4Biz()
         {
             string qryString = @"BEGIN TRANSACTION;
-                UPDATE Preparer SET PartnerWebsite = 'filings.relecloud.example' WHERE PartnerWebsite = 'bizportal.filing.example';
                 UPDATE Preparer SET ErrorLink = '' WHERE PartnerWebsite = 'bizportal.filing.example';
+                UPDATE Preparer SET PartnerWebsite = 'filings.relecloud.example' WHERE PartnerWebsite = 'bizportal.filing.example';
                 COMMIT;";
 
             return qryString;

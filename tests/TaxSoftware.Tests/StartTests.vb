@@ -73,14 +73,14 @@ Public Class StartTests
         DbUtils.ExecuteSqLiteDataset(Connection, "INSERT INTO Setting (Id, SoftwareTitle) VALUES (1, 'LSL');
             INSERT INTO IrsFormDataW2 (Id, IsStateFiling1, IsStateFiling2, StateCode1, StateCode2) VALUES (1, 1, 1, 'NY', 'DE');
             INSERT INTO IrsFormData1099Misc (Id, IsStateFiling1, IsStateFiling2, StateCode01, StateCode02) VALUES (1, 1, 1, 'DE', 'NY');
-            UPDATE Preparer SET PartnerWebsite = 'bizportal.filing.example';")
+            UPDATE Preparer SET PartnerWebsite = 'bizportal.filing.example', ErrorLink = 'https://bizportal.filing.example/error';")
 
         Program.OpenDatabase()
 
         Assert.Equal("21.1.0.0", Query("SELECT TitleVersion FROM Setting").Rows(0)(0))
         Assert.Equal("1,0", String.Join(",", Query("SELECT IsStateFiling1, IsStateFiling2 FROM IrsFormDataW2").Rows(0).ItemArray))
         Assert.Equal("0,1", String.Join(",", Query("SELECT IsStateFiling1, IsStateFiling2 FROM IrsFormData1099Misc").Rows(0).ItemArray))
-        Assert.Equal("filings.relecloud.example", Query("SELECT PartnerWebsite FROM Preparer").Rows(0)(0))
+        Assert.Equal({"filings.relecloud.example", ""}, Query("SELECT PartnerWebsite, ErrorLink FROM Preparer").Rows(0).ItemArray)
 
         ' A second start changes nothing: the one-time fixes do not run again and no table is refilled.
         DbUtils.ExecuteSqLiteDataset(Connection, "INSERT INTO IrsFormDataW2 (Id, IsStateFiling2, StateCode2) VALUES (2, 1, 'DE');
