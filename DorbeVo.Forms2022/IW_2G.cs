@@ -161,7 +161,7 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(6)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("")]
-		[MaxLength(20)]
+		[MaxLength(250)]
         String Recipient_email_
         {
             get;
@@ -215,7 +215,6 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(8)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("")]
-		[Required]
 		[MaxLength(40)]
         String WINNERS_street_address2_
         {
@@ -582,7 +581,6 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(36)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("")]
-		[Required]
 		[MaxLength(40)]
         String PAYERS_street_address2_
         {

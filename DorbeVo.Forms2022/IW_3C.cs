@@ -97,7 +97,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(4)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(40)]
         string Employers_address_2_ { get; set; }
 

@@ -727,7 +727,7 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(70)]
         [PrintOrder(0)]
         [ImportExportExampleDataAttribute("True or False Entering True will check the 'Yes' checkbox")]
-        [SbaPrintColumnName("Jul_MEC_Offer_")]
+        [SbaPrintColumnName("Box 30a1")]
         bool? Jul_MEC_Offer_Yes_ { get; set; }
 
 

@@ -149,7 +149,6 @@ namespace DorbeVo.Forms2022
 		[ImportExportColumnName("2 Responsible Individual Social Security Number (SSN)")]
 		[ImportExportExampleData("Part I Employee's Social Security Number (SSN) must be 9 numeric digits as XXX-XX-XXXX.")]
 		[SbaPrintColumnName("R-TIN")]
-		[Required]
 		[MaxLength(11)]
 		[DisplayOrder(13), PrintOrder]
 		string SSN_TIN_
@@ -162,7 +161,6 @@ namespace DorbeVo.Forms2022
 		[ImportExportColumnName("1 Name of responsible individual - First name")]
 		[ImportExportExampleData("Part I Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
 		[SbaPrintColumnName("R-First Name")]
-		[Required]
 		[MaxLength(250)]
 		[DisplayOrder(14), PrintOrder]
 		string First_name_
@@ -175,7 +173,6 @@ namespace DorbeVo.Forms2022
 		[ImportExportColumnName("1 Name of responsible individual - Middle name")]
 		[ImportExportExampleData("Part I Employee's Middle Initial must contain 1 alpha character.")]
 		[SbaPrintColumnName("R-Middle Initial")]
-		[Required]
 		[MaxLength(20)]
 		[DisplayOrder(15), PrintOrder]
 		string Middle_name_
@@ -189,7 +186,7 @@ namespace DorbeVo.Forms2022
 		[ImportExportExampleData("Part I Employee's Last Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. If the employee is a company and only has one name, you can enter it in this field and leave Employee's First Name blank.")]
 		[SbaPrintColumnName("R-Last Name")]
 		[Required]
-		[MaxLength(20)]
+		[MaxLength(40)]
 		[DisplayOrder(16), PrintOrder]
 		string Last_name_
         {

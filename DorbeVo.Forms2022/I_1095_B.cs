@@ -182,12 +182,11 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Part I Employee's Social Security Number (SSN) must be 9 numeric digits as XXX-XX-XXXX.")]
         [SbaPrintColumnName("R-TIN")]
-        [Required]
 		[MaxLength(11)]
 		string SSN_TIN_ { get; set; }
 
 		/// <summary>
-		/// Required, so an empty first name fails validation. The 250 limit is wider than the 1 to
+		/// Optional, for a company entered in the last name. The 250 limit is wider than the 1 to
 		/// 40 range in the guidance.
 		/// </summary>
 		[IRecipient("FirstName")]
@@ -196,20 +195,18 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Part I Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
         [SbaPrintColumnName("R-First name")]
-        [Required]
 		[MaxLength(250)]
 		string First_name_ { get; set; }
 
 		/// <summary>
-		/// Required, so a middle name must be present for validation to pass. The guidance asks for
-		/// a single letter, which MaxLength(20) does not limit to one.
+		/// Optional. The guidance asks for a single letter, which MaxLength(20) does not limit to
+		/// one.
 		/// </summary>
 		[IRecipient("MiddleName")]
         [ImportExportColumnName("1 Responsible Individual Middle Name")]
         [DisplayOrder(13)]
         [PrintOrder(0)]
         [ImportExportExampleData("Part I Employee's Middle Initial must contain 1 alpha character.")]
-        [Required]
 		[MaxLength(20)]
 		string Middle_name_ { get; set; }
 
@@ -220,7 +217,7 @@ namespace DorbeVo.Forms2022
         [ImportExportExampleData("Part I Employee's Last Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. If the employee is a company and only has one name, you can enter it in this field and leave Employee's First Name blank.")]
         [SbaPrintColumnName("R-Last name")]
         [Required]
-		[MaxLength(20)]
+		[MaxLength(40)]
 		string Last_name_ { get; set; }
 
 		/// <summary>

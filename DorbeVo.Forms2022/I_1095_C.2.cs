@@ -41,22 +41,22 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(10), PrintOrder(0), IRecipient("TinNumber"), ImportExportColumnName("2 Employee’s social security number (SSN)"), ImportExportExampleData("Employee's Social Security Number (SSN) must be 9 numeric digits as XXX-XX-XXXX."), SbaPrintColumnName("R-TIN"), MaxLength(15), Required]
         string Employee_SSN_ { get; set; }
 
-        [DisplayOrder(11), PrintOrder(0), IRecipient("FirstName"), ImportExportColumnName("1 Employee's first name"), ImportExportExampleData("Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data."), SbaPrintColumnName("R-First Name"), MaxLength(20), Required]
+        [DisplayOrder(11), PrintOrder(0), IRecipient("FirstName"), ImportExportColumnName("1 Employee's first name"), ImportExportExampleData("Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data."), SbaPrintColumnName("R-First Name"), MaxLength(40)]
         string Employee_First_name_ { get; set; }
 
-        [DisplayOrder(12), PrintOrder(0), IRecipient("MiddleName"), ImportExportColumnName("1 Employee's  middle initial"), ImportExportExampleData("Employee's Middle Initial must contain 1 alpha character."), SbaPrintColumnName("R-Middle Initial"), MaxLength(20), Required]
+        [DisplayOrder(12), PrintOrder(0), IRecipient("MiddleName"), ImportExportColumnName("1 Employee's  middle initial"), ImportExportExampleData("Employee's Middle Initial must contain 1 alpha character."), SbaPrintColumnName("R-Middle Initial"), MaxLength(20)]
         string Employee_Middle_name_ { get; set; }
 
-        [DisplayOrder(13), PrintOrder(0), IRecipient("LastName"), ImportExportColumnName("1 Employee's last name"), ImportExportExampleData("Employee's Last Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. If the employee is a company and only has one name, you can enter it in this field and leave Employee's First Name blank."), SbaPrintColumnName("R-Last Name"), MaxLength(20), Required]
+        [DisplayOrder(13), PrintOrder(0), IRecipient("LastName"), ImportExportColumnName("1 Employee's last name"), ImportExportExampleData("Employee's Last Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. If the employee is a company and only has one name, you can enter it in this field and leave Employee's First Name blank."), SbaPrintColumnName("R-Last Name"), MaxLength(40), Required]
         string Employee_Last_name_ { get; set; }
 
-        [DisplayOrder(14), PrintOrder(0), IRecipient("Suffix"), ImportExportColumnName("1 Employee's suffix"), ImportExportExampleData("Employee's Suffix must contain maximum 4 characters. It may only contain A-Z, 0-9, hyphens (-), apostrophes ('), ampersand (&), period (.) and comma (,)."), MaxLength(25), Required]
+        [DisplayOrder(14), PrintOrder(0), IRecipient("Suffix"), ImportExportColumnName("1 Employee's suffix"), ImportExportExampleData("Employee's Suffix must contain maximum 4 characters. It may only contain A-Z, 0-9, hyphens (-), apostrophes ('), ampersand (&), period (.) and comma (,)."), MaxLength(25)]
         string Employees_suffix_ { get; set; }
 
         [DisplayOrder(15), PrintOrder(0), IRecipient("StreetAddress1"), ImportExportColumnName("3 Street address 1"), ImportExportExampleData("Employee's Address 1 must contain between 1 and 40 characters."), SbaPrintColumnName("R-Addr Line 1"), MaxLength(70), Required]
         string Employee_Street_Addresses { get; set; }
 
-        [DisplayOrder(16), PrintOrder(0), IRecipient("StreetAddress2"), ImportExportColumnName("3 Street address 2"), ImportExportExampleData("Employee's Address 2 may contain between 1 and 40 characters."), SbaPrintColumnName("R-Addr Line 2"), MaxLength(250), Required]
+        [DisplayOrder(16), PrintOrder(0), IRecipient("StreetAddress2"), ImportExportColumnName("3 Street address 2"), ImportExportExampleData("Employee's Address 2 may contain between 1 and 40 characters."), SbaPrintColumnName("R-Addr Line 2"), MaxLength(250)]
         string Emploee_Street_Address2 { get; set; }
 
         [DisplayOrder(17), PrintOrder(0), IRecipient("City"), ImportExportColumnName("4 City or town"), ImportExportExampleData("Employee's City must contain between 1 and 40 characters. The city field cannot contain any special characters, such as dashes, slashes, periods, commas, etc."), SbaPrintColumnName("R-City"), MaxLength(22), Required]

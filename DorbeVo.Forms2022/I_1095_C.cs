@@ -178,25 +178,22 @@ namespace DorbeVo.Forms2022
 		[MaxLength(15)]
 		string Employee_SSN_ { get; set; }
 		/// <summary>
-		/// Required with a cap of 20, so validation rejects null or empty input before any length
-		/// check applies.
+		/// Optional, for a company entered in the last name, and capped at 40.
 		/// </summary>
 		[IRecipient("FirstName")]
 		[ImportExportColumnName("Employee's first name")]
-		[Required]
 		[DisplayOrder(11)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("Employee's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
 		[SbaPrintColumnName("R-First name")]
-		[MaxLength(20)]
+		[MaxLength(40)]
 		string Employee_First_name_ { get; set; }
 		/// <summary>
-		/// Required and capped at 20. No SbaPrintColumnName is given, so the middle initial has no
+		/// Optional and capped at 20. No SbaPrintColumnName is given, so the middle initial has no
 		/// mapped print column.
 		/// </summary>
 		[IRecipient("MiddleName")]
 		[ImportExportColumnName("Employee's  middle initial")]
-		[Required]
 		[DisplayOrder(12)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("Employee's Middle Initial must contain 1 alpha character.")]
@@ -209,14 +206,13 @@ namespace DorbeVo.Forms2022
 		[PrintOrder(0)]
 		[ImportExportExampleData("Employee's Last Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. If the employee is a company and only has one name, you can enter it in this field and leave Employee's First Name blank.")]
 		[SbaPrintColumnName("R-Last name")]
-		[MaxLength(20)]
+		[MaxLength(40)]
 		string Employee_Last_name_ { get; set; }
 		/// <summary>
-		/// Required, capped at 25, and without a print column mapping.
+		/// Optional, capped at 25, and without a print column mapping.
 		/// </summary>
 		[IRecipient("Suffix")]
 		[ImportExportColumnName("Employee's suffix")]
-		[Required]
 		[DisplayOrder(14)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("Employee's Suffix must contain maximum 4 characters. It may only contain A-Z, 0-9, hyphens (-), apostrophes ('), ampersand (&), period (.) and comma (,).")]
@@ -236,12 +232,11 @@ namespace DorbeVo.Forms2022
 		[MaxLength(70)]
 		string Employee_Street_Addresses { get; set; }
 		/// <summary>
-		/// Unlike the employer's second address line, this line is Required, so an empty value
-		/// fails validation. When filled, it may run to 250 characters.
+		/// Optional, like the employer's second address line. When filled, it may run to 250
+		/// characters.
 		/// </summary>
 		[IRecipient("StreetAddress2")]
 		[ImportExportColumnName("Street address 2")]
-		[Required]
 		[DisplayOrder(16)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("Employee's Address 2 may contain between 1 and 40 characters.")]

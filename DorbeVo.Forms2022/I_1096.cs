@@ -70,7 +70,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(3)]
         [PrintOrder]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(40)]
         string FILERS_address2 { get; set; }
 
@@ -133,7 +132,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(9)]
         [PrintOrder]
         [ImportExportExampleData("")]
-        [Required()]
         [MaxLength(11)]
         string Social_security_number { get; set; }
 

@@ -61,7 +61,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(6)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(40)]
         string RECIPIENTS_address_2_ { get; set; }
 

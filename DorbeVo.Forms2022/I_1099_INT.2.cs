@@ -184,7 +184,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Recipient's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
         [SbaPrintColumnName("R-First name")]
-        [Required()]
         [MaxLength(250)]
         string RECIPIENTS_first_name_ { get; set; }
 
@@ -222,7 +221,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Recipient's Address 2 may contain between 1 and 40 characters.")]
         [SbaPrintColumnName("R-Addr line 2")]
-        [Required()]
         [MaxLength(250)]
         string RECIPIENTS_street_address_2_ { get; set; }
         /// <summary>

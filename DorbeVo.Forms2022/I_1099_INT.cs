@@ -218,7 +218,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Recipient's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
         [SbaPrintColumnName("R-First name")]
-        [Required]
         [MaxLength(250)]
         string RECIPIENTS_first_name_ { get; set; }
 
@@ -251,7 +250,7 @@ namespace DorbeVo.Forms2022
         string RECIPIENTS_street_address_1_ { get; set; }
 
         /// <summary>
-        /// Marked Required, unlike the payer's second address line.
+        /// Optional, like the payer's second address line.
         /// </summary>
         [IRecipient("StreetAddress2")]
         [ImportExportColumnName("Street address 2")]
@@ -259,7 +258,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Recipient's Address 2 may contain between 1 and 40 characters.")]
         [SbaPrintColumnName("R-Addr line 2")]
-        [Required]
         [MaxLength(250)]
         string RECIPIENTS_street_address_2_ { get; set; }
 

@@ -189,13 +189,12 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Recipient's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data.")]
         [SbaPrintColumnName("R-First name")]
-        [Required]
         [MaxLength(250)]
         string RECIPIENTS_first_name_ { get; set; }
 
         /// <summary>
-        /// Last name has no Required, while first name does. Its print column name covers a company
-        /// name as well as a last name.
+        /// Neither name is Required. Its print column name covers a company name as well as a last
+        /// name.
         /// </summary>
         [IRecipient("LastName")]
         [ImportExportColumnName("Recipient's last name")]

@@ -125,11 +125,11 @@ namespace DorbeVo.Forms2022
         string PAYERS_city_ { get; set; }
         [ImportExportColumnName("Payers Address1"), DisplayOrder(24), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
         string PAYERS_address1_ { get; set; }
-        [ImportExportColumnName("Payers Address2"), DisplayOrder(25), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
+        [ImportExportColumnName("Payers Address2"), DisplayOrder(25), PrintOrder(0), ImportExportExampleData(""), MaxLength(40)]
         string PAYERS_address2_ { get; set; }
         [ImportExportColumnName("Recipients Address1"), DisplayOrder(26), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
         string RECIPIENTS_address1_ { get; set; }
-        [ImportExportColumnName("Recipients Address2"), DisplayOrder(27), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
+        [ImportExportColumnName("Recipients Address2"), DisplayOrder(27), PrintOrder(0), ImportExportExampleData(""), MaxLength(40)]
         string RECIPIENTS_address2_ { get; set; }
         [ImportExportColumnName("Fair Market Value"), DisplayOrder(28), PrintOrder(0), ImportExportExampleData("")]
         decimal? Fair_market_value_ { get; set; }

@@ -94,7 +94,7 @@ namespace DorbeVo.Forms2022
             get;
             set;
         }
-		[IRecipient("FirstName")][ImportExportColumnName("Transferor's first name"), DisplayOrder(15), PrintOrder(0), ImportExportExampleData("Transferor's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. "), SbaPrintColumnName("R-First name"), Required, MaxLength(250)]
+		[IRecipient("FirstName")][ImportExportColumnName("Transferor's first name"), DisplayOrder(15), PrintOrder(0), ImportExportExampleData("Transferor's First Name must be between 1 to 40 characters and may only contain letters A-Z, numbers 0-9, hyphens, apostrophes, period, comma, and ampersand. If an invalid character is entered, there will be an error shown after you import your data. "), SbaPrintColumnName("R-First name"), MaxLength(250)]
         string TRANSFERORS_Name1_
         {
             get;

@@ -80,7 +80,7 @@ namespace DorbeVo.Forms2022
             get;
             set;
         }
-        [ ImportExportColumnName("Trustees Address 2"), DisplayOrder(9), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
+        [ ImportExportColumnName("Trustees Address 2"), DisplayOrder(9), PrintOrder(0), ImportExportExampleData(""), MaxLength(40)]
         string TRUSTEES_address_2_
         {
             get;
@@ -207,7 +207,7 @@ namespace DorbeVo.Forms2022
         [ImportExportColumnName("Trustees Email"), DisplayOrder(27), PrintOrder(0), ImportExportExampleData(""), MaxLength(250)]
         string TRUSTEES_email_ { get; set; }
 
-        [ImportExportColumnName("Recipients Email"), DisplayOrder(28), PrintOrder(0), ImportExportExampleData(""), MaxLength(20)]
+        [ImportExportColumnName("Recipients Email"), DisplayOrder(28), PrintOrder(0), ImportExportExampleData(""), MaxLength(250)]
         string RECIPIENTS_email_ { get; set; }
 
         [ImportExportColumnName("Recipients Phone"), DisplayOrder(29), PrintOrder(0), ImportExportExampleData(""), MaxLength(14)]
