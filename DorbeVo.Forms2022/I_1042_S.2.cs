@@ -183,7 +183,6 @@ namespace DorbeVo.Forms2022
 		[SbaPrintColumnName("P-Name 2 - Box 12d Agent Name")]
 		[ImportExportExampleData("Withholding agent’s name must contain between 1 and 40 characters.   Enter supplementary withholding agent’s name information. Use this line for additional names (for example, partners or joint owners), trade names, stage names, aliases, or titles. Also, use this line for “in care of,' “Attn:” or “via”.")]
 		[MaxLength (40)]
-		[Required]
 		string Withholding_agents_name2_ {get;set;}
 
 		[ImportExportColumnName("Title/Department")]
@@ -243,7 +242,6 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(32)] [PrintOrder(0)]
 		[SbaPrintColumnName("P-Addr Line 2 - Box 12h W Agent St Addr 2")]
 		[ImportExportExampleData("Address must contain between 1 and 40 characters.")]
-		[Required]
 		[MaxLength (40)]
 		string Withholding_Address2_ {get;set;}
 
@@ -353,7 +351,6 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(47)] [PrintOrder(0)]
 		[SbaPrintColumnName("R-Line 2 Box 13c Rcpt Addr 2")]
 		[ImportExportExampleData("Address must contain between 1 and 40 characters.")]
-		[Required]
 		[MaxLength (40)]
 		string Recipients_address2_ {get;set;}
 

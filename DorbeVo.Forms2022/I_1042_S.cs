@@ -289,7 +289,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Withholding agent’s name must contain between 1 and 40 characters.   Enter supplementary withholding agent’s name information. Use this line for additional names (for example, partners or joint owners), trade names, stage names, aliases, or titles. Also, use this line for “in care of,' “Attn:” or “via”.")]
         [SbaPrintColumnName("P-Name 2 - Box 12d Agt Name")]
-        [Required]
         [MaxLength(40)]
         string Withholding_agents_name2_ { get; set; }
 
@@ -373,7 +372,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Address must contain between 1 and 40 characters.")]
         [SbaPrintColumnName("P- Addr Line 2 - Box 12h W Agt St Addr")]
-        [Required]
         [MaxLength(40)]
         string Withholding_Address2_ { get; set; }
 
@@ -488,7 +486,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Address must contain between 1 and 40 characters.")]
         [SbaPrintColumnName("R-Line 2-Box 13c Rcpt Addr")]
-        [Required]
         [MaxLength(40)]
         string Recipients_address2_ { get; set; }
 

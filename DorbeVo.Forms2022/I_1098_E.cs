@@ -124,7 +124,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(14)]
         [PrintOrder(0)]
         [ImportExportExampleData("")]
-        [Required]
         [MaxLength(40)]
         string BORROWERS_Name2_ { get; set; }
 

@@ -256,7 +256,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(24)]
         [PrintOrder(0)]
         [ImportExportExampleData("You may enter up to two states per 1099-NEC form. If we support the state, and you want us to file this first entry directly with the state, enter TRUE.   If not, enter FALSE or leave this field blank.   States supported include: DC, DE, GA, KS, LA, MI, MN, MS, NC, ND, OR, UT, VA, VT, and WI")]
-        [Required]
         bool? State_filing_a_ { get; set; }
 
         [ImportExportColumnName("5 State tax withheld")]
@@ -297,7 +296,6 @@ namespace DorbeVo.Forms2022
         [DisplayOrder(29)]
         [PrintOrder(0)]
         [ImportExportExampleData("You may enter up to two states per 1099-NEC form. If we support the state, and you want us to file this first entry directly with the state, enter TRUE.   If not, enter FALSE or leave this field blank.   States supported include: DC, DE, GA, KS, LA, MI, MN, MS, NC, ND, OR, UT, VA, VT, and WI")]
-        [Required]
         bool? State_filing_b_ { get; set; }
 
         [ImportExportColumnName("5 State tax withheld")]
@@ -305,7 +303,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Maximum numeric characters allowed is 12.")]
         [SbaPrintColumnName("Box 5 amt Line 2")]
-        [Required]
         decimal? State_tax_withheld_B_ { get; set; }
 
         [ImportExportColumnName("6 State")]
@@ -313,7 +310,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("State Code must contain only 2 alpha characters.")]
         [SbaPrintColumnName("Box 6 state Line 2")]
-        [Required]
         [ForceUppercase]
         string StatePayers_state_b1_ { get; set; }
 
@@ -322,7 +318,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Maximum alpha-numeric characters allowed is 20.")]
         [SbaPrintColumnName("Box 6 ID number Line 2")]
-        [Required]
         [MaxLength(20)]
         string StatePayers_state_no_B_ { get; set; }
 
@@ -331,7 +326,6 @@ namespace DorbeVo.Forms2022
         [PrintOrder(0)]
         [ImportExportExampleData("Maximum numeric characters allowed is 12.")]
         [SbaPrintColumnName("Box 7 amt line 2")]
-        [Required]
         decimal? State_income_B_ { get; set; }
         #endregion
 

@@ -169,7 +169,7 @@ namespace DorbeVo.Forms2022
             set;
         }
 
-        [ ImportExportColumnName("Recipients Name2"), DisplayOrder(22), PrintOrder(0), ImportExportExampleData(""), Required, MaxLength(40)]
+        [ ImportExportColumnName("Recipients Name2"), DisplayOrder(22), PrintOrder(0), ImportExportExampleData(""), MaxLength(40)]
         string RECIPIENTS_Name2_
         {
             get;

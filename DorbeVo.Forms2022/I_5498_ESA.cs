@@ -160,7 +160,6 @@ namespace DorbeVo.Forms2022
     [DisplayOrder(17)]
     [Attributes.PrintOrder(0)]
     [Attributes.ImportExportExampleData("")]
-    [Attributes.Required()]
     [Attributes.MaxLength(40)]
     string TRUSTEES_address2_ { get; set; }
 

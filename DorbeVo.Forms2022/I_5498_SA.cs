@@ -84,7 +84,6 @@ namespace DorbeVo.Forms2022
 		[DisplayOrder(5)]
 		[PrintOrder(0)]
 		[ImportExportExampleData("")]
-		[Required]
 		[MaxLength(40)]
 		string TRUSTEES_address_2_
 		{
